@@ -1,0 +1,130 @@
+Option Explicit On
+
+Namespace Almanac
+Partial Public Class frmCropEdit
+    Inherits System.Windows.Forms.Form
+
+#Region "Members"
+#End Region
+
+#Region "Leave"
+
+    ''' <summary>
+    ''' Each Leave handler is identical. They are kept separate only so that each box has its own
+    ''' Handles clause, so a new parameter box needs its own copy.
+    ''' </summary>
+    Private Sub txtTB_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTB.Leave
+        ' bsCrop.Current must be a DataRowView. With no current row, Current is Nothing and the
+        ' Item call that follows throws.
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        ' The control name minus its three-letter "txt" prefix must equal the data column name and
+        ' the key in htMax and htMin. For example, txtTB reads column "TB", so renaming a text box
+        ' breaks the lookup.
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+    Private Sub txtTG_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTG.Leave
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+    Private Sub txtVPD2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVPD2.Leave
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+    Private Sub txtVPTH_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtVPTH.Leave
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+    Private Sub txtWA_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWA.Leave
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+    Private Sub txtWAC2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWAC2.Leave
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+    Private Sub txtWCY_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWCY.Leave
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+    Private Sub txtWSYF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtWSYF.Leave
+        Dim drv As DataRowView = CType(bsCrop.Current, DataRowView)
+        InputValidation_Database(CType(sender, TextBox), htMax, htMin, CStr(drv.Item(sender.Name.Substring(3))))
+    End Sub
+#End Region
+
+#Region "Entry"
+    ''' <summary>
+    ''' These hover handlers cover a different set of boxes from the Leave handlers. A box gets a
+    ''' tooltip or a range check only if it has the matching handler.
+    ''' </summary>
+    Private Sub txtALT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtALT.MouseEnter
+        ' Same rule as in the Leave handlers: txtCHTYR looks up "CHTYR" in all three tables.
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ' A key missing from any of the three tables yields Nothing, which "&" treats as an empty
+        ' string. The tooltip then shows blanks instead of raising an error.
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBN1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBN1.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBN2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBN2.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBN3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBN3.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBP1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBP1.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBP2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBP2.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBP3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBP3.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBW1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBW1.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBW2_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBW2.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtBW3_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBW3.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtCAF_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCAF.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtCHTYR_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCHTYR.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtCLAIYR_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCLAIYR.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtCNY_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCNY.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtCOSD_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCOSD.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+    Private Sub txtCPY_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCPY.MouseEnter
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
+    End Sub
+#End Region
+
+End Class
+End Namespace
