@@ -178,7 +178,7 @@ Public Class frmMain
         SelExt.SetBounds(TL.x + 0.0001, TL.y + 0.0001, 0, TL.x - 0.0001, TL.y - 0.0001, 0)
 
         ' get shapeid of the soil that intersects point
-        If sfSSURGO.SelectShapes(SelExt, 0, SelectMode.SELECTION_INTERSECTION, FID) Then
+        If sfSSURGO.SelectShapes(SelExt, 0, SelectMode.INTERSECTION, FID) Then
 
             ' Each soil polygon the box intersects is highlighted and prompted for in turn. Every
             ' "Yes" overwrites the project's soil and location with that polygon's values.

@@ -174,30 +174,30 @@ Public Class frmOpenProject
                     frmMain.sfSSURGO.Open(strSsurgoShapePath)
 
                     frmMain.hndSsurgo = frmMain.mapMain.AddLayer(frmMain.sfSSURGO, True)
-                    frmMain.mapMain.ShapeLayerDrawFill(frmMain.hndSsurgo) = True
+                    frmMain.mapMain.set_ShapeLayerDrawFill(frmMain.hndSsurgo, True)
 
                     ' RGB packs colours as R + 256*G + 65536*B, so RGB(125, 125, 125) = 125 +
                     ' 32000 + 8192000 = 8224125.
                     frmMain.SFillColor = RGB(Color.LightGreen.R, Color.LightGreen.G, Color.LightGreen.B)
                     frmMain.SLineColor = RGB(125, 125, 125)
                     frmMain.SLineWidth = 0.1
-                    frmMain.mapMain.ShapeLayerFillColor(frmMain.hndSsurgo) = frmMain.SFillColor
-                    frmMain.mapMain.ShapeLayerLineColor(frmMain.hndSsurgo) = frmMain.SLineColor
-                    frmMain.mapMain.ShapeLayerLineWidth(frmMain.hndSsurgo) = frmMain.SLineWidth
+                    frmMain.mapMain.set_ShapeLayerFillColor(frmMain.hndSsurgo, frmMain.SFillColor)
+                    frmMain.mapMain.set_ShapeLayerLineColor(frmMain.hndSsurgo, frmMain.SLineColor)
+                    frmMain.mapMain.set_ShapeLayerLineWidth(frmMain.hndSsurgo, frmMain.SLineWidth)
 
                     'Add the Census TIGER county roads shapefile
                     frmMain.sfRoads = New MapWinGIS.Shapefile
                     frmMain.sfRoads.Open(frmMain.strGISPath + "Roads.shp")
 
                     frmMain.hndRoads = frmMain.mapMain.AddLayer(frmMain.sfRoads, True)
-                    frmMain.mapMain.ShapeLayerDrawLine(frmMain.hndRoads) = True
+                    frmMain.mapMain.set_ShapeLayerDrawLine(frmMain.hndRoads, True)
 
                     ' RGB(140, 100, 80) = 140 + 25600 + 5242880 = 5268620.
                     lngShapeColor = RGB(140, 100, 80)
                     sngLineWidth = 1
-                    frmMain.mapMain.ShapeLayerLineStipple(frmMain.hndRoads) = MapWinGIS.tkLineStipple.lsDoubleSolid
-                    frmMain.mapMain.ShapeLayerLineColor(frmMain.hndRoads) = lngShapeColor
-                    frmMain.mapMain.ShapeLayerLineWidth(frmMain.hndRoads) = sngLineWidth
+                    frmMain.mapMain.set_ShapeLayerLineStipple(frmMain.hndRoads, MapWinGIS.tkLineStipple.lsDoubleSolid)
+                    frmMain.mapMain.set_ShapeLayerLineColor(frmMain.hndRoads, lngShapeColor)
+                    frmMain.mapMain.set_ShapeLayerLineWidth(frmMain.hndRoads, sngLineWidth)
 
                     ' Zooming to the whole soil layer first gives a view even when the field step
                     ' below is skipped.
