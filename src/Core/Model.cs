@@ -294,3 +294,5 @@ public static class Names
         };
     }
 }
+
+public enum Level { Unknown, Fine, Soon, Urgent, Expired, Problem, Silent }

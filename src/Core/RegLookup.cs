@@ -501,3 +501,10 @@ public static class RegLookup
         return false;
     }
 }
+
+// A registry asked us to slow down; RetryAfter is its wait in seconds, 0 when it named none.
+public sealed class RateLimitedException (string server, long retryAfterSeconds)
+    : Exception ($"{server} is limiting lookups.")
+{
+    public long RetryAfter { get; } = retryAfterSeconds;
+}
