@@ -15,7 +15,7 @@ Imports System.Reflection
 <Assembly: System.Reflection.AssemblyCompanyAttribute("App"),  _
  Assembly: System.Reflection.AssemblyConfigurationAttribute("Debug"),  _
  Assembly: System.Reflection.AssemblyFileVersionAttribute("1.0.0.0"),  _
- Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+5848a0526d18dc932d5aef6469df00833439cc9e"),  _
+ Assembly: System.Reflection.AssemblyInformationalVersionAttribute("1.0.0+d640ddc098f4416a247478434e2689ceaa0cdfcf"),  _
  Assembly: System.Reflection.AssemblyProductAttribute("App"),  _
  Assembly: System.Reflection.AssemblyTitleAttribute("App"),  _
  Assembly: System.Reflection.AssemblyVersionAttribute("1.0.0.0")> 
