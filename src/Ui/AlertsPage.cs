@@ -354,7 +354,7 @@ public sealed class AlertsPage : PageBase
                     "slack" => "Slack: the \"Incoming Webhook\" address of a channel, starting https://hooks.slack.com/services/…",
                     "discord" => "Discord: Channel settings, Integrations, Webhooks, Copy Webhook URL.",
                     "telegram" => "Telegram: the bot's token from BotFather (or the whole https://api.telegram.org/bot…/sendMessage address), plus the id of the chat to post in.",
-                    _ => "Almanac sends a POST with a JSON body: event, title, text, severity, item, type, group, owner, expires and days_left.",
+                    _ => "Almanac sends a POST with a JSON body: kind, title, text, severity, entry, entry_type, group, owner, expires and days_left.",
                 };
         }
 

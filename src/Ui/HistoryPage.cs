@@ -49,7 +49,7 @@ public sealed class HistoryPage : PageBase
         // Labels are looked up by item id; a change whose item is no longer among the rows shows
         // an empty name.
         var names = d.Rows.ToDictionary(r => r.I.Id, r => Names.Display(r.I.Label));
-        var changes = App.Data.Changes();
+        var changes = App.Data.Changes(0);
         _changes.SetRows(changes.Select(c => new[] { Fmt.When(c.Ts), names.GetValueOrDefault(c.ItemId, ""), c.Title, c.Detail }).ToList(),
             (_, c) => c is 1 or 2 ? Kit.Fg : Kit.Dim,
             "Nothing has changed yet. A replaced certificate, new nameservers, a different registrar and changed mail records all show up here.",

@@ -105,7 +105,7 @@ public sealed class ItemPage : PageBase
 
         // For these levels the text is shown without a "Level: " prefix. Auto verdicts are shown
         // without one too.
-        var kind = v.Level is Level.Unknown or Level.Paused or Level.Off or Level.Gone;
+        var kind = v.Level is Level.Unknown or Level.Expired or Level.Problem or Level.Silent;
         var head = Kit.T((kind || v.Auto ? "" : Standing.Name(v.Level) + ": ") + v.Text, 15, Kit.Tone(v.Level), true);
         var who = Wrapped(
             it.TypeName
@@ -232,7 +232,7 @@ public sealed class ItemPage : PageBase
                 ("Valid until", 1.2, false), ("SHA-256 fingerprint", 3, false));
             // Fingerprints longer than 24 characters are cut to their first 24 characters so the
             // column stays narrow.
-            tbl.SetRows(seen.Select(x => new[] { Fmt.Date(x.First), Fmt.Date(x.Last), x.Cert.Issuer, Fmt.Date(x.Cert.NotAfter), x.Cert.Sha256.Length > 24 ? x.Cert.Sha256[..24] + "…" : x.Cert.Sha256 }).ToList(),
+            tbl.SetRows(seen.Select(x => new[] { Fmt.Date(x.First), Fmt.Date(x.Last), x.Info.Issuer, Fmt.Date(x.Info.NotAfter), x.Info.Sha256.Length > 24 ? x.Info.Sha256[..24] + "…" : x.Info.Sha256 }).ToList(),
                 (_, _) => Kit.Dim, "Nothing to show yet.", null, false);
             parts.Add(Kit.Titled("Certificates seen on this host", tbl));
         }
@@ -344,9 +344,9 @@ public sealed class ItemPage : PageBase
                     ("A / AAAA", 2.2, false), ("MX", 2.2, false));
                 tbl.SetRows(snaps.Select(s => new[]
                 {
-                    Fmt.Date(s.First), Fmt.Date(s.Last), DnsSnap.Show(s.Dns.Ns),
-                    DnsSnap.Show((s.Dns.A ?? new()).Concat(s.Dns.Aaaa ?? new()).ToList()),
-                    DnsSnap.Show(s.Dns.Mx),
+                    Fmt.Date(s.First), Fmt.Date(s.Last), DnsSnap.Show(s.Info.Ns),
+                    DnsSnap.Show((s.Info.A ?? new()).Concat(s.Info.Aaaa ?? new()).ToList()),
+                    DnsSnap.Show(s.Info.Mx),
                 }).ToList(), (_, _) => Kit.Dim, "Nothing to show yet.");
                 parts.Add(Kit.Titled("DNS snapshots over time", tbl));
             }
