@@ -37,7 +37,7 @@ public sealed class Settings
     public List<Hook> Hooks = [];
 
     public bool Weekly = false;                 // off by default: quiet until asked for
-    public int WeeklyDay = 1;                   // an ISO weekday, Monday by default
+    public int WeeklyDay = 1;                   // a DayOfWeek number (Sunday = 0), Monday by default
 
     // which channels an entry's alerts go down, the entry's own choice falling back to the
     // one for its group and then to the default
