@@ -4,3 +4,4 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src/Core/Core.csproj
 dotnet build src/Ui/Ui.csproj
+tests/Core.Tests/run.sh
