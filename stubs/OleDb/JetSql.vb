@@ -224,7 +224,7 @@ Namespace Global.System.Data.OleDb
         ''' </summary>
         Public Shared Function LocalPath(ByVal strPath As String) As String
             Dim strLocal As String = strPath.Trim()
-            If Path.DirectorySeparatorChar = "\"c Then Return strLocal
+            If strLocal = "" OrElse Path.DirectorySeparatorChar = "\"c Then Return strLocal
             strLocal = strLocal.Replace("\"c, "/"c)
             Dim strDir As String = If(strLocal.StartsWith("/"), "/", Directory.GetCurrentDirectory())
             For Each strPart As String In strLocal.Split("/"c)
