@@ -24,6 +24,7 @@ Module mALMANACFunctions
     Public Const strWndFile As String = "windmoALNC.dat"
     Public Const strMgtFile As String = "mgtALNC.dat"
     Public Const strCropFile As String = "cropALNC.dat"
+    Public Const strTillFile As String = "tillALNC.dat"
     'The crop model program, built next to the application
     Public Const strModelExe As String = "AlncModel.exe"
 
@@ -422,10 +423,10 @@ L0:
     ''' <summary>
     ''' Writes the model's input files for run intRunID with soil strSoilID into strALNCRunPath:
     ''' run parameters, soil, monthly weather and wind of the run's stations, management schedule
-    ''' and operations, crops. Each file is laid out by its definition table: Line = line of the
-    ''' record, ColMin..ColMax = 1-based columns, Dec = decimals. Repeated records (soil layers,
-    ''' operations, crops) follow each other, each taking as many lines as the highest Line.
-    ''' Batch runs (strRunTable ending in "_Batch") take their operations from tblMGT_OPS_Batch.
+    ''' and operations, the operations of tblTILL, crops. Each file is laid out by its definition
+    ''' table (see WriteDefRecords). Repeated records (soil layers, operations, crops) follow the
+    ''' file's header lines. Batch runs (strRunTable ending in "_Batch") take their operations from
+    ''' tblMGT_OPS_Batch.
     ''' </summary>
     Public Sub UpdateFiles(ByVal strRunTable As String, ByVal strWPMTable As String, ByVal strWNDTable As String, ByVal intRunID As Integer, ByVal strSoilID As String)
         Dim dtRun As DataTable
@@ -489,6 +490,11 @@ L0:
         WriteDefRecords(lstLines, RunDefRows(dtRunDef, strOpsTable, dtRun, dtSch, dtOps, dtOps), dtOps.Select(), intLines)
         WriteLines(strALNCRunPath & "\" & strMgtFile, lstLines)
 
+        'operations (tillage, planting, harvest ...) of the reference database
+        lstLines = New List(Of String)
+        WriteDefRecords(lstLines, FillDefTable("tblTILL_Def"), FillTable("SELECT * FROM tblTILL ORDER BY TNUM;", cnALNC2011).Select(), 0)
+        WriteLines(strALNCRunPath & "\" & strTillFile, lstLines)
+
         'crops (a batch run writes its own crop file after this)
         PrintFileCrop_Batch(strALNCRunPath, "tblCROP_Def", "tblCROP", strCropFile, "CNUM", "")
     End Sub
@@ -532,11 +538,15 @@ L0:
 
     ''' <summary>
     ''' Places the values of each data row into lstLines by the definition rows, record k starting
-    ''' after intStartLine + k * (highest Line) lines. Returns the number of lines the records take.
+    ''' after intStartLine + k * (highest Line) lines. Line 0 is not written; a NULL Dec marks text
+    ''' (left-justified), numbers are right-justified with Dec decimals. A monthly parameter P
+    ''' (columns P_01 to P_12) fills twelve equal fields from ColMin to ColMax. Returns the number
+    ''' of lines the records take.
     ''' </summary>
     Private Function WriteDefRecords(ByVal lstLines As List(Of String), ByVal dtDef As DataTable, ByVal drData() As DataRow, ByVal intStartLine As Integer) As Integer
         Dim intBlock As Integer = 0
         Dim k As Integer
+        Dim m As Integer
 
         For Each drDef As DataRow In dtDef.Rows
             If Not IsDBNull(drDef("Line")) AndAlso Not IsDBNull(drDef("ColMin")) AndAlso Not IsDBNull(drDef("ColMax")) Then
@@ -545,33 +555,51 @@ L0:
         Next
 
         For k = 0 To drData.Length - 1
+            Dim colData As DataColumnCollection = drData(k).Table.Columns
             For Each drDef As DataRow In dtDef.Rows
                 If IsDBNull(drDef("Line")) OrElse IsDBNull(drDef("ColMin")) OrElse IsDBNull(drDef("ColMax")) Then Continue For
-                If CInt(drDef("Line")) < 1 Then Continue For
+                If CInt(drDef("Line")) < 1 OrElse CInt(drDef("ColMin")) < 1 Then Continue For
                 Dim strParam As String = CStr(drDef("Parameter"))
-                If Not drData(k).Table.Columns.Contains(strParam) Then Continue For
+                Dim intLine As Integer = intStartLine + k * intBlock + CInt(drDef("Line"))
+                Dim intColMin As Integer = CInt(drDef("ColMin"))
+                Dim intColMax As Integer = CInt(drDef("ColMax"))
+                Dim bText As Boolean = IsDBNull(drDef("Dec"))
+                Dim strDec As String = IIf(bText, "", Trim(Convert.ToString(drDef("Dec"))))
 
-                Dim objValue As Object = drData(k)(strParam)
-                If IsDBNull(objValue) Then objValue = drDef("Default")
-                Dim strDec As String = ""
-                If Not IsDBNull(drDef("Dec")) Then strDec = Trim(CStr(drDef("Dec")))
-                PutField(lstLines, intStartLine + k * intBlock + CInt(drDef("Line")), CInt(drDef("ColMin")), CInt(drDef("ColMax")), _
-                         FormatField(objValue, CInt(drDef("ColMax")) - CInt(drDef("ColMin")) + 1, strDec))
+                If colData.Contains(strParam) Then
+                    PutField(lstLines, intLine, intColMin, intColMax, _
+                             FormatField(DefValue(drData(k)(strParam), drDef), intColMax - intColMin + 1, bText, strDec))
+                ElseIf colData.Contains(strParam & "_01") Then
+                    Dim intWidth As Integer = (intColMax - intColMin + 1) \ 12
+                    For m = 1 To 12
+                        PutField(lstLines, intLine, intColMin + (m - 1) * intWidth, intColMin + m * intWidth - 1, _
+                                 FormatField(DefValue(drData(k)(strParam & "_" & Format(m, "00")), drDef), intWidth, bText, strDec))
+                    Next m
+                End If
             Next
         Next
         Return drData.Length * intBlock
     End Function
 
-    'A number right-aligned with Dec decimals (fewer when it would not fit), a text left-aligned
-    Private Function FormatField(ByVal objValue As Object, ByVal intWidth As Integer, ByVal strDec As String) As String
-        Dim strOut As String
-        If IsDBNull(objValue) OrElse objValue Is Nothing Then
-            strOut = ""
-        ElseIf TypeOf objValue Is String AndAlso Not IsNumeric(objValue) Then
-            Return Left(CStr(objValue).PadRight(intWidth), intWidth)
-        ElseIf TypeOf objValue Is Boolean Then
+    'The value, or the Default of its definition when it is empty
+    Private Function DefValue(ByVal objValue As Object, ByVal drDef As DataRow) As Object
+        If Not IsDBNull(objValue) Then Return objValue
+        Dim strDefault As String = Convert.ToString(drDef("Default"))
+        If strDefault.Length >= 2 AndAlso strDefault.StartsWith("'") AndAlso strDefault.EndsWith("'") Then
+            strDefault = strDefault.Substring(1, strDefault.Length - 2)
+        End If
+        Return strDefault
+    End Function
+
+    'A text left-justified, a number right-justified with Dec decimals (fewer when it would fill the field)
+    Private Function FormatField(ByVal objValue As Object, ByVal intWidth As Integer, ByVal bText As Boolean, ByVal strDec As String) As String
+        Dim strOut As String = Convert.ToString(objValue)
+        If bText Then
+            Return Left(strOut.PadRight(intWidth), intWidth)
+        End If
+        If TypeOf objValue Is Boolean Then
             strOut = IIf(objValue, "1", "0")
-        Else
+        ElseIf IsNumeric(objValue) Then
             Dim intDec As Integer = IIf(IsNumeric(strDec), Val(strDec), 0)
             Dim dblValue As Double = CDbl(objValue)
             strOut = dblValue.ToString("F" & intDec, Globalization.CultureInfo.InvariantCulture)
