@@ -455,7 +455,7 @@ L0:
 
         'run parameters
         lstLines = New List(Of String)
-        WriteDefRecords(lstLines, RunDefRows(dtRunDef, strRunTable, dtRun, dtSch, dtOps, dtRun), New DataRow() {drRun}, 0)
+        WriteDefRecords(lstLines, RunDefRows(dtRunDef, strRunTable), New DataRow() {drRun}, 0)
         WriteLines(strALNCRunPath & "\" & strRunFile, lstLines)
 
         'soil: the component, then one record per layer
@@ -486,8 +486,8 @@ L0:
 
         'management: the schedule, then one record per operation
         lstLines = New List(Of String)
-        intLines = WriteDefRecords(lstLines, RunDefRows(dtRunDef, "tblMGT_SCH", dtRun, dtSch, dtOps, dtSch), dtSch.Select(), 0)
-        WriteDefRecords(lstLines, RunDefRows(dtRunDef, strOpsTable, dtRun, dtSch, dtOps, dtOps), dtOps.Select(), intLines)
+        intLines = WriteDefRecords(lstLines, RunDefRows(dtRunDef, "tblMGT_SCH"), dtSch.Select(), 0)
+        WriteDefRecords(lstLines, RunDefRows(dtRunDef, strOpsTable), dtOps.Select(), intLines)
         WriteLines(strALNCRunPath & "\" & strMgtFile, lstLines)
 
         'operations (tillage, planting, harvest ...) of the reference database
@@ -511,26 +511,14 @@ L0:
     End Sub
 
     ''' <summary>
-    ''' The rows of tblALMANAC_RUN_Def that belong to strTable: those naming it in JoinTable (a
-    ''' batch table answers to the name without "_Batch"), and those with no JoinTable whose
-    ''' Parameter is first found in the run, then the schedule, then the operations.
+    ''' The rows of tblALMANAC_RUN_Def whose JoinTable names strTable (a batch table answers to the
+    ''' name without "_Batch").
     ''' </summary>
-    Private Function RunDefRows(ByVal dtDef As DataTable, ByVal strTable As String, ByVal dtRun As DataTable, ByVal dtSch As DataTable, ByVal dtOps As DataTable, ByVal dtOwn As DataTable) As DataTable
+    Private Function RunDefRows(ByVal dtDef As DataTable, ByVal strTable As String) As DataTable
         Dim dtRows As DataTable = dtDef.Clone()
-        Dim strBase As String = Replace(UCase(strTable), "_BATCH", "")
         For Each drDef As DataRow In dtDef.Rows
-            Dim strParam As String = CStr(drDef("Parameter"))
-            Dim strJoin As String = ""
-            If dtDef.Columns.Contains("JoinTable") AndAlso Not IsDBNull(drDef("JoinTable")) Then
-                strJoin = Replace(UCase(Trim(CStr(drDef("JoinTable")))), "_BATCH", "")
-            End If
-            If strJoin <> "" Then
-                If strJoin = strBase Then dtRows.ImportRow(drDef)
-            ElseIf dtOwn.Columns.Contains(strParam) Then
-                If dtOwn Is dtRun OrElse (dtOwn Is dtSch AndAlso Not dtRun.Columns.Contains(strParam)) _
-                   OrElse (dtOwn Is dtOps AndAlso Not dtRun.Columns.Contains(strParam) AndAlso Not dtSch.Columns.Contains(strParam)) Then
-                    dtRows.ImportRow(drDef)
-                End If
+            If Replace(UCase(Trim(Convert.ToString(drDef("JoinTable")))), "_BATCH", "") = Replace(UCase(strTable), "_BATCH", "") Then
+                dtRows.ImportRow(drDef)
             End If
         Next
         Return dtRows
