@@ -31,9 +31,11 @@ Module mALMANACFunctions
 #Region "Input checks"
     ''' <summary>
     ''' Leave check of a parameter box: the key is the box name without "txt". An empty entry, a
-    ''' non-numeric entry or one outside [htMin(key), htMax(key)] is refused and strPrev put back.
+    ''' non-numeric entry or one outside [htMin(key), htMax(key)] is refused and the stored value
+    ''' objPrev put back.
     ''' </summary>
-    Public Sub InputValidation_Database(ByVal theTextBox As TextBox, ByVal htMax As Hashtable, ByVal htMin As Hashtable, ByVal strPrev As String)
+    Public Sub InputValidation_Database(ByVal theTextBox As TextBox, ByVal htMax As Hashtable, ByVal htMin As Hashtable, ByVal objPrev As Object)
+        Dim strPrev As String = Convert.ToString(objPrev)
         On Error GoTo L0
 
         Dim strParam As String = theTextBox.Name.Substring(3)
