@@ -76,7 +76,7 @@ Public Class frmNewBatchProject
         strALNCProjPath = txtProjPath.Text
         ' Takes the text after the last backslash as the project name, e.g.
         ' "C:\ALMANAC_Projects\Wheat" gives "Wheat"; a path ending in "\" gives an empty name.
-        strProjName = Mid(strALNCProjPath, InStrRev(strALNCProjPath, "\") + 1, Len(strALNCProjPath))
+        strProjName = FileName(strALNCProjPath, False)
 
         ' An existing GIS folder is taken as the sign of an earlier project; both GIS and
         ' Scenarios are then cleared.

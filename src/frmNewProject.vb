@@ -147,7 +147,7 @@ Public Class frmNewProject
         cnALNC2011.Open()
 
         strALNCProjPath = txtProjPath.Text
-        strProjName = Mid(strALNCProjPath, InStrRev(strALNCProjPath, "\") + 1, Len(strALNCProjPath)) 'Name of the Folder..Name of Project file could be made here.
+        strProjName = FileName(strALNCProjPath, False) 'Name of the Folder..Name of Project file could be made here.
         ' An existing GIS folder is taken as a sign of an earlier project, and both GIS and
         ' Scenarios are removed after confirmation.
         If My.Computer.FileSystem.DirectoryExists(strALNCProjPath & "\GIS") Then

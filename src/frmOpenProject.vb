@@ -46,7 +46,7 @@ Public Class frmOpenProject
             strALNCProjPath = txtProjPath.Text
             ' The project name is the text after the last backslash, so "C:\Projects\Farm1" gives
             ' "Farm1" and the database "C:\Projects\Farm1\ALMANAC_Farm1.mdb".
-            strProjName = Mid(strALNCProjPath, InStrRev(strALNCProjPath, "\") + 1, Len(strALNCProjPath))
+            strProjName = FileName(strALNCProjPath, False)
             strALNCDbasePath = strALNCProjPath + "\ALMANAC_" + strProjName + ".mdb"
 
             '   Compact the dbase to release un-used space.
