@@ -16,12 +16,20 @@ Public Module Program
     End Function
 
     ' New Project from the main window: folder, North Plains / Alder, the first crop, OK.
-    Public Function NewProject(name As String) As String
+    ' ownReference: the project takes a copy of the reference database (ALMANAC2011.mdb) of its own,
+    ' in a folder beside it, so a job that writes to it leaves the shared one as built.
+    Public Function NewProject(name As String, Optional ownReference As Boolean = False) As String
         Dim main = Start()
         Dim folder = NewFolder(name)
+        Dim reference As String = Nothing
+        If ownReference Then
+            reference = Path.Combine(NewFolder(name & "_ref"), "ALMANAC2011.mdb")
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Databases", "ALMANAC2011.mdb"), reference)
+        End If
         Using New Answers(Answers.Form(Of frmNewProject)(
             Sub(f)
                 f.txtProjPath.Text = folder
+                If reference IsNot Nothing Then f.txtProjDatabase.Text = reference
                 f.cboState.SelectedItem = "North Plains"
                 f.cboCounty.SelectedItem = "Alder"
                 f.lstCrops.SelectedIndex = 0
