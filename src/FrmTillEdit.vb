@@ -132,6 +132,8 @@ Public Class frmTillEdit
         ' AddNew moves Current to the new row. That is why the source row is captured in drv
         ' first; reading Current after this line would copy the blank row onto itself.
         bsTill.AddNew()
+        ' Mono's AddNew leaves Position on the old row: move to the new one, as .NET does.
+        bsTill.Position = bsTill.Count - 1
         Dim drvCurr As DataRowView = bsTill.Current()
         'Loop through the parameter, excep for INDEX (first fieled)
         For i = 1 To 13
@@ -193,6 +195,8 @@ Public Class frmTillEdit
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        ' Boxes filled by code (Set Default) reach the row only when validated.
+        Me.ValidateChildren()
         'Change editing mode
         SetEditMode(False)
         ' Commits the current row to the in-memory table only; the database write happens when the

@@ -82,6 +82,8 @@ Partial Public Class frmCropEdit
       ' Current is captured before AddNew because AddNew moves Current to the new row.
       drv = bsCrop.Current
       bsCrop.AddNew()
+      ' Mono's AddNew leaves Position on the old row: move to the new one, as .NET does.
+      bsCrop.Position = bsCrop.Count - 1
       drv2 = bsCrop.Current
       ' Columns 1 to 60 are copied and column 0 is skipped, so the new row keeps its own value
       ' there. Every column referenced by position elsewhere, such as 57 to 60 for CN2A to CN2D,
@@ -136,6 +138,8 @@ Partial Public Class frmCropEdit
    End Sub
 
    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+      ' Boxes filled by code (Set Default, Select) reach the row only when validated.
+      Me.ValidateChildren()
       SetEditMode(False)
       ' EndEdit commits the current item to the bound rows. Nothing in this method writes to the
       ' database.

@@ -57,7 +57,10 @@ Partial Public Class frmCropEdit
     ''' These hover handlers cover a different set of boxes from the Leave handlers. A box gets a
     ''' tooltip or a range check only if it has the matching handler.
     ''' </summary>
-    Private Sub txtALT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtALT.MouseEnter
+    Private Sub txtALT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtALT.MouseEnter, _
+            txtRTPRT1.MouseEnter, txtRTPRT2.MouseEnter, txtSDW.MouseEnter, txtSM42.MouseEnter, txtTB.MouseEnter, _
+            txtTG.MouseEnter, txtVPD2.MouseEnter, txtVPTH.MouseEnter, txtWA.MouseEnter, txtWAC2.MouseEnter, _
+            txtWCY.MouseEnter, txtWSYF.MouseEnter, cboIDC.MouseEnter
         ' Same rule as in the Leave handlers: txtCHTYR looks up "CHTYR" in all three tables.
         Dim Item As String = CStr(sender.Name.Substring(3))
         ' A key missing from any of the three tables yields Nothing, which "&" treats as an empty
@@ -124,7 +127,33 @@ Partial Public Class frmCropEdit
         Dim Item As String = CStr(sender.Name.Substring(3))
         ToolTip1.SetToolTip(CType(sender, Control), CType(htDescription(Item) & ": Min " & htMin(Item) & " Max " & htMax(Item) & ". Double-click for Parameter Detail.", String))
     End Sub
+
+    ''' <summary>
+    ''' Shows the parameter detail of the box double-clicked (the crop category combo on a click).
+    ''' </summary>
+    Private Sub txtALT_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtALT.DoubleClick, _
+            txtBN1.DoubleClick, txtBN2.DoubleClick, txtBN3.DoubleClick, txtBP1.DoubleClick, txtBP2.DoubleClick, _
+            txtBP3.DoubleClick, txtBW1.DoubleClick, txtBW2.DoubleClick, txtBW3.DoubleClick, txtCAF.DoubleClick, _
+            txtCHTYR.DoubleClick, txtCLAIYR.DoubleClick, txtCN2A.DoubleClick, txtCN2B.DoubleClick, txtCN2C.DoubleClick, _
+            txtCN2D.DoubleClick, txtCNY.DoubleClick, txtCOSD.DoubleClick, txtCPY.DoubleClick, txtCVM.DoubleClick, _
+            txtDLAI.DoubleClick, txtDLAP1.DoubleClick, txtDLAP2.DoubleClick, txtDMLA.DoubleClick, txtDMPHT.DoubleClick, _
+            txtDORMNT.DoubleClick, txtEXTINC.DoubleClick, txtFRST1.DoubleClick, txtFRST2.DoubleClick, txtGSI.DoubleClick, _
+            txtHI.DoubleClick, txtHMX.DoubleClick, txtPPL1.DoubleClick, txtPPL2.DoubleClick, txtPRY.DoubleClick, _
+            txtPST.DoubleClick, txtRBMD.DoubleClick, txtRDMX.DoubleClick, txtRLAD.DoubleClick, txtRTPRT1.DoubleClick, _
+            txtRTPRT2.DoubleClick, txtSDW.DoubleClick, txtSM42.DoubleClick, txtTB.DoubleClick, txtTG.DoubleClick, _
+            txtVPD2.DoubleClick, txtVPTH.DoubleClick, txtWA.DoubleClick, txtWAC2.DoubleClick, txtWCY.DoubleClick, _
+            txtWSYF.DoubleClick, cboIDC.Click
+        Dim Item As String = CStr(sender.Name.Substring(3))
+        txtDef.Text = Item & ":" & htDef(Item)
+    End Sub
 #End Region
+
+    Private Sub cmdOPS_NAME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOPS_NAME.Click
+        'Choose the crop's default management schedule
+        frmPickListForm = New frmPickList
+        frmPickListForm.init(strSchArray, "SCH_CROP", "Management Schedules")
+        frmPickListForm.ShowDialog()
+    End Sub
 
 End Class
 End Namespace
