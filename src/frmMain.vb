@@ -135,8 +135,8 @@ Public Class frmMain
         mapMain.PixelToProj(e.x, e.y, TL.x, TL.y)
 
         ' Got TL coordinates, now select SSURGO shape
-        frmSelSSURGO.txtLon.Text = TL.x
-        frmSelSSURGO.txtLat.Text = TL.y
+        frmSelSSURGOForm.txtLon.Text = TL.x
+        frmSelSSURGOForm.txtLat.Text = TL.y
 
         UpdateFieldShape(TL)
 
@@ -235,6 +235,7 @@ Public Class frmMain
                     mapMain.set_ShapeLineColor(hndSsurgo, FID(i), SLineColor)
                     mapMain.set_ShapeLineWidth(hndSsurgo, FID(i), SLineWidth)
                     mapMain.RemoveLayer(hndField)
+                    hndField = -1
                     System.IO.File.Delete(strALNCProjPath & "\GIS\field.shp")
                     System.IO.File.Delete(strALNCProjPath & "\GIS\field.dbf")
                     System.IO.File.Delete(strALNCProjPath & "\GIS\field.shx")
@@ -245,6 +246,7 @@ Public Class frmMain
 
             Next
         End If
+        frmSelSSURGOForm.Show()
 
 
     End Sub

@@ -83,12 +83,12 @@ Public Class frmSelSSURGO
 
     Private Sub cmdSketch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSketch.Click
         MakeNewFieldShapefile()
-        ' The dialog closes, and the field point is then placed by clicking the main map in
-        ' selection mode.
+        ' The dialog hides, and the field point is then placed by clicking the main map in
+        ' selection mode; the click shows it again with the soil found there.
         frmMain.mapMain.SendMouseDown = True
         frmMain.mapMain.CursorMode = tkCursorMode.cmSelection
         cnSSURGO.Close()
-        Me.Close()
+        Me.Hide()
     End Sub
 
     Private Sub cmdLoadSoil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLoadSoil.Click
@@ -416,6 +416,9 @@ Public Class frmSelSSURGO
             ' changes.
             cmdALNC = New OleDbCommand("UPDATE tblALMANAC_PROJ SET DONESOILS = 1, DONEWEATHER = 0 WHERE PROJ_ID = " & intProjID & ";", cnALNCDatabase)
             cmdALNC.ExecuteNonQuery()
+            bDoneSoils = True
+            bDoneWeather = False
+            Call EnableMenus(True, True, bDoneSoils, bDoneWeather, bDoneWeather, bALNCRun, bDoneWeather, False)
 
             MsgBox("The soil for the current project has been updated to " & Me.txtSelSym2.Text & ".", MsgBoxStyle.Information, "ALMANAC")
         Else

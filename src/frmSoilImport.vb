@@ -42,6 +42,7 @@ Public Class frmSoilImport
             End If
             'Using File.Copy below will cause an error if the file already exists
             File.Copy(strALNCAppPath & "\Databases\schema.ini", txtTabular.Text & "\schema.ini")
+            File.Copy(txtTabular.Text & "\comp.txt", txtTabular.Text & "\component.txt", True)
             'Open a connection to this SSURGO state
             cnSSURGO = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & txtTabular.Text & ";Extended Properties='text;HDR=No;FMT=Delimited(|)'")
             cnSSURGO.Open()

@@ -39,4 +39,38 @@ Public Module Program
         End Using
         Return folder
     End Function
+
+    ' Define Field Soil from the main window on the test survey, copied into <folder>\SSURGO: the
+    ' folder browsers' choices in the boxes, then Load SSURGO Data. Gives the open dialog.
+    Public Function LoadSsurgo(folder As String) As frmSelSSURGO
+        Dim survey = Path.Combine(folder, "SSURGO")
+        FileIO.FileSystem.CopyDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "ssurgo"), survey)
+        Start().DefineFieldSoilToolStripMenuItem.PerformClick()
+        Dim f = mGlobals.frmSelSSURGOForm
+        f.txtShape.Text = Path.Combine(survey, "spatial", "soilmu_a_np001.shp")
+        f.txtTabular.Text = Path.Combine(survey, "tabular")
+        f.cmdLoadSoil.Enabled = True
+        f.cmdLoadSoil.PerformClick()
+        Return f
+    End Function
+
+    ' A left click on the main map at these map coordinates, as the mouse gives it.
+    Public Sub ClickMap(lon As Double, lat As Double)
+        Dim map = Start().mapMain
+        Dim x0, y0, x1, y1 As Double
+        map.PixelToProj(0, 0, x0, y0)
+        map.PixelToProj(1, 1, x1, y1)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 1, CInt((lon - x0) / (x1 - x0)), CInt((lat - y0) / (y1 - y0)), 0)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(map, {args})
+    End Sub
+
+    ' The field and its soil of the project just made: the survey loaded, Pick Field on Map, a click
+    ' in Alder silt loam, 0 to 1 percent slopes (map unit 900101), Yes to it, and the dialog closed.
+    Public Sub DefineFieldSoil(folder As String)
+        LoadSsurgo(folder).cmdSketch.PerformClick()
+        Using New Answers(Answers.Press("Yes"))
+            ClickMap(-97.8, 39.3)
+        End Using
+        mGlobals.frmSelSSURGOForm.cmdCancel.PerformClick()
+    End Sub
 End Module
