@@ -6,6 +6,7 @@ Public Class Answers
 
     Private ReadOnly pending As New Queue(Of Action(Of Form))
     Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly answered As New List(Of Form)
     Private WithEvents tick As New Timer With {.Interval = 50}
     Public ReadOnly Messages As New List(Of String)
 
@@ -23,6 +24,7 @@ Public Class Answers
         For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
             If seen.Contains(f) OrElse Not f.Visible Then Continue For
             seen.Add(f)
+            answered.Add(f)
             Dim isBox = f.GetType().FullName.StartsWith("System.Windows.Forms.")
             If isBox Then Messages.Add(String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)) & f.Text)
             Dim act As Action(Of Form) = Nothing
@@ -57,8 +59,13 @@ Public Class Answers
         Return c.Controls.OfType(Of Button)().Concat(c.Controls.Cast(Of Control)().SelectMany(Function(k) Buttons(k)))
     End Function
 
+    ' The windows answered here that have closed are disposed now: left to the finalizer, Mono's
+    ' forms lay out their owner while the process ends, and the run fails.
     Public Sub Dispose() Implements IDisposable.Dispose
         tick.Stop()
         tick.Dispose()
+        For Each f In answered.Where(Function(w) Not w.Visible AndAlso Not w.IsDisposed)
+            f.Dispose()
+        Next
     End Sub
 End Class
