@@ -42,6 +42,7 @@ Public Class SoilTests
         AssertSoil("900101", 3)
         Assert.True(main.DefineWeatherStationsToolStripMenuItem.Enabled)
     End Sub
+
     <Fact>
     Public Sub PickFieldFromLatLonSavesTheSoilThere()
         Dim main = Program.Start()
@@ -110,14 +111,18 @@ Public Class SoilTests
         Assert.True(IsDBNull(Query("SELECT SSURGO_MUKEY FROM tblALMANAC_PROJ").Rows(0)(0)))
         Assert.Equal(0, Query("SELECT * FROM tblSOIL_COMP").Rows.Count)
         Assert.False(main.DefineWeatherStationsToolStripMenuItem.Enabled)
-        mGlobals.frmSelSSURGOForm.cmdSketch.PerformClick()
+        Dim f = mGlobals.frmSelSSURGOForm
+        Assert.True(f.Visible)
+        f.cmdSketch.PerformClick()
         Using New Answers(Answers.Press("Yes"))
             Program.ClickMap(-97.65, 39.15)
         End Using
         Assert.Same(main.sfField, main.mapMain.get_GetObject(main.hndField))
         Assert.Equal("900104", Query("SELECT SSURGO_MUKEY FROM tblALMANAC_PROJ").Rows(0)(0))
         AssertSoil("900104", 2)
-        mGlobals.frmSelSSURGOForm.cmdCancel.PerformClick()
+        Assert.True(f.Visible)
+        Assert.Equal("RoE", f.txtSelSym.Text)
+        f.cmdCancel.PerformClick()
     End Sub
 
     <Fact>
