@@ -121,6 +121,18 @@ Partial Public Class frmRunEdit
 
     End Sub
 
+    Private Sub cmdMgtOp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMgtOp.Click
+        frmPickListForm = New frmPickList
+        frmPickListForm.init(strSchArray, "SCH", "Management Schedules")
+
+        frmPickListForm.ShowDialog()
+    End Sub
+
+    Private Sub txtMGT_ID_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtMGT_ID.TextChanged
+        daMGT_SCH.FillByMGT_ID(dsAlmanacDb.tblMGT_SCH, Val(txtMGT_ID.Text))
+        daMGT_OPS.Fill(dsAlmanacDb.tblMGT_OPS)
+    End Sub
+
     Private Sub cmdSelWPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelWPM.Click
         frmPickListForm = New frmPickList
         frmPickListForm.init(strWPMArray, "WPM", "Weather Stations")

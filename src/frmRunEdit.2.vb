@@ -80,7 +80,9 @@ Partial Public Class frmRunEdit
             htUnits.Add(dsAlmanacDb.tblALMANAC_RUN_Def.Rows(intRecords).Item("Parameter"), dsAlmanacDb.tblALMANAC_RUN_Def.Rows(intRecords).Item("Units"))
         Next
         'get soil names
-        If strBatchPath = "" Then
+        If strBatchPath = "" And strSsurgoTabularPath = "" Then
+            strSoilsArray = New ArrayList 'no SSURGO tabular folder given, so there are no county soils to list
+        ElseIf strBatchPath = "" Then
             If cnSSURGO Is Nothing Then
                 ' The connection is opened once and then reused. The Jet text driver treats each
                 ' pipe-delimited file in the folder as a table, with no header row.
@@ -448,6 +450,7 @@ Partial Public Class frmRunEdit
         ' row.
         RowView1 = CType(bsRun.Current(), DataRowView) 'the RowView1 is to hold the current values in tblRun. It will be used to fill in the new values in tblRun.
         bsRun.AddNew() 'when adding a new row the values of the prior row are NOT maintained in the new row.
+        bsRun.Position = bsRun.Count - 1 'the new row, where not every runtime moves by itself
         RowView2 = CType(bsRun.Current(), DataRowView)  'RowView2 is the new row.
         ' Columns are copied by position, so the table must keep PROJ_ID and RUN_ID at positions 0
         ' and 1 and every copied field within positions 2 to 50.
@@ -502,6 +505,18 @@ Partial Public Class frmRunEdit
         daLayer.Fill(dsAlmanacDb.tblSOIL_LAYER)
         bsLayer.ResetBindings(False)
         SetEditMode(False)
+    End Sub
+
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        Me.ValidateChildren(ValidationConstraints.None) 'every bound box hands its text to its row, the picked ones too
+        bsRun.EndEdit()
+        bsComp.EndEdit()
+        bsLayer.EndEdit()
+        daRun.Update(dsAlmanacDb.tblALMANAC_RUN)
+        daComp.Update(dsAlmanacDb.tblSOIL_COMP)
+        daLayer.Update(dsAlmanacDb.tblSOIL_LAYER)
+        SetEditMode(False)
+        bAddRun = False
     End Sub
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click

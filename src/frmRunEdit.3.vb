@@ -3,10 +3,22 @@ Partial Public Class frmRunEdit
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The body works for any "txt" control because it reads everything from the sender's name, but
-    ''' only txtZQT is wired to it.
+    ''' The body works for any "txt" control because it reads everything from the sender's name, so
+    ''' every parameter box is wired to it.
     ''' </summary>
-    Private Sub txtZQT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtZQT.MouseEnter
+    Private Sub txtZQT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
+        txtACW.MouseEnter, txtANG.MouseEnter, txtAP.MouseEnter, txtAPM.MouseEnter, txtARMN.MouseEnter, txtARMX.MouseEnter, txtBD.MouseEnter, txtBDD.MouseEnter, _
+        txtBFT.MouseEnter, txtBIR.MouseEnter, txtBTA.MouseEnter, txtCAC.MouseEnter, txtCBN.MouseEnter, txtCEC.MouseEnter, txtCF.MouseEnter, txtCHL.MouseEnter, _
+        txtCHN.MouseEnter, txtCHS.MouseEnter, txtCN2.MouseEnter, txtCO2.MouseEnter, txtDA.MouseEnter, txtDRT.MouseEnter, txtEFI.MouseEnter, txtELEV.MouseEnter, _
+        txtEQ.MouseEnter, txtET.MouseEnter, txtEXPK.MouseEnter, txtFC.MouseEnter, txtFDSF.MouseEnter, txtFFC.MouseEnter, txtFL.MouseEnter, txtFMX.MouseEnter, _
+        txtFNP.MouseEnter, txtFW.MouseEnter, txtGZLM.MouseEnter, txtHSG.MouseEnter, txtIBM.MouseEnter, txtIDM.MouseEnter, txtIDR.MouseEnter, txtIFA.MouseEnter, _
+        txtIFD.MouseEnter, txtIFFR.MouseEnter, txtIGN.MouseEnter, txtIGSD.MouseEnter, txtIPD.MouseEnter, txtIRI.MouseEnter, txtIRR.MouseEnter, txtIYR.MouseEnter, _
+        txtLM.MouseEnter, txtNBYR.MouseEnter, txtNGN.MouseEnter, txtNIPD.MouseEnter, txtNIRR.MouseEnter, txtNRO.MouseEnter, txtPEC.MouseEnter, txtPH.MouseEnter, _
+        txtPSP.MouseEnter, txtRCN.MouseEnter, txtRFTT.MouseEnter, txtROK.MouseEnter, txtRSD.MouseEnter, txtRT.MouseEnter, txtRTN.MouseEnter, txtS.MouseEnter, _
+        txtSALB.MouseEnter, txtSAN.MouseEnter, txtSC.MouseEnter, txtSIL.MouseEnter, txtSL.MouseEnter, txtSMB.MouseEnter, txtSN.MouseEnter, txtSNO.MouseEnter, _
+        txtSTD.MouseEnter, txtSWV.MouseEnter, txtTP24.MouseEnter, txtTP5.MouseEnter, txtTP6.MouseEnter, txtTSLA.MouseEnter, txtU.MouseEnter, txtVIMX.MouseEnter, _
+        txtWN.MouseEnter, txtWNO3.MouseEnter, txtWP.MouseEnter, txtWTBL.MouseEnter, txtWTMN.MouseEnter, txtWTMX.MouseEnter, txtXIDS.MouseEnter, txtYLT.MouseEnter, _
+        txtZ.MouseEnter, txtZF.MouseEnter, txtZQT.MouseEnter
         ' Drops the three-character "txt" prefix to get the field code: txtZQT gives "ZQT".
         ' Renaming a control to a different prefix length breaks every lookup.
         Dim sItem As String = sender.Name.Substring(3)
