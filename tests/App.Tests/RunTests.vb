@@ -16,17 +16,6 @@ Public Class RunTests
         Return Path.Combine(folder, "ALMANAC_" & Path.GetFileName(folder) & ".mdb")
     End Function
 
-    ' A copy of the test SSURGO survey (the program writes into its tabular folder).
-    Private Shared Function Survey(folder As String) As String
-        Dim ssurgo = Path.Combine(folder, "ssurgo")
-        For Each f In Directory.GetFiles("data/ssurgo", "*", SearchOption.AllDirectories)
-            Dim target = Path.Combine(ssurgo, f.Substring("data/ssurgo/".Length))
-            Directory.CreateDirectory(Path.GetDirectoryName(target))
-            File.Copy(f, target)
-        Next
-        Return ssurgo
-    End Function
-
     ' Calls a control's protected event raiser (OnMouseEnter, OnDoubleClick, OnLeave), as the mouse or focus would.
     Private Shared Sub Raise(c As Control, raiser As String)
         GetType(Control).GetMethod(raiser, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
@@ -41,23 +30,19 @@ Public Class RunTests
             End Sub)
     End Function
 
-    ' A new project whose field soil is Alder silt loam, 0 to 1 percent slopes (900101): the test
-    ' SSURGO survey loaded in Define Field Soil, then that map unit taken as the map pick does.
+    ' A new project with its field soil (Alder silt loam, 0 to 1 percent slopes, 900101) and the
+    ' weather and wind stations nearest the field, defined from the main window.
     Private Shared Function ProjectWithSoil(name As String) As String
         Dim main = Program.Start()
         Dim folder = Program.NewProject(name)
-        Dim ssurgo = Survey(folder)
-        main.DefineFieldSoilToolStripMenuItem.PerformClick()
-        Dim f = frmSelSSURGOForm
-        f.txtShape.Text = Path.Combine(ssurgo, "spatial", "soilmu_a_np001.shp")
-        f.txtTabular.Text = Path.Combine(ssurgo, "tabular")
-        f.cmdLoadSoil.Enabled = True 'as the browse buttons leave it
-        f.cmdLoadSoil.PerformClick()
-        strMUKey = "900101" : strMUSYM = "AbA" : strMUNAME = "Alder silt loam, 0 to 1 percent slopes"
-        Using New Answers()
-            f.InsertSoilRecords()
+        Program.DefineFieldSoil(folder)
+        Using New Answers(Answers.Form(Of frmWeather)(
+            Sub(f)
+                f.cmdOK.PerformClick()
+                f.cmdCancel.PerformClick()
+            End Sub))
+            main.DefineWeatherStationsToolStripMenuItem.PerformClick()
         End Using
-        f.Close()
         Return folder
     End Function
 
@@ -118,5 +103,64 @@ Public Class RunTests
         Assert.Equal("Edited", run.Rows(0)("TITLE2"))
         Assert.Equal(1L, Query(Db(folder), "SELECT COUNT(*) FROM tblSOIL_COMP WHERE SOIL_ID = '900102'").Rows(0)(0))
         Assert.False(Directory.Exists(Path.Combine(folder, "Scenarios", "Second")))
+    End Sub
+    ' Run ALMANAC Model on the default run: its input files in Scenarios\<run>, the model's output
+    ' made from them, and ALMANAC Output enabled.
+    Private Shared Function RunModel(main As frmMain, folder As String) As String
+        Dim runName = Path.GetFileName(folder) & "_Default"
+        Using New Answers(Answers.Form(Of frmRunALNC)(
+            Sub(f)
+                f.lstRuns.SelectedItem = runName
+                f.cmdRun.PerformClick()
+                f.cmdCancel.PerformClick()
+            End Sub))
+            main.RunALMANACModelToolStripMenuItem.PerformClick()
+        End Using
+        Return Path.Combine(folder, "Scenarios", runName)
+    End Function
+
+    <Fact>
+    Public Sub RunModelWritesTheRunsFilesAndTheModelsOutput()
+        Dim main = Program.Start()
+        Dim folder = ProjectWithSoil("RunModel")
+        Dim runDir = RunModel(main, folder)
+        Assert.True(bALNCRun)
+        Assert.True(main.ALMANACOutputToolStripMenuItem.Enabled)
+        Dim run = File.ReadAllLines(Path.Combine(runDir, "runALNC.dat"))
+        Assert.Equal(Path.GetFileName(folder) & "_Default", run(0).Trim())
+        Assert.Equal("10", run(3).Substring(0, 8).Trim())
+        Assert.Equal("Alder", File.ReadAllLines(Path.Combine(runDir, "soilALNC.dat"))(0).Substring(0, 40).Trim())
+        Assert.StartsWith("Alder Springs", File.ReadAllLines(Path.Combine(runDir, "wpm1moALNC.dat"))(0))
+        Dim out = File.ReadAllLines(Path.Combine(runDir, "ALNC_Run.out"))
+        Assert.Contains("Alder", out(2))
+        Dim years = out.Skip(4).Where(Function(l) l.Trim() <> "").ToArray()
+        Assert.Equal(Enumerable.Range(2000, 10).Select(Function(y) y.ToString()), years.Select(Function(l) l.Substring(0, 8).Trim()))
+        Assert.All(years, Sub(l) Assert.Equal("CORN", l.Substring(8, 6).Trim()))
+        Assert.True(File.Exists(Path.Combine(runDir, "ALNC_Run.dat")))
+    End Sub
+
+    <Fact>
+    Public Sub OutputShowsTheRunsYearsWithMeanAndStandardDeviation()
+        Dim main = Program.Start()
+        Dim folder = ProjectWithSoil("Output")
+        Dim runDir = RunModel(main, folder)
+        Dim yields = File.ReadAllLines(Path.Combine(runDir, "ALNC_Run.out")).Skip(4).Where(Function(l) l.Trim() <> "").
+            Select(Function(l) Double.Parse(l.Substring(14, 9), Globalization.CultureInfo.InvariantCulture)).ToArray()
+        Dim nYears = 0, mean = 0.0, sd = 0.0
+        Using New Answers(Answers.Form(Of frmAlncOutput)(
+            Sub(f)
+                f.lstRuns.SelectedIndex = 0
+                nYears = CType(f.dgYears.DataSource, DataTable).Rows.Count
+                Dim stats = CType(f.dgStats.DataSource, DataTable)
+                mean = stats.Rows(0)("YLD")
+                sd = stats.Rows(1)("YLD")
+                f.cmdExit.PerformClick()
+            End Sub))
+            main.ALMANACOutputToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal(10, nYears)
+        Assert.Equal(yields.Average(), mean, 3)
+        Dim m = yields.Average()
+        Assert.Equal(Math.Sqrt(yields.Sum(Function(y) (y - m) ^ 2) / yields.Length), sd, 3)
     End Sub
 End Class
