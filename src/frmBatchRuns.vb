@@ -138,9 +138,9 @@ Public Class frmBatchRuns
             strCurrentRun = "99999"
 
             For i As Integer = 0 To dtBatch.Rows.Count - 1
-                ' A window handle of 0 makes InvalidateRect redraw all windows, keeping the screen
-                ' painted during the long loop.
-                RefreshScreen(0, 0, 1)
+                ' Repaints the form, keeping the screen painted during the long loop (user32's
+                ' InvalidateRect, declared above, exists on Windows only).
+                Me.Refresh()
                 Cursor.Current = Cursors.WaitCursor
                 strALNCRunPath = strALNCProjPath & "\Scenarios\" & dtBatch.Rows(i)("RUN_NAME")
                 strRunID = CStr(dtBatch.Rows(i)("RUN_ID"))

@@ -163,4 +163,49 @@ Public Class RunTests
         Dim m = yields.Average()
         Assert.Equal(Math.Sqrt(yields.Sum(Function(y) (y - m) ^ 2) / yields.Length), sd, 3)
     End Sub
+    <Fact>
+    Public Sub BatchRunsFromDatabaseRunEachRunOnEachSoilAndSummarize()
+        Dim main = Program.Start()
+        Dim folder = ProjectWithSoil("Batch")
+        ' a second soil of the survey in the project, picked in Scenario Definition, the edit then cancelled
+        Using New Answers(Answers.Form(Of frmRunEdit)(
+            Sub(f)
+                f.cmdEdit.PerformClick()
+                f.tbRun.SelectedTab = f.tpSoilComp
+                f.cmdSelSoil.PerformClick()
+                f.cmdCancelEdit.PerformClick()
+                f.cmdCancel.PerformClick()
+            End Sub), Pick("900102:"))
+            main.ALMANACRunsToolStripMenuItem.PerformClick()
+        End Using
+        Using New Answers(Answers.Form(Of frmBatchRuns)(
+            Sub(f)
+                f.dgRuns.Rows(0).Selected = True
+                f.chkAll.Checked = True
+                f.txtSkip.Text = "3"
+                f.cmdRun.PerformClick()
+                f.cmdExit.PerformClick()
+            End Sub))
+            main.BatchALMANACRunsToolStripMenuItem.PerformClick()
+        End Using
+        Dim runDir = Path.Combine(folder, "Scenarios", Path.GetFileName(folder) & "_Default")
+        Dim batch = Directory.GetDirectories(runDir, "BatchRun_*").Single()
+        Dim summary As New List(Of String())
+        Using csv As New FileIO.TextFieldParser(Path.Combine(batch, "ALNC_Summary.csv")) With {.Delimiters = {","}}
+            While Not csv.EndOfData
+                summary.Add(csv.ReadFields())
+            End While
+        End Using
+        Assert.Equal(3, summary.Count)
+        For Each soil In {"900101", "900102"}
+            Dim out = File.ReadAllLines(Path.Combine(batch, "1_" & soil & "_ALNC_Run.out"))
+            Assert.Contains("SOIL: Alder", out(2))
+            Dim yields = out.Skip(4 + 3).Select(Function(l) Double.Parse(l.Substring(14, 9), Globalization.CultureInfo.InvariantCulture)).ToArray()
+            Dim line = summary.Single(Function(l) l(2) = soil)
+            Assert.StartsWith("Alder silt loam", line(3))
+            Assert.Equal("7", line(4))
+            Assert.Equal(yields.Average(), Double.Parse(line(5), Globalization.CultureInfo.InvariantCulture), 3)
+        Next
+        Assert.Equal(14, File.ReadAllLines(Path.Combine(batch, "ALNC_Yearly.csv")).Length - 1)
+    End Sub
 End Class
