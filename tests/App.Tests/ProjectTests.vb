@@ -116,7 +116,7 @@ Public Class ProjectTests
         Dim folder = Program.NewProject("OpenSoil")
         Dim soils = Path.Combine(folder, "soilmu_a_np001.shp")
         For Each ext In {".shp", ".shx", ".dbf"}
-            File.Copy(Path.Combine("data", "ssurgo", "spatial", "soilmu_a_np001" & ext), Path.ChangeExtension(soils, ext))
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "ssurgo", "spatial", "soilmu_a_np001" & ext), Path.ChangeExtension(soils, ext))
         Next
         Dim sfSoils As New MapWinGIS.Shapefile
         sfSoils.Open(soils)
