@@ -644,7 +644,7 @@ Public Class frmBatchFile
                     strInsertRun2 = "VALUES (" & SqlNumber(dataRows("RUN_ID"))
 
                     'Now have to read in all of the variables from crop ops that are text  
-                    For i = 0 To dtCrop.Columns.Count - 1
+                    For i = 0 To dtCrop.Columns.IndexOf("OPS_NAME") 'tblCROP's columns up to OPS_NAME are those listed; CN2A1 to CN2D1 have no place in tblCROP_Batch
 
                         tempType = dtCrop.Columns(i).DataType.Name
                         ' Same positional rule as for the run: tblCROP's columns must match the

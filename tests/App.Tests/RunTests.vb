@@ -208,4 +208,64 @@ Public Class RunTests
         Next
         Assert.Equal(14, File.ReadAllLines(Path.Combine(batch, "ALNC_Yearly.csv")).Length - 1)
     End Sub
+    <Fact>
+    Public Sub BatchRunsFromFileLoadsGoodLinesLogsTheBadOneAndRunsTheModel()
+        Dim main = Program.Start()
+        Dim folder = Program.NewFolder("BatchFile")
+        Dim survey = Path.Combine(folder, "SSURGO")
+        FileIO.FileSystem.CopyDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "ssurgo"), survey)
+        Dim csv = Path.Combine(folder, "batch.csv")
+        File.WriteAllLines(csv, {
+            "RUN_ID,RUN_NAME,CRP,MGT_ID,WPM1MO_DB,WINDMO_DB,XLON,YLT,SSURGO_Path,NBYR,WA,FN",
+            "11,North,1,1,tblWPM1MO,tblWINDMO,-97.8,39.3," & survey & ",5,45,120",
+            "12,East,2,2,tblWPM1MO,tblWINDMO,-97.7,39.3," & survey & ",4,25,0",
+            "13,Away,1,1,tblWPM1MO,tblWINDMO,-90.0,39.3," & survey & ",5,45,120"})
+        Using New Answers(Answers.Form(Of frmNewBatchProject)(
+            Sub(f)
+                f.txtProjPath.Text = folder
+                f.cmdProjFolder.PerformClick()
+                f.txtBatchPath.Text = csv
+                f.cmdBatchPath.PerformClick()
+                f.lstCrops.SelectedIndex = 0
+                f.cmdOK.PerformClick()
+            End Sub), Answers.Press("Cancel"), Answers.Press("Cancel"))
+            main.NewBatchProjectToolStripMenuItem.PerformClick()
+        End Using
+        Dim out = Program.NewFolder("BatchOut")
+        Using New Answers(Answers.Form(Of frmBatchFile)(
+            Sub(f)
+                f.txtOutFolder.Text = out
+                f.cmdLoadBatchRuns.Enabled = True 'as the output folder's browse leaves it
+                f.cmdLoadBatchRuns.PerformClick()
+                f.txtSkip.Text = "1"
+                f.cmdRun.PerformClick()
+                f.cmdCancel.PerformClick()
+            End Sub))
+            main.BatchRunsFromFileToolStripMenuItem.PerformClick()
+        End Using
+
+        Dim db = Path.Combine(folder, "ALMANAC_" & Path.GetFileName(folder) & ".mdb")
+        Assert.Contains("Error on run 3 of batch run file", File.ReadAllText(Path.Combine(folder, "BatchLoadLog.txt")))
+        Dim runs = Query(db, "SELECT RUN_ID, SOIL_ID, NBYR, YLT, WPM_ID, WND_ID, WPM1MO_Table FROM tblALMANAC_RUN_Batch ORDER BY RUN_ID")
+        Assert.Equal({11L, 12L}, runs.Rows.Cast(Of DataRow)().Select(Function(r) CLng(r("RUN_ID"))))
+        Assert.Equal({"900101", "900102"}, runs.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("SOIL_ID"))))
+        Assert.Equal(39.3, runs.Rows(0)("YLT"))
+        Assert.Equal("tblWPM1MO", runs.Rows(0)("WPM1MO_Table"))
+        Assert.Equal(45.0, Query(db, "SELECT WA FROM tblCROP_Batch WHERE RUN_ID = 11").Rows(0)(0))
+        Assert.Equal(6L, Query(db, "SELECT COUNT(*) FROM tblMGT_OPS_Batch WHERE RUN_ID = 11 AND FN = 120").Rows(0)(0))
+        Assert.Equal(0L, Query(db, "SELECT COUNT(*) FROM tblCROP_Batch WHERE RUN_ID = 13").Rows(0)(0))
+
+        Dim batch = Directory.GetDirectories(out, "BatchRun_*").Single()
+        Dim north = File.ReadAllLines(Path.Combine(batch, "11_900101_ALNC_Run.out")).Skip(4).ToArray()
+        Assert.Equal(5, north.Length)
+        Assert.All(north, Sub(l) Assert.Equal("CORN", l.Substring(8, 6).Trim()))
+        Dim east = File.ReadAllLines(Path.Combine(batch, "12_900102_ALNC_Run.out")).Skip(4).ToArray()
+        Assert.Equal(4, east.Length)
+        Assert.All(east, Sub(l) Assert.Equal("SOYB", l.Substring(8, 6).Trim()))
+        Assert.All(east, Sub(l) Assert.True(Double.Parse(l.Substring(14, 9), Globalization.CultureInfo.InvariantCulture) > 0))
+        Dim summary = File.ReadAllText(Path.Combine(batch, "ALNC_Summary.csv"))
+        Assert.Contains("11,North,900101,", summary)
+        Assert.Contains("12,East,900102,", summary)
+        Assert.False(File.Exists(Path.Combine(batch, "13_900101_ALNC_Run.out")))
+    End Sub
 End Class
