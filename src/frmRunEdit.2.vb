@@ -80,8 +80,8 @@ Partial Public Class frmRunEdit
             htUnits.Add(dsAlmanacDb.tblALMANAC_RUN_Def.Rows(intRecords).Item("Parameter"), dsAlmanacDb.tblALMANAC_RUN_Def.Rows(intRecords).Item("Units"))
         Next
         'get soil names
-        If strBatchPath = "" And strSsurgoTabularPath = "" Then
-            strSoilsArray = New ArrayList 'no SSURGO tabular folder given, so there are no county soils to list
+        If strBatchPath = "" And cnSSURGO Is Nothing And strSsurgoTabularPath = "" Then
+            strSoilsArray = New ArrayList 'no SSURGO tabular data open or given, so there are no county soils to list
         ElseIf strBatchPath = "" Then
             If cnSSURGO Is Nothing Then
                 ' The connection is opened once and then reused. The Jet text driver treats each
