@@ -307,6 +307,8 @@ Public Class frmWeatherEdit
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
 
         If MsgBox("Are you sure you want to delete the curret weather station?", MsgBoxStyle.YesNo, "ALMANAC") = MsgBoxResult.Yes Then
+            ' The list rebuild below shows OBMX: switch to it while the row can still be read.
+            cboParam.SelectedItem = "OBMX"
             ' The database row is deleted first by its id. The local row is then removed and the
             ' table refilled.
             daWPM1MO.Delete(drvRowView(0))
@@ -376,7 +378,7 @@ Public Class frmWeatherEdit
         ' is sent.
         daWPM1MO.UpdateSecond( _
         CInt(drvRowView(0)), _
-        CDbl(drvRowView(127)), CDbl(drvRowView(129)), CDbl(drvRowView(129)), CDbl(drvRowView(130)), CDbl(drvRowView(131)), CDbl(drvRowView(132)), CDbl(drvRowView(133)), _
+        CDbl(drvRowView(127)), CDbl(drvRowView(128)), CDbl(drvRowView(129)), CDbl(drvRowView(130)), CDbl(drvRowView(131)), CDbl(drvRowView(132)), CDbl(drvRowView(133)), _
         CDbl(drvRowView(134)), CDbl(drvRowView(135)), CDbl(drvRowView(136)), CDbl(drvRowView(137)), CDbl(drvRowView(138)), CDbl(drvRowView(139)), CDbl(drvRowView(140)), _
         CDbl(drvRowView(141)), CDbl(drvRowView(142)), CDbl(drvRowView(143)), CDbl(drvRowView(144)), CDbl(drvRowView(145)), CDbl(drvRowView(146)), CDbl(drvRowView(147)), _
         CDbl(drvRowView(148)), CDbl(drvRowView(149)), CDbl(drvRowView(150)), CDbl(drvRowView(151)), CDbl(drvRowView(152)), CDbl(drvRowView(153)), CDbl(drvRowView(154)), _
@@ -448,7 +450,7 @@ Public Class frmWeatherEdit
         daWPM1MO.Update(Me.dsAlmanacDb.tblWPM1MO)
         daWPM1MO.UpdateSecond( _
         CInt(drvRowView(0)), _
-        CDbl(drvRowView(127)), CDbl(drvRowView(129)), CDbl(drvRowView(129)), CDbl(drvRowView(130)), CDbl(drvRowView(131)), CDbl(drvRowView(132)), CDbl(drvRowView(133)), _
+        CDbl(drvRowView(127)), CDbl(drvRowView(128)), CDbl(drvRowView(129)), CDbl(drvRowView(130)), CDbl(drvRowView(131)), CDbl(drvRowView(132)), CDbl(drvRowView(133)), _
         CDbl(drvRowView(134)), CDbl(drvRowView(135)), CDbl(drvRowView(136)), CDbl(drvRowView(137)), CDbl(drvRowView(138)), CDbl(drvRowView(139)), CDbl(drvRowView(140)), _
         CDbl(drvRowView(141)), CDbl(drvRowView(142)), CDbl(drvRowView(143)), CDbl(drvRowView(144)), CDbl(drvRowView(145)), CDbl(drvRowView(146)), CDbl(drvRowView(147)), _
         CDbl(drvRowView(148)), CDbl(drvRowView(149)), CDbl(drvRowView(150)), CDbl(drvRowView(151)), CDbl(drvRowView(152)), CDbl(drvRowView(153)), CDbl(drvRowView(154)), _

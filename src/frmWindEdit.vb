@@ -215,10 +215,10 @@ Public Class frmWindEdit
         ' a different ID.
         Dim foundRows As DataRow() = dsAlmanacDb.tblWINDMO_Default.Select("STATE = '" & Replace(strState, "'", "''") & "' AND STATION = '" & Replace(strStation, "'", "''") & "'")
         If foundRows.Length >= 1 Then
-            ' Copies by column position from 1 to Count - 2, so column 0 (WND_ID) and the last
-            ' column are kept. Both tables must share the same column order.
+            ' Copies every column but WND_ID (column 0) by name: the default table holds WND_ID
+            ' last and DATETOUCHED before it.
             For ctr = 1 To dsAlmanacDb.tblWINDMO_Default.Columns.Count - 2
-                drvRowView.Item(ctr) = foundRows(0).Item(ctr)
+                drvRowView.Item(ctr) = foundRows(0).Item(dsAlmanacDb.tblWINDMO.Columns(ctr).ColumnName)
             Next
 
             ' The boxes are refreshed too, because Save writes the boxes back over the row.
@@ -247,6 +247,8 @@ Public Class frmWindEdit
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
         'Delete a record from the database and from the dataset
         If MsgBox("Are you sure you want to delete the curret weather station?", MsgBoxStyle.YesNo, "ALMANAC") = MsgBoxResult.Yes Then
+            ' The list rebuild below shows WVL: switch to it while the row can still be read.
+            cboParam.SelectedItem = "WVL"
             ' Removes the row from the database by its WND_ID, in column 0. The dataset is then
             ' brought in line with it.
             daWINDMO.Delete(drvRowView.Item(0))
@@ -330,9 +332,9 @@ Public Class frmWindEdit
         ' from the view.
         drvRowViewNew.BeginEdit()
 
-        ' Copies columns 0 to 209 by index, so the table must have at least 210 columns. The
-        ' copied WND_ID, STATION and STATE are replaced further down.
-        For i = 0 To 209
+        ' Copies all 211 columns, 0 to 210, by index. The copied WND_ID, STATION and STATE are
+        ' replaced further down.
+        For i = 0 To 210
             drvRowViewNew.Item(i) = drvRowView.Item(i)
         Next
 
