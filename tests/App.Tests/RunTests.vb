@@ -50,7 +50,7 @@ Public Class RunTests
     Public Sub ScenarioDefinitionEditsAddsAndDeletesRuns()
         Dim main = Program.Start()
         Dim folder = ProjectWithSoil("Scenario")
-        Dim tip = "", detail = "", nbyr = "", title = "", schedule = "", ops = 0, soilName = ""
+        Dim tip = "", detail = "", nbyr = "", title = "", schedule = "", ops = 0, soilName = "", added = 0L
         Using New Answers(Answers.Form(Of frmRunEdit)(
             Sub(f)
                 Raise(f.txtNBYR, "OnMouseEnter")
@@ -80,6 +80,7 @@ Public Class RunTests
                 title = f.txtTITLE2.Text
                 f.cmdAdd.PerformClick()
                 f.cmdSave.PerformClick()
+                If Directory.Exists(Path.Combine(folder, "Scenarios", "Second")) Then added = Query(Db(folder), "SELECT COUNT(*) FROM tblALMANAC_RUN WHERE RUN_NAME = 'Second' AND SOIL_ID = '900102'").Rows(0)(0)
 
                 f.cmdDelete.PerformClick()
                 f.cmdCancel.PerformClick()
@@ -102,6 +103,7 @@ Public Class RunTests
         Assert.Equal(2L, run.Rows(0)("WND_ID"))
         Assert.Equal("Edited", run.Rows(0)("TITLE2"))
         Assert.Equal(1L, Query(Db(folder), "SELECT COUNT(*) FROM tblSOIL_COMP WHERE SOIL_ID = '900102'").Rows(0)(0))
+        Assert.Equal(1L, added)
         Assert.False(Directory.Exists(Path.Combine(folder, "Scenarios", "Second")))
     End Sub
     ' Run ALMANAC Model on the default run: its input files in Scenarios\<run>, the model's output
