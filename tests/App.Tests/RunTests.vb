@@ -81,7 +81,6 @@ Public Class RunTests
                 f.cmdAdd.PerformClick()
                 f.cmdSave.PerformClick()
                 If Directory.Exists(Path.Combine(folder, "Scenarios", "Second")) Then added = Query(Db(folder), "SELECT COUNT(*) FROM tblALMANAC_RUN WHERE RUN_NAME = 'Second' AND SOIL_ID = '900102'").Rows(0)(0)
-
                 f.cmdDelete.PerformClick()
                 f.cmdCancel.PerformClick()
             End Sub), Pick("900102:"), Pick("NP: Dunmore"), Pick("RV: Red Ford"), Pick("2:"), Answers.Press("OK"),
@@ -106,6 +105,7 @@ Public Class RunTests
         Assert.Equal(1L, added)
         Assert.False(Directory.Exists(Path.Combine(folder, "Scenarios", "Second")))
     End Sub
+
     ' Run ALMANAC Model on the default run: its input files in Scenarios\<run>, the model's output
     ' made from them, and ALMANAC Output enabled.
     Private Shared Function RunModel(main As frmMain, folder As String) As String
@@ -165,6 +165,7 @@ Public Class RunTests
         Dim m = yields.Average()
         Assert.Equal(Math.Sqrt(yields.Sum(Function(y) (y - m) ^ 2) / yields.Length), sd, 3)
     End Sub
+
     <Fact>
     Public Sub BatchRunsFromDatabaseRunEachRunOnEachSoilAndSummarize()
         Dim main = Program.Start()
@@ -210,6 +211,7 @@ Public Class RunTests
         Next
         Assert.Equal(14, File.ReadAllLines(Path.Combine(batch, "ALNC_Yearly.csv")).Length - 1)
     End Sub
+
     <Fact>
     Public Sub BatchRunsFromFileLoadsGoodLinesLogsTheBadOneAndRunsTheModel()
         Dim main = Program.Start()
