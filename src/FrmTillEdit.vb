@@ -191,6 +191,8 @@ Public Class frmTillEdit
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
         'Enable edit of the current till operation.
+        ' Under Mono the bound boxes write straight into the row: an open edit lets Cancel Edits undo them.
+        CType(bsTill.Current, DataRowView).BeginEdit()
         SetEditMode(True)
     End Sub
 

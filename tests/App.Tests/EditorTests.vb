@@ -30,7 +30,7 @@ Public Class EditorTests
     Public Sub CropEditorAddsEditsPicksScheduleRefusesOutOfRangeAndDeletes()
         Dim main = Program.Start()
         Program.NewProject("CropEdit", True)
-        Dim tip As String = "", detail As String = "", hi As String = "", wa As String = ""
+        Dim tip As String = "", detail As String = "", hi As String = "", wa As String = "", cancelled As String = ""
         Using answers As New Answers(Answers.Form(Of frmCropEdit)(
             Sub(f)
                 Raise(f.txtWA, "OnMouseEnter")
@@ -51,6 +51,10 @@ Public Class EditorTests
                 Enter(f.txtWA, "50", f.txtHI)
                 f.cmdSave.PerformClick()
                 f.cmdEdit.PerformClick()
+                Enter(f.txtWA, "60", f.txtHI)
+                f.cmdCancelEdit.PerformClick()
+                cancelled = f.txtWA.Text
+                f.cmdEdit.PerformClick()
                 f.cmdDefault.PerformClick()
                 wa = f.txtWA.Text
                 f.cmdSave.PerformClick()
@@ -70,6 +74,7 @@ Public Class EditorTests
         Assert.StartsWith("Biomass-energy ratio: Min 10 Max 90", tip)
         Assert.StartsWith("WA:WA: Biomass-energy ratio", detail)
         Assert.Equal("0.5", hi)
+        Assert.Equal("50", cancelled)
         Assert.Equal("25", wa)
         Dim added = Query("SELECT * FROM tblCROP WHERE CROPNAME = 'Test Crop'")
         Assert.Equal(1, added.Rows.Count)
@@ -127,5 +132,80 @@ Public Class EditorTests
         Assert.Equal(9.0, CDbl(Query("SELECT COTL FROM tblTILL WHERE TIL = 'FLDCULT'").Rows(0)(0)))
         Assert.Equal(0, Query("SELECT * FROM tblTILL WHERE TIL = 'DRILL'").Rows.Count)
         Assert.Equal(1, Query("SELECT * FROM tblTILL WHERE TIL = 'DISK'").Rows.Count)
+    End Sub
+
+    ' Selects the first operation of this type in the schedule's grid.
+    Private Shared Sub SelectOp(f As frmMGTEdit, type As String)
+        Dim row = f.dgMGT_OPS.Rows.Cast(Of DataGridViewRow)().First(Function(r) type.Equals(r.Cells("MGT_TYPE").Value))
+        f.dgMGT_OPS.CurrentCell = row.Cells("MGT_TYPE")
+    End Sub
+
+    <Fact>
+    Public Sub ScheduleEditorCopiesEditsOperationsAndYearsRefusesOutOfRangeAndDeletes()
+        Dim main = Program.Start()
+        Program.NewProject("MgtEdit", True)
+        Dim tip As String = "", detail As String = "", irr As String = ""
+        Using answers As New Answers(Answers.Form(Of frmMGTEdit)(
+            Sub(f)
+                Raise(f.txtDRT, "OnMouseEnter")
+                tip = f.ToolTip1.GetToolTip(f.txtDRT)
+                Raise(f.txtDAY, "OnDoubleClick")
+                detail = f.txtDef.Text
+                f.lstNAME.SelectedIndex = f.lstNAME.FindStringExact("Corn - conventional tillage")
+                f.cmdAdd.PerformClick()
+                Enter(f.txtDRT, "5", f.txtIRR)
+                Enter(f.txtIRR, "9", f.txtDRT)
+                irr = f.txtIRR.Text
+                SelectOp(f, "FERT")
+                f.cmdEditOp.PerformClick()
+                Enter(f.txtFN, "120", f.txtFP)
+                f.cmdOKOp.PerformClick()
+                f.cmdAddOp.PerformClick()
+                f.cmdCOD.PerformClick()
+                Enter(f.txtMON, "6", f.txtDAY)
+                f.cmdCRP.PerformClick()
+                f.cmdOKOp.PerformClick()
+                f.cmdAddOp.PerformClick()
+                f.cmdCancelOp.PerformClick()
+                SelectOp(f, "KILL")
+                f.cmdDelOp.PerformClick()
+                f.cmdAddYear.PerformClick()
+                f.cmdOKOp.PerformClick()
+                f.cmdSave.PerformClick()
+                f.lstNAME.SelectedIndex = f.lstNAME.FindStringExact("Winter wheat - no tillage")
+                f.cmdDelete.PerformClick()
+                f.cmdCancel.PerformClick()
+            End Sub),
+            Answers.Type("Corn copy"), Answers.Press("OK"),
+            Answers.Form(Of frmPickMgtOp)(Sub(p)
+                                              p.lstItems.SelectedItem = "Pesticide application"
+                                              p.lstOp.SelectedIndex = 0
+                                              p.cmdOK.PerformClick()
+                                          End Sub),
+            Answers.Form(Of frmPickList)(Sub(p)
+                                             p.lstItems.SelectedItem = "2: Soybean"
+                                             p.cmdOK.PerformClick()
+                                         End Sub),
+            Answers.Press("Yes"), Answers.Press("Yes"))
+            main.ManagementSchedulesToolStripMenuItem.PerformClick()
+            Assert.Equal(3, answers.Messages.Where(Function(m) m = "ALMANAC").Count())
+        End Using
+        Assert.StartsWith("Time for drainage to reduce plant stress: Min 0 Max 30", tip)
+        Assert.StartsWith("DAY:DAY: Day of the month", detail)
+        Assert.Equal("0", irr)
+        Dim sch = Query("SELECT * FROM tblMGT_SCH WHERE NAME = 'Corn copy'")
+        Assert.Equal(1, sch.Rows.Count)
+        Assert.Equal(5.0, CDbl(sch.Rows(0)("DRT")))
+        Assert.Equal(0, CInt(sch.Rows(0)("IRR")))
+        Assert.Equal(2, CInt(sch.Rows(0)("NRO")))
+        Dim ops = Query("SELECT * FROM tblMGT_OPS WHERE MGT_ID = " & sch.Rows(0)("MGT_ID") & " ORDER BY YEAR, MON, DAY")
+        ' the year 2 operation starts as a copy of the one selected (the new pesticide application)
+        Assert.Equal({"TILL", "TILL", "PLNT", "FERT", "PEST", "HARV", "PEST"}, ops.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("MGT_TYPE"))).ToArray())
+        Assert.Equal(120.0, CDbl(ops.Rows(3)("FN")))
+        Assert.Equal({9, 2, 1, 6}, {CInt(ops.Rows(4)("COD")), CInt(ops.Rows(4)("CRP")), CInt(ops.Rows(4)("YEAR")), CInt(ops.Rows(4)("MON"))})
+        Assert.Equal(2, CInt(ops.Rows(6)("YEAR")))
+        Assert.Equal(150.0, CDbl(Query("SELECT FN FROM tblMGT_OPS WHERE MGTOP_ID = 4").Rows(0)(0)))
+        Assert.Equal(0, Query("SELECT * FROM tblMGT_SCH WHERE MGT_ID = 3").Rows.Count)
+        Assert.Equal(0, Query("SELECT * FROM tblMGT_OPS WHERE MGT_ID = 3").Rows.Count)
     End Sub
 End Class
