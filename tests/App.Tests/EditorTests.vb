@@ -91,7 +91,7 @@ Public Class EditorTests
     Public Sub TillEditorAddsEditsSetsDefaultRefusesOutOfRangeAndDeletes()
         Dim main = Program.Start()
         Program.NewProject("TillEdit", True)
-        Dim tip As String = "", detail As String = "", emx As String = "", cotl As String = ""
+        Dim tip As String = "", detail As String = "", emx As String = "", cotl As String = "", cancelled As String = ""
         Using answers As New Answers(Answers.Form(Of frmTillEdit)(
             Sub(f)
                 Raise(f.txtCOTL, "OnMouseEnter")
@@ -110,6 +110,10 @@ Public Class EditorTests
                 Enter(f.txtCOTL, "50", f.txtEMX)
                 f.cmdSave.PerformClick()
                 f.cmdEdit.PerformClick()
+                Enter(f.txtCOTL, "70", f.txtEMX)
+                f.cmdCancelEdit.PerformClick()
+                cancelled = f.txtCOTL.Text
+                f.cmdEdit.PerformClick()
                 f.cmdDefault.PerformClick()
                 cotl = f.txtCOTL.Text
                 f.cmdSave.PerformClick()
@@ -123,6 +127,7 @@ Public Class EditorTests
         Assert.StartsWith("Cost of the operation: Min 0 Max 500", tip)
         Assert.StartsWith("EMX:EMX: Mixing efficiency", detail)
         Assert.Equal("0.6", emx)
+        Assert.Equal("50", cancelled)
         Assert.Equal("9", cotl)
         Dim added = Query("SELECT * FROM tblTILL WHERE TIL = 'CHISEL'")
         Assert.Equal(1, added.Rows.Count)
@@ -144,7 +149,7 @@ Public Class EditorTests
     Public Sub ScheduleEditorCopiesEditsOperationsAndYearsRefusesOutOfRangeAndDeletes()
         Dim main = Program.Start()
         Program.NewProject("MgtEdit", True)
-        Dim tip As String = "", detail As String = "", irr As String = ""
+        Dim tip As String = "", detail As String = "", irr As String = "", cancelled As String = ""
         Using answers As New Answers(Answers.Form(Of frmMGTEdit)(
             Sub(f)
                 Raise(f.txtDRT, "OnMouseEnter")
@@ -174,6 +179,11 @@ Public Class EditorTests
                 f.cmdSave.PerformClick()
                 f.lstNAME.SelectedIndex = f.lstNAME.FindStringExact("Winter wheat - no tillage")
                 f.cmdDelete.PerformClick()
+                f.lstNAME.SelectedIndex = f.lstNAME.FindStringExact("Soybean - reduced tillage")
+                f.cmdEdit.PerformClick()
+                Enter(f.txtDRT, "7", f.txtIRR)
+                f.cmdCancelEdits.PerformClick()
+                cancelled = f.txtDRT.Text
                 f.cmdCancel.PerformClick()
             End Sub),
             Answers.Type("Corn copy"), Answers.Press("OK"),
@@ -193,6 +203,7 @@ Public Class EditorTests
         Assert.StartsWith("Time for drainage to reduce plant stress: Min 0 Max 30", tip)
         Assert.StartsWith("DAY:DAY: Day of the month", detail)
         Assert.Equal("0", irr)
+        Assert.Equal("0", cancelled)
         Dim sch = Query("SELECT * FROM tblMGT_SCH WHERE NAME = 'Corn copy'")
         Assert.Equal(1, sch.Rows.Count)
         Assert.Equal(5.0, CDbl(sch.Rows(0)("DRT")))
@@ -207,5 +218,6 @@ Public Class EditorTests
         Assert.Equal(150.0, CDbl(Query("SELECT FN FROM tblMGT_OPS WHERE MGTOP_ID = 4").Rows(0)(0)))
         Assert.Equal(0, Query("SELECT * FROM tblMGT_SCH WHERE MGT_ID = 3").Rows.Count)
         Assert.Equal(0, Query("SELECT * FROM tblMGT_OPS WHERE MGT_ID = 3").Rows.Count)
+        Assert.Equal(0.0, CDbl(Query("SELECT DRT FROM tblMGT_SCH WHERE MGT_ID = 2").Rows(0)(0)))
     End Sub
 End Class
