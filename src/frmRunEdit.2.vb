@@ -505,6 +505,7 @@ Partial Public Class frmRunEdit
         daLayer.Fill(dsAlmanacDb.tblSOIL_LAYER)
         bsLayer.ResetBindings(False)
         SetEditMode(False)
+        bAddRun = False
     End Sub
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
