@@ -220,4 +220,28 @@ Public Class EditorTests
         Assert.Equal(0, Query("SELECT * FROM tblMGT_OPS WHERE MGT_ID = 3").Rows.Count)
         Assert.Equal(0.0, CDbl(Query("SELECT DRT FROM tblMGT_SCH WHERE MGT_ID = 2").Rows(0)(0)))
     End Sub
+
+    <Fact>
+    Public Sub ScheduleEditorDeletesAYearAndMovesTheLaterYearsUp()
+        Dim main = Program.Start()
+        Program.NewProject("MgtYear", True)
+        Using New Answers(Answers.Form(Of frmMGTEdit)(
+            Sub(f)
+                f.lstNAME.SelectedIndex = f.lstNAME.FindStringExact("Soybean - reduced tillage")
+                f.cmdEdit.PerformClick()
+                SelectOp(f, "PLNT")
+                f.cmdAddYear.PerformClick()
+                f.cmdOKOp.PerformClick()
+                SelectOp(f, "TILL")
+                f.cmdDelYear.PerformClick()
+                f.cmdSave.PerformClick()
+                f.cmdCancel.PerformClick()
+            End Sub), Answers.Press("Yes"))
+            main.ManagementSchedulesToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal(1, CInt(Query("SELECT NRO FROM tblMGT_SCH WHERE MGT_ID = 2").Rows(0)(0)))
+        Dim ops = Query("SELECT MGT_TYPE, YEAR FROM tblMGT_OPS WHERE MGT_ID = 2")
+        Assert.Equal(1, ops.Rows.Count)
+        Assert.Equal({"PLNT", "1"}, {CStr(ops.Rows(0)(0)), CStr(ops.Rows(0)(1))})
+    End Sub
 End Class
