@@ -7,4 +7,4 @@ dotnet build src/Ui/Ui.csproj
 tests/Core.Tests/run.sh
 dotnet build tests/App.Tests/App.Tests.vbproj
 cd tests/App.Tests/bin/Debug/net48
-MONO_IOMAP=all xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" App.Tests.dll -noshadow -parallel none
+MONO_IOMAP=all timeout 1800 xvfb-run -a mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" App.Tests.dll -noshadow -parallel none

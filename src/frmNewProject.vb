@@ -238,6 +238,7 @@ Public Class frmNewProject
         bALNCRun = False
         strSsurgoShapePath = ""
         strSsurgoTabularPath = ""
+        strBatchPath = ""
         strMUKey = ""
 
         EnableMenus(True, True, bDoneSoils, bDoneWeather, bDoneWeather, bALNCRun, bALNCRun, False)

@@ -9,6 +9,7 @@ Public Class Answers
     Private ReadOnly answered As New List(Of Form)
     Private WithEvents tick As New Timer With {.Interval = 50}
     Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly failures As New List(Of Exception)
 
     Public Sub New(ParamArray answers As Action(Of Form)())
         For Each a In answers
@@ -33,8 +34,18 @@ Public Class Answers
             ElseIf isBox Then
                 act = Press(Nothing)
             End If
-            If act IsNot Nothing Then f.BeginInvoke(act, f)
+            If act IsNot Nothing Then f.BeginInvoke(New Action(Sub() Run(act, f)))
         Next
+    End Sub
+
+    ' An answer that fails closes its window, so the job's modal loop ends and the test fails.
+    Private Sub Run(act As Action(Of Form), f As Form)
+        Try
+            act(f)
+        Catch ex As Exception
+            failures.Add(ex)
+            f.Close()
+        End Try
     End Sub
 
     ' Presses the button with this text (the first button when Nothing).
@@ -67,5 +78,6 @@ Public Class Answers
         For Each f In answered.Where(Function(w) Not w.Visible AndAlso Not w.IsDisposed)
             f.Dispose()
         Next
+        If failures.Count > 0 Then Throw New AggregateException(failures)
     End Sub
 End Class

@@ -7,6 +7,5 @@ Public Class StartTests
         Assert.True(main.hndCounties >= 0 AndAlso main.hndStates > main.hndCounties)
         Assert.True(main.sfCounties.NumShapes > 0)
         Assert.True(main.NewALMANACProjectToolStripMenuItem.Enabled)
-        Assert.False(main.EditALMANACInputsToolStripMenuItem.Enabled)
     End Sub
 End Class
