@@ -54,12 +54,12 @@ Partial Public Class frmRunEdit
 
         daWPM = New dsAlmanacDbTableAdapters.tblWPM1MOTableAdapter
         daWPM.Connection = cnALNC2011
-        bsWPM = New BindingSource(bsRun, "tblALMANAC_RUN_tblWPM1MO")
+        bsWPM = New BindingSource With {.DataSource = bsRun, .DataMember = "tblALMANAC_RUN_tblWPM1MO"} 'source, then member: under Mono the two-argument constructor does not follow the parent
         daWPM.Fill(dsAlmanacDb.tblWPM1MO)
 
         daWND = New dsAlmanacDbTableAdapters.tblWINDMOTableAdapter
         daWND.Connection = cnALNC2011
-        bsWND = New BindingSource(bsRun, "tblALMANAC_RUN_tblWINDMO")
+        bsWND = New BindingSource With {.DataSource = bsRun, .DataMember = "tblALMANAC_RUN_tblWINDMO"}
         daWND.Fill(dsAlmanacDb.tblWINDMO)
 
         daCrop = New dsAlmanacDbTableAdapters.tblCROPTableAdapter
@@ -209,7 +209,7 @@ Partial Public Class frmRunEdit
         bsComp = New BindingSource(dsAlmanacDb, "tblSOIL_COMP")
         daComp.FillBySOIL_ID(dsAlmanacDb.tblSOIL_COMP, strSOIL_ID)
 
-        bsLayer = New BindingSource(bsComp, "tblSOIL_COMP_tblSOIL_LAYER")
+        bsLayer = New BindingSource With {.DataSource = bsComp, .DataMember = "tblSOIL_COMP_tblSOIL_LAYER"}
         daLayer.Fill(dsAlmanacDb.tblSOIL_LAYER)
         txtMUNAME.DataBindings.Add("Text", bsComp, "MUNAME")
         txtMUSYM.DataBindings.Add("Text", bsComp, "MUSYM")
@@ -260,7 +260,7 @@ Partial Public Class frmRunEdit
         ' only the schedule of the run that was current at load.
         bsMGT_SCH = New BindingSource(dsAlmanacDb, "tblMGT_SCH")
         daMGT_SCH.FillByMGT_ID(dsAlmanacDb.tblMGT_SCH, valMGT_ID)
-        bsMGT_OPS = New BindingSource(bsMGT_SCH, "tblMGT_SCHtblMGT_OPS")
+        bsMGT_OPS = New BindingSource With {.DataSource = bsMGT_SCH, .DataMember = "tblMGT_SCHtblMGT_OPS"}
         daMGT_OPS.Fill(dsAlmanacDb.tblMGT_OPS)
 
         txtNAME.DataBindings.Add("Text", bsMGT_SCH, "NAME")
@@ -286,6 +286,7 @@ Partial Public Class frmRunEdit
         txtFDSF.DataBindings.Add("Text", bsMGT_SCH, "FDSF")
 
         'bind datagrid
+        dgMGT_OPS.AllowUserToAddRows = False
         dgMGT_OPS.DataSource = bsMGT_OPS
         ' Columns are looked up by name, so these names must match tblMGT_OPS exactly.
         dgMGT_OPS.Columns("MGTOP_ID").Visible = False
@@ -510,7 +511,10 @@ Partial Public Class frmRunEdit
 
     Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
         Me.ValidateChildren(ValidationConstraints.None) 'every bound box hands its text to its row, the picked ones too
+        dsAlmanacDb.tblWPM1MO.RejectChanges() 'but the station rows keep their names: the boxes showed the picked stations
+        dsAlmanacDb.tblWINDMO.RejectChanges()
         bsRun.EndEdit()
+        bsRun.ResetBindings(False) 'bsWPM and bsWND move to the run's saved stations
         bsComp.EndEdit()
         bsLayer.EndEdit()
         daRun.Update(dsAlmanacDb.tblALMANAC_RUN)

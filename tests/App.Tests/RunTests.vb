@@ -30,6 +30,14 @@ Public Class RunTests
             End Sub)
     End Function
 
+    ' What Scenario Definition shows for the current run: its soil and the soil of each layer listed,
+    ' its weather and wind stations, its schedule and the operations in the grid.
+    Private Shared Function Shown(f As frmRunEdit) As String
+        Return String.Join(" | ", f.txtSOIL_ID.Text, String.Join(",", f.cboLAYER.Items.Cast(Of DataRowView)().Select(Function(v) v("SOIL_ID"))),
+                           f.txtSTATION.Text, f.txtSTATION_WND.Text, f.txtNAME.Text,
+                           String.Join(",", f.dgMGT_OPS.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells("MGT_TYPE").Value)))
+    End Function
+
     ' A new project with its field soil (Alder silt loam, 0 to 1 percent slopes, 900101) and the
     ' weather and wind stations nearest the field, defined from the main window.
     Private Shared Function ProjectWithSoil(name As String) As String
@@ -50,7 +58,7 @@ Public Class RunTests
     Public Sub ScenarioDefinitionEditsAddsAndDeletesRuns()
         Dim main = Program.Start()
         Dim folder = ProjectWithSoil("Scenario")
-        Dim tip = "", detail = "", nbyr = "", title = "", schedule = "", ops = 0, soilName = "", added = 0L
+        Dim tip = "", detail = "", nbyr = "", title = "", schedule = "", ops = 0, soilName = "", added = 0L, first = "", second = ""
         Using New Answers(Answers.Form(Of frmRunEdit)(
             Sub(f)
                 Raise(f.txtNBYR, "OnMouseEnter")
@@ -67,7 +75,7 @@ Public Class RunTests
                 f.tbRun.SelectedTab = f.tpMgt
                 f.cmdMgtOp.PerformClick()
                 schedule = f.txtNAME.Text
-                ops = f.dsAlmanacDb.tblMGT_SCH(0).GetChildRows("tblMGT_SCHtblMGT_OPS").Length
+                ops = f.dgMGT_OPS.Rows.Count
                 f.tbRun.SelectedTab = f.tpRunInfo
                 f.txtNBYR.Text = "500"
                 Raise(f.txtNBYR, "OnLeave")
@@ -79,12 +87,25 @@ Public Class RunTests
                 f.cmdCancelEdit.PerformClick()
                 title = f.txtTITLE2.Text
                 f.cmdAdd.PerformClick()
+                f.tbRun.SelectedTab = f.tpSoilComp
+                f.cmdSelSoil.PerformClick()
+                f.tbRun.SelectedTab = f.tpSiteInfo
+                f.cmdSelWPM.PerformClick()
+                f.cmdSelWND.PerformClick()
+                f.tbRun.SelectedTab = f.tpMgt
+                f.cmdMgtOp.PerformClick()
                 f.cmdSave.PerformClick()
-                If Directory.Exists(Path.Combine(folder, "Scenarios", "Second")) Then added = Query(Db(folder), "SELECT COUNT(*) FROM tblALMANAC_RUN WHERE RUN_NAME = 'Second' AND SOIL_ID = '900102'").Rows(0)(0)
+                If Directory.Exists(Path.Combine(folder, "Scenarios", "Second")) Then added = Query(Db(folder), "SELECT COUNT(*) FROM tblALMANAC_RUN WHERE RUN_NAME = 'Second' AND SOIL_ID = '900103' AND MGT_ID = 1").Rows(0)(0)
+                f.dgMGT_OPS.CurrentCell = f.dgMGT_OPS.Rows(5).Cells("MGT_TYPE")
+                f.lstRUN_NAME.SelectedIndex = 0
+                first = Shown(f)
+                f.lstRUN_NAME.SelectedIndex = 1
+                second = Shown(f)
+                f.tbRun.SelectedTab = f.tpRunInfo
                 f.cmdDelete.PerformClick()
                 f.cmdCancel.PerformClick()
             End Sub), Pick("900102:"), Pick("NP: Dunmore"), Pick("RV: Red Ford"), Pick("2:"), Answers.Press("OK"),
-                                       Answers.Type("Second"), Answers.Press("Yes"))
+                                       Answers.Type("Second"), Pick("900103:"), Pick("NP: Alder"), Pick("NP: Saline"), Pick("1:"), Answers.Press("Yes"))
             main.ALMANACRunsToolStripMenuItem.PerformClick()
         End Using
         Assert.Equal("Number of years of the simulation (years): Min 1 Max 100. Double-click for Parameter Detail.", tip)
@@ -103,6 +124,8 @@ Public Class RunTests
         Assert.Equal("Edited", run.Rows(0)("TITLE2"))
         Assert.Equal(1L, Query(Db(folder), "SELECT COUNT(*) FROM tblSOIL_COMP WHERE SOIL_ID = '900102'").Rows(0)(0))
         Assert.Equal(1L, added)
+        Assert.Equal("900102 | 900102,900102,900102 | Dunmore | Red Ford | Soybean - reduced tillage | TILL,PLNT,HARV,KILL", first)
+        Assert.Equal("900103 | 900103,900103 | Alder Springs | Saline Flats | Corn - conventional tillage | TILL,TILL,PLNT,FERT,HARV,KILL", second)
         Assert.False(Directory.Exists(Path.Combine(folder, "Scenarios", "Second")))
     End Sub
 
