@@ -23,7 +23,6 @@ public sealed class App : Application
     [STAThread]
     public static void Main(string[] args)
     {
-        Paths.EnsureDataDir();
         Data = new Db();
         Checker = new Engine(Data);
         var app = new App { ShutdownMode = ShutdownMode.OnExplicitShutdown };
