@@ -54,7 +54,7 @@ public sealed class App : Application
         _tray.Visible = false;
         _tray.Dispose();
         stop.Cancel();
-        try { run.Wait(TimeSpan.FromSeconds(10)); } catch (AggregateException) { }
+        run.Wait(TimeSpan.FromSeconds(10));
         Data.Dispose();
     }
 
