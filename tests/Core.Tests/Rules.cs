@@ -204,7 +204,7 @@ public class Rules : Behind
         await engine.Check(host, manual: false, None);
         var st = Db.State(host.Id)!;
         Assert.Equal($"Nothing is listening on port {host.Port} (connection refused).", st.CertError);
-        Assert.InRange(st.NextCheck - st.LastCheck, 3600, 3600);
+        Assert.Equal(3600L, st.NextCheck - st.LastCheck);
         Assert.Equal(Level.Problem, Standing.Judge(host, st, Db.LoadSettings(), Today).Level);
         await engine.Check(host, manual: false, None);
         st = Db.State(host.Id)!;
