@@ -387,14 +387,11 @@ L0:
                 strValues = strValues & IIf(strValues = "", "", ", ") & "?"
             Next
 
+            cnDest = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strDestMdb)
+            cnDest.Open()
             If AccessTableExists(strDestMdb, strDestTable) Then
-                cnDest = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strDestMdb)
-                cnDest.Open()
                 cmd = New OleDbCommand("DROP TABLE " & strDestTable & ";", cnDest)
                 cmd.ExecuteNonQuery()
-            Else
-                cnDest = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strDestMdb)
-                cnDest.Open()
             End If
             cmd = New OleDbCommand("CREATE TABLE " & strDestTable & " (" & strCreate & ");", cnDest)
             cmd.ExecuteNonQuery()
