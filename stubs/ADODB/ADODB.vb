@@ -9,44 +9,16 @@ Namespace ADODB
 
     Public Class Connection
 
-        Private m_strConnection As String = ""
         Private m_cn As OleDbConnection
 
-        Public Property ConnectionString() As String
-            Get
-                Return m_strConnection
-            End Get
-            Set(ByVal value As String)
-                m_strConnection = If(value, "")
-            End Set
-        End Property
-
-        ''' <summary>adStateClosed (0) or adStateOpen (1).</summary>
-        Public ReadOnly Property State() As Integer
-            Get
-                Return If(m_cn Is Nothing, 0, 1)
-            End Get
-        End Property
-
         'The Jet user and password are not checked (the databases have no security)
-        Public Sub Open(Optional ByVal ConnectionString As String = "", Optional ByVal UserID As String = "", _
+        Public Sub Open(ByVal ConnectionString As String, Optional ByVal UserID As String = "", _
                         Optional ByVal Password As String = "", Optional ByVal Options As Integer = -1)
             If m_cn IsNot Nothing Then Throw New InvalidOperationException("Operation is not allowed when the object is open.")
-            If ConnectionString <> "" Then m_strConnection = ConnectionString
-            Dim cn As New OleDbConnection(m_strConnection)
+            Dim cn As New OleDbConnection(ConnectionString)
             cn.Open()
             m_cn = cn
         End Sub
-
-        ''' <summary>Runs a statement; ADO's Recordset result is not used by the program (Nothing).</summary>
-        Public Function Execute(ByVal CommandText As String, Optional ByRef RecordsAffected As Object = Nothing, _
-                                Optional ByVal Options As Integer = -1) As Object
-            If m_cn Is Nothing Then Throw New InvalidOperationException("Operation is not allowed when the object is closed.")
-            Using cmd As New OleDbCommand(CommandText, m_cn)
-                RecordsAffected = cmd.ExecuteNonQuery()
-            End Using
-            Return Nothing
-        End Function
 
         Public Sub Close()
             If m_cn Is Nothing Then Throw New InvalidOperationException("Operation is not allowed when the object is closed.")

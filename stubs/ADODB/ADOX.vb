@@ -18,7 +18,7 @@ Namespace ADOX
             m_colTables = New Tables(Me)
         End Sub
 
-        ''' <summary>An open ADODB.Connection or a Jet connection string.</summary>
+        ''' <summary>An open ADODB.Connection.</summary>
         Public Property ActiveConnection() As Object
             Get
                 Return m_objConnection
@@ -34,17 +34,12 @@ Namespace ADOX
             End Get
         End Property
 
-        ''' <summary>Runs work on the catalog's database: the open ADODB connection, or one opened for the call.</summary>
+        ''' <summary>Runs work on the catalog's database, the open ADODB connection.</summary>
         Friend Function Use(Of T)(ByVal work As Func(Of OleDbConnection, T)) As T
             If TypeOf m_objConnection Is ADODB.Connection Then
                 Dim cn As OleDbConnection = CType(m_objConnection, ADODB.Connection).OleDbConnection
                 If cn Is Nothing Then Throw New InvalidOperationException("Operation is not allowed when the object is closed.")
                 Return work(cn)
-            ElseIf TypeOf m_objConnection Is String Then
-                Using cn As New OleDbConnection(CStr(m_objConnection))
-                    cn.Open()
-                    Return work(cn)
-                End Using
             End If
             Throw New InvalidOperationException("The catalog has no active connection.")
         End Function
@@ -52,7 +47,6 @@ Namespace ADOX
     End Class
 
     Public Class Tables
-        Implements IEnumerable
 
         Private ReadOnly m_cat As Catalog
 
@@ -64,49 +58,25 @@ Namespace ADOX
         Private Function List() As List(Of Table)
             Return m_cat.Use(Function(cn)
                                  Dim lst As New List(Of Table)
-                                 Dim dictLinks As Dictionary(Of String, String()) = cn.ReadLinks()
                                  For Each row As DataRow In cn.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing).Rows
                                      Dim tbl As New Table()
                                      tbl.Name = CStr(row("TABLE_NAME"))
                                      tbl.SetType(CStr(row("TABLE_TYPE")))
                                      tbl.ParentCatalog = m_cat
-                                     If dictLinks.ContainsKey(tbl.Name) Then
-                                         tbl.Properties("Jet OLEDB:Link Datasource").Value = dictLinks(tbl.Name)(0)
-                                         tbl.Properties("Jet OLEDB:Remote Table Name").Value = dictLinks(tbl.Name)(1)
-                                         tbl.Properties("Jet OLEDB:Create Link").Value = True
-                                     End If
                                      lst.Add(tbl)
                                  Next
                                  Return lst
                              End Function)
         End Function
 
-        Public ReadOnly Property Count() As Integer
+        ''' <summary>A table by name.</summary>
+        Default Public ReadOnly Property Item(ByVal Index As String) As Table
             Get
-                Return List().Count
-            End Get
-        End Property
-
-        ''' <summary>A table by name or by position.</summary>
-        Default Public ReadOnly Property Item(ByVal Index As Object) As Table
-            Get
-                Dim lst As List(Of Table) = List()
-                If TypeOf Index Is String Then
-                    Dim tbl As Table = lst.Find(Function(t) String.Compare(t.Name, CStr(Index), True) = 0)
-                    If tbl IsNot Nothing Then Return tbl
-                ElseIf CInt(Index) >= 0 AndAlso CInt(Index) < lst.Count Then
-                    Return lst(CInt(Index))
-                End If
+                Dim tbl As Table = List().Find(Function(t) String.Compare(t.Name, Index, True) = 0)
+                If tbl IsNot Nothing Then Return tbl
                 Throw New ArgumentException("Item cannot be found in the collection corresponding to the requested name or ordinal.")
             End Get
         End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return List().GetEnumerator()
-        End Function
-
-        Public Sub Refresh()
-        End Sub
 
         ''' <summary>
         ''' Appends a linked table: "Jet OLEDB:Link Datasource" names the source database, "Jet OLEDB:Remote Table Name"
@@ -143,8 +113,8 @@ Namespace ADOX
             tbl.SetType("LINK")
         End Sub
 
-        ''' <summary>Deletes a table by name or position; a linked table loses only its link.</summary>
-        Public Sub Delete(ByVal Item As Object)
+        ''' <summary>Deletes a table by name; a linked table loses only its link.</summary>
+        Public Sub Delete(ByVal Item As String)
             Dim tbl As Table = Me.Item(Item)
             m_cat.Use(Function(cn)
                           Dim strSql As String = If(tbl.Type = "LINK", "DELETE FROM MSysLinks WHERE Name = @name", "DROP TABLE [" & tbl.Name & "]")
@@ -188,31 +158,19 @@ Namespace ADOX
 
     ''' <summary>The provider properties of a table, e.g. "Jet OLEDB:Link Datasource"; one is made when first named.</summary>
     Public Class Properties
-        Implements IEnumerable
 
         Private ReadOnly m_lst As New List(Of [Property])
 
-        Default Public ReadOnly Property Item(ByVal Index As Object) As [Property]
+        Default Public ReadOnly Property Item(ByVal Index As String) As [Property]
             Get
-                If Not TypeOf Index Is String Then Return m_lst(CInt(Index))
-                Dim prop As [Property] = m_lst.Find(Function(p) String.Compare(p.Name, CStr(Index), True) = 0)
+                Dim prop As [Property] = m_lst.Find(Function(p) String.Compare(p.Name, Index, True) = 0)
                 If prop Is Nothing Then
-                    prop = New [Property](CStr(Index))
+                    prop = New [Property](Index)
                     m_lst.Add(prop)
                 End If
                 Return prop
             End Get
         End Property
-
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return m_lst.Count
-            End Get
-        End Property
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return m_lst.GetEnumerator()
-        End Function
 
     End Class
 
