@@ -25,10 +25,6 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal cmdText As String)
-            m_strCommandText = If(cmdText, "")
-        End Sub
-
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             m_strCommandText = If(cmdText, "")
             m_cn = connection
@@ -172,10 +168,8 @@ Namespace Global.System.Data.OleDb
         Private Function SqliteCommands(ByVal strMethod As String) As List(Of SqliteCommand)
             If m_cn Is Nothing Then Throw New InvalidOperationException(strMethod & ": Connection property has not been initialized.")
             m_cn.RequireOpen(strMethod)
-            Dim strText As String = m_strCommandText
-            If m_enmCommandType = CommandType.TableDirect Then strText = "SELECT * FROM [" & strText & "]"
             Dim lst As New List(Of SqliteCommand)
-            For Each strSql As String In JetSql.Translate(strText, m_cn)
+            For Each strSql As String In JetSql.Translate(m_strCommandText, m_cn)
                 Dim cmd As New SqliteCommand(strSql, m_cn.SqliteConnection)
                 cmd.CommandTimeout = m_intTimeout
                 For Each m As Match In Regex.Matches(strSql, "@p(\d+)\b")
@@ -214,37 +208,13 @@ Namespace Global.System.Data.OleDb
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
-            m_strName = If(name, "")
-            m_enmType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
-            Me.New(name, dataType)
-            m_intSize = size
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            Me.New(name, dataType, size)
-            m_strSourceColumn = If(srcColumn, "")
-        End Sub
-
-        Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, _
-                       ByVal isNullable As Boolean, ByVal precision As Byte, ByVal scale As Byte, ByVal srcColumn As String, _
-                       ByVal srcVersion As DataRowVersion, ByVal value As Object)
-            Me.New(parameterName, dbType, size, srcColumn)
-            m_enmDirection = direction
-            m_bNullable = isNullable
-            m_bytPrecision = precision
-            m_bytScale = scale
-            m_enmSourceVersion = srcVersion
-            m_objValue = value
-        End Sub
-
         Public Sub New(ByVal parameterName As String, ByVal dbType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, _
                        ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, _
                        ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
+            m_strName = If(parameterName, "")
+            m_enmType = dbType
+            m_intSize = size
+            m_strSourceColumn = If(sourceColumn, "")
             m_enmDirection = direction
             m_bytPrecision = precision
             m_bytScale = scale
@@ -425,18 +395,6 @@ Namespace Global.System.Data.OleDb
         Public Overrides Function Add(ByVal value As Object) As Integer
             m_lst.Add(CType(value, OleDbParameter))
             Return m_lst.Count - 1
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size))
-        End Function
-
-        Public Overloads Function Add(ByVal parameterName As String, ByVal oleDbType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String) As OleDbParameter
-            Return Add(New OleDbParameter(parameterName, oleDbType, size, sourceColumn))
         End Function
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter

@@ -45,12 +45,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public ReadOnly Property Provider() As String
-            Get
-                Return JetFiles.ConnectionValue(m_strConnection, "Provider")
-            End Get
-        End Property
-
         Public Overrides ReadOnly Property Database() As String
             Get
                 Return ""
@@ -107,12 +101,8 @@ Namespace Global.System.Data.OleDb
             Throw New NotSupportedException("Transactions are not supported by this connection.")
         End Function
 
-        Public Shadows Function CreateCommand() As OleDbCommand
-            Return New OleDbCommand("", Me)
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New OleDbCommand("", Me)
         End Function
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -19,14 +19,6 @@ Namespace Global.System.Data.OleDb
             Me.SelectCommand = selectCommand
         End Sub
 
-        Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
-            Me.SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
-        End Sub
-
-        Public Sub New(ByVal selectCommandText As String, ByVal selectConnectionString As String)
-            Me.SelectCommand = New OleDbCommand(selectCommandText, New OleDbConnection(selectConnectionString))
-        End Sub
-
         Public Shadows Property SelectCommand() As OleDbCommand
             Get
                 Return CType(MyBase.SelectCommand, OleDbCommand)
