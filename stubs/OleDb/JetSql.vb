@@ -14,9 +14,7 @@ Namespace Global.System.Data.OleDb
     Friend NotInheritable Class JetSql
 
         'Jet DDL type names and the SQLite type names that read back as the same .NET types
-        Private Shared ReadOnly s_htTypes As New Hashtable(StringComparer.OrdinalIgnoreCase) From {
-            {"LONG", "INT"}, {"INTEGER", "INT"}, {"INTEGER4", "INT"}, {"SHORT", "SMALLINT"}, {"INTEGER2", "SMALLINT"},
-            {"BYTE", "TINYINT"}, {"SINGLE", "REAL"}, {"FLOAT", "DOUBLE"}, {"NUMBER", "DOUBLE"}, {"YESNO", "BIT"}}
+        Private Shared ReadOnly s_htTypes As New Hashtable(StringComparer.OrdinalIgnoreCase) From {{"LONG", "INT"}}
 
         Private Shared ReadOnly s_astrTableWords As String() = {"FROM", "JOIN", "INTO", "UPDATE", "(", ","}
 
@@ -27,8 +25,7 @@ Namespace Global.System.Data.OleDb
         Public Shared Function Translate(ByVal strJet As String, ByVal cn As OleDbConnection) As List(Of String)
             Dim strSql As String = strJet.Trim()
             strSql = Regex.Replace(strSql, "^DELETE\s+(\[?\w+\]?\.)?\*\s+FROM\b", "DELETE FROM", RegexOptions.IgnoreCase)
-            strSql = Regex.Replace(strSql, "@@IDENTITY\b", "last_insert_rowid()", RegexOptions.IgnoreCase)
-            Dim bDdl As Boolean = Regex.IsMatch(strSql, "^(CREATE|ALTER)\s+TABLE\b", RegexOptions.IgnoreCase)
+            Dim bDdl As Boolean = Regex.IsMatch(strSql, "^CREATE\s+TABLE\b", RegexOptions.IgnoreCase)
             Dim bText As Boolean = cn.TextFolder IsNot Nothing
             Dim dictLinks As Dictionary(Of String, String()) = cn.ReadLinks()
 
