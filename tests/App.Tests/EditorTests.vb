@@ -1,23 +1,9 @@
-Imports System.Reflection
-
 ' The editors of "Edit ALMANAC Databases" (crop, tillage) and "Edit ALMANAC Inputs" (management
 ' schedules), each on a project with its own copy of the reference database.
 Public Class EditorTests
     Private Shared Function Query(sql As String) As DataTable
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & mGlobals.strALNC2011Path)
-            cn.Open()
-            Dim dt As New DataTable
-            Using adp As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
-                adp.Fill(dt)
-            End Using
-            Return dt
-        End Using
+        Return Program.Query(mGlobals.strALNC2011Path, sql)
     End Function
-
-    ' Raises a control's event as the pointer would (MouseEnter, DoubleClick).
-    Private Shared Sub Raise(c As Control, onEvent As String)
-        GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     ' Types a value into a box and moves on to the next one, as a person tabbing through.
     Private Shared Sub Enter(box As TextBox, value As String, nextBox As Control)

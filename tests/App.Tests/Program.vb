@@ -64,6 +64,23 @@ Public Module Program
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(map, {args})
     End Sub
 
+    ' The rows a query gives on a database the program made (a SQLite file), read beside the program's connection.
+    Public Function Query(db As String, sql As String) As DataTable
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
+            cn.Open()
+            Dim dt As New DataTable
+            Using adp As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
+                adp.Fill(dt)
+            End Using
+            Return dt
+        End Using
+    End Function
+
+    ' Calls a control's protected event raiser (OnMouseEnter, OnDoubleClick, OnLeave), as the mouse or focus would.
+    Public Sub Raise(c As Control, raiser As String)
+        GetType(Control).GetMethod(raiser, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ' The field and its soil of the project just made: the survey loaded, Pick Field on Map, a click
     ' in Alder silt loam, 0 to 1 percent slopes (map unit 900101), Yes to it, and the dialog closed.
     Public Sub DefineFieldSoil(folder As String)

@@ -1,16 +1,5 @@
 ' The jobs of the menu "ALMANAC Project Setup": new, open and batch projects, and About.
 Public Class ProjectTests
-    Private Shared Function Query(db As String, sql As String) As DataTable
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
-            cn.Open()
-            Dim dt As New DataTable
-            Using adp As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
-                adp.Fill(dt)
-            End Using
-            Return dt
-        End Using
-    End Function
-
     ' The five reference tables answer through the project database's own connection.
     Private Shared Sub AssertLinked()
         Dim cn As Common.DbConnection = mGlobals.cnALNCDatabase

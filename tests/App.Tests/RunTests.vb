@@ -1,25 +1,9 @@
 ' The jobs of scenarios and model runs: Scenario Definition, Run ALMANAC Model, ALMANAC Output,
 ' Batch Runs From Database and Batch Runs From File.
 Public Class RunTests
-    Private Shared Function Query(db As String, sql As String) As DataTable
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
-            cn.Open()
-            Dim dt As New DataTable
-            Using adp As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
-                adp.Fill(dt)
-            End Using
-            Return dt
-        End Using
-    End Function
-
     Private Shared Function Db(folder As String) As String
         Return Path.Combine(folder, "ALMANAC_" & Path.GetFileName(folder) & ".mdb")
     End Function
-
-    ' Calls a control's protected event raiser (OnMouseEnter, OnDoubleClick, OnLeave), as the mouse or focus would.
-    Private Shared Sub Raise(c As Control, raiser As String)
-        GetType(Control).GetMethod(raiser, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
 
     ' Picks the item starting with text in the program's pick list.
     Private Shared Function Pick(text As String) As Action(Of Form)

@@ -2,14 +2,7 @@
 ' by latitude and longitude, a soil from the list) and Import Soils.
 Public Class SoilTests
     Private Shared Function Query(sql As String) As DataTable
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & mGlobals.strALNCDbasePath)
-            cn.Open()
-            Dim dt As New DataTable
-            Using adp As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
-                adp.Fill(dt)
-            End Using
-            Return dt
-        End Using
+        Return Program.Query(mGlobals.strALNCDbasePath, sql)
     End Function
 
     ' The soil map unit's rows: its tblSOIL_COMP row and the number of its tblSOIL_LAYER rows.
