@@ -7,16 +7,15 @@ Namespace Almanac
 ''' deviation of each result.
 ''' </summary>
 Public Class frmAlncOutput
-    Dim tbRuns As DataTable
 
     Private Sub frmAlncOutput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim cmdALNC As OleDbCommand
         Dim adpALNC As OleDbDataAdapter
+        Dim tbRuns As New DataTable
         Dim i As Integer
 
-        cmdALNC = New OleDbCommand("SELECT RUN_ID, RUN_NAME FROM tblALMANAC_RUN WHERE PROJ_ID = " & intProjID & " ORDER BY RUN_ID;", cnALNCDatabase)
+        cmdALNC = New OleDbCommand("SELECT RUN_NAME FROM tblALMANAC_RUN WHERE PROJ_ID = " & intProjID & " ORDER BY RUN_ID;", cnALNCDatabase)
         adpALNC = New OleDbDataAdapter(cmdALNC)
-        tbRuns = New DataTable
         adpALNC.Fill(tbRuns)
 
         lstRuns.Items.Clear()
