@@ -164,7 +164,6 @@ Partial Public Class frmMGTEdit
     ''' active; the grid and the schedule's buttons wait until OK or Cancel.
     ''' </summary>
     Private Sub SetOpEditMode(ByVal IsEdit As Boolean)
-        bolCanViewOps = Not IsEdit
         txtMON.ReadOnly = Not IsEdit
         txtDAY.ReadOnly = Not IsEdit
         txtCOD.ReadOnly = Not IsEdit
