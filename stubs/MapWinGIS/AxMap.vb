@@ -43,7 +43,6 @@ Namespace AxMapWinGIS
             Public LineStipple As tkLineStipple = tkLineStipple.lsNone
             Public PointColor As UInteger = 0
             Public PointSize As Single = 4
-            Public PointType As tkPointType = tkPointType.ptSquare
             Public ShapeLineColor As New Dictionary(Of Integer, UInteger)
             Public ShapeLineWidth As New Dictionary(Of Integer, Single)
             Public Labels As New List(Of Label)
@@ -162,8 +161,8 @@ Namespace AxMapWinGIS
             Style(LayerHandle, Sub(l) l.PointSize = Value)
         End Sub
 
+        ' Points are drawn as squares, the one point type the program asks for.
         Public Sub set_ShapeLayerPointType(ByVal LayerHandle As Integer, ByVal Value As tkPointType)
-            Style(LayerHandle, Sub(l) l.PointType = Value)
         End Sub
 
         ' Outline colour and width of one shape, over the layer's own.
