@@ -19,6 +19,7 @@ Partial Public Class frmMGTEdit
         AddHandler bsMGT_SCH.CurrencyManager.CurrentChanged, AddressOf bsMGT_SCH_CurrentChanged
         bsMGT_OPS.DataSource = bsMGT_SCH
         bsMGT_OPS.DataMember = "tblMGT_SCHtblMGT_OPS"
+        AddHandler bsMGT_OPS.CurrentChanged, AddressOf bsMGT_OPS_CurrentChanged
         daMGT_OPS.Fill(dsAlmanacDb.tblMGT_OPS)
 
         'Sets the auto increment seeds to the highest ids
@@ -117,6 +118,19 @@ Partial Public Class frmMGTEdit
     'number, past the end of a shorter list.
     Private Sub bsMGT_SCH_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If bsMGT_OPS.Count > 0 Then bsMGT_OPS.Position = 0
+    End Sub
+
+    'P1 to P6 show the fertilizer amounts for a FERT operation and COD, CRP, MAT, PHU, CND and
+    'PLANTPO for the others: both sets of boxes stand at the same places.
+    Private Sub bsMGT_OPS_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim bolFert As Boolean = False
+        If Not bsMGT_OPS.Current Is Nothing Then bolFert = CType(bsMGT_OPS.Current, DataRowView).Item("MGT_TYPE") & "" = "FERT"
+        For Each txtParam As TextBox In New TextBox() {txtFN, txtFP, txtFDP, txtFNO, txtFPO, txtWFO}
+            txtParam.Visible = bolFert
+        Next
+        For Each txtParam As TextBox In New TextBox() {txtCOD, txtCRP, txtMAT, txtPHU, txtCND, txtPLANTPO}
+            txtParam.Visible = Not bolFert
+        Next
     End Sub
 #End Region 'Form
 
@@ -378,6 +392,7 @@ Partial Public Class frmMGTEdit
             Dim rowTill() As DataRow = dsAlmanacDb.tblTILL.Select("TNUM = " & intNewOp)
             Dim rowType() As DataRow = dsAlmanacDb.ltblTillType.Select("TILL_TYPE_ID = " & Int(rowTill(0).Item("IHC")))
             If rowType.Length > 0 Then CType(bsMGT_OPS.Current, DataRowView).Item("MGT_TYPE") = UCase(Microsoft.VisualBasic.Left(rowType(0).Item("TYPE_DEC"), 4))
+            bsMGT_OPS_CurrentChanged(bsMGT_OPS, EventArgs.Empty)
         End If
     End Sub
 #End Region 'Operations

@@ -552,6 +552,8 @@ Partial Public Class frmRunEdit
     End Sub
 
     Private Sub cmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEdit.Click
+        ' Under Mono the bound boxes write straight into the row: an open edit lets Cancel Edits undo them.
+        CType(bsRun.Current, DataRowView).BeginEdit()
         SetEditMode(True)
     End Sub
 

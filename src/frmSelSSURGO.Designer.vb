@@ -50,6 +50,7 @@ Partial Class frmSelSSURGO
         Me.tbSoils = New System.Windows.Forms.TabControl
         Me.tpLoad = New System.Windows.Forms.TabPage
         Me.tpLocation = New System.Windows.Forms.TabPage
+        Me.tpSoils = New System.Windows.Forms.TabPage
         Me.Label2 = New System.Windows.Forms.Label
         Me.lstSoils = New System.Windows.Forms.ListBox
         Me.Label5 = New System.Windows.Forms.Label
@@ -61,6 +62,7 @@ Partial Class frmSelSSURGO
         Me.tbSoils.SuspendLayout()
         Me.tpLoad.SuspendLayout()
         Me.tpLocation.SuspendLayout()
+        Me.tpSoils.SuspendLayout()
         Me.SuspendLayout()
         '
         'cmdShape
@@ -258,6 +260,7 @@ Partial Class frmSelSSURGO
         '
         Me.tbSoils.Controls.Add(Me.tpLoad)
         Me.tbSoils.Controls.Add(Me.tpLocation)
+        Me.tbSoils.Controls.Add(Me.tpSoils)
         Me.tbSoils.Location = New System.Drawing.Point(0, 2)
         Me.tbSoils.Name = "tbSoils"
         Me.tbSoils.SelectedIndex = 0
@@ -285,6 +288,21 @@ Partial Class frmSelSSURGO
         Me.tpLocation.TabIndex = 1
         Me.tpLocation.Text = "Set Field Location"
         Me.tpLocation.UseVisualStyleBackColor = True
+        '
+        'tpSoils
+        '
+        Me.tpSoils.Controls.Add(Me.Label2)
+        Me.tpSoils.Controls.Add(Me.lstSoils)
+        Me.tpSoils.Controls.Add(Me.Label5)
+        Me.tpSoils.Controls.Add(Me.cmdLoadSelSoil)
+        Me.tpSoils.Controls.Add(Me.txtSelSym2)
+        Me.tpSoils.Location = New System.Drawing.Point(4, 22)
+        Me.tpSoils.Name = "tpSoils"
+        Me.tpSoils.Padding = New System.Windows.Forms.Padding(3)
+        Me.tpSoils.Size = New System.Drawing.Size(318, 190)
+        Me.tpSoils.TabIndex = 2
+        Me.tpSoils.Text = "Select Soil"
+        Me.tpSoils.UseVisualStyleBackColor = True
         '
         'Label2
         '
@@ -342,6 +360,8 @@ Partial Class frmSelSSURGO
         Me.tbSoils.ResumeLayout(False)
         Me.tpLoad.ResumeLayout(False)
         Me.tpLocation.ResumeLayout(False)
+        Me.tpSoils.ResumeLayout(False)
+        Me.tpSoils.PerformLayout()
         Me.ResumeLayout(False)
 
     End Sub
@@ -365,6 +385,7 @@ Partial Class frmSelSSURGO
     Friend WithEvents tbSoils As System.Windows.Forms.TabControl
     Friend WithEvents tpLoad As System.Windows.Forms.TabPage
     Friend WithEvents tpLocation As System.Windows.Forms.TabPage
+    Friend WithEvents tpSoils As System.Windows.Forms.TabPage
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents lstSoils As System.Windows.Forms.ListBox
     Friend WithEvents Label5 As System.Windows.Forms.Label

@@ -695,8 +695,8 @@ Public Class frmSelSSURGO
 
         ' bolUpdateField is public so that frmLatLon can set it while shown modally. It is read
         ' only after that dialog returns.
-        If bolUpdateField Then
-            MakeNewFieldShapefile()
+        ' Declining to delete the current field ends the pick with that field kept.
+        If bolUpdateField AndAlso MakeNewFieldShapefile() Then
             Dim pointField As New MapWinGIS.Point
             ' y is latitude and x is longitude. Under Option Strict Off the text is converted to
             ' Double implicitly, so empty or non-numeric text throws.
@@ -710,7 +710,7 @@ Public Class frmSelSSURGO
 
     End Sub
 
-    Private Sub MakeNewFieldShapefile()
+    Private Function MakeNewFieldShapefile() As Boolean
 
         Dim shpFieldWork As New MapWinGIS.Shape
 
@@ -724,7 +724,7 @@ Public Class frmSelSSURGO
                 MsgBox("Yout current location will be saved.", MsgBoxStyle.Information, "ALMANAC")
                 ' Declining exits before shpField is recreated, so the current field point is
                 ' kept.
-                Exit Sub
+                Return False
             End If
         Else
             frmMain.sfField = New MapWinGIS.Shapefile
@@ -743,8 +743,9 @@ Public Class frmSelSSURGO
 
         frmMain.shpField = New MapWinGIS.Shape
         frmMain.shpField.Create(ShpfileType.SHP_POINT)
+        Return True
 
-    End Sub
+    End Function
 
 End Class
 End Namespace

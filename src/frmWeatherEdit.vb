@@ -411,14 +411,14 @@ Public Class frmWeatherEdit
             ' InputBox returns an empty string when the user cancels, so this also catches Cancel.
             If theNewStatinoName.Length = 0 Then
                 SetEditMode(False)
-                drvNewRow.EndEdit()
+                drvNewRow.CancelEdit()
                 Exit Sub
             End If
 
             theNewState = InputBox("Enter the state ID (e.g., TX) for the weather station:", "Weather Station State", "TX")
             If theNewState.Length = 0 Then
                 SetEditMode(False)
-                drvNewRow.EndEdit()
+                drvNewRow.CancelEdit()
                 Exit Sub
             End If
 
@@ -428,7 +428,7 @@ Public Class frmWeatherEdit
             drMyRow = Me.dsAlmanacDb.tblWPM1MO.Select("STATE = '" & Replace(theNewState, "'", "''") & "' AND STATION = '" & Replace(theNewStatinoName, "'", "''") & "'")
             If drMyRow.Length > 0 Then
                 MsgBox("The station name '" & theNewStatinoName & "' already exists for the state '" & theNewState & "'", MsgBoxStyle.Information, "ALMANAC")
-                drvNewRow.EndEdit()
+                drvNewRow.CancelEdit()
                 Exit Sub
             Else
                 NewStationOK = True

@@ -136,6 +136,7 @@ Public Class EditorTests
         Dim main = Program.Start()
         Program.NewProject("MgtEdit", True)
         Dim tip As String = "", detail As String = "", irr As String = "", cancelled As String = ""
+        Dim shown As New List(Of Boolean)
         Using answers As New Answers(Answers.Form(Of frmMGTEdit)(
             Sub(f)
                 Raise(f.txtDRT, "OnMouseEnter")
@@ -148,11 +149,13 @@ Public Class EditorTests
                 Enter(f.txtIRR, "9", f.txtDRT)
                 irr = f.txtIRR.Text
                 SelectOp(f, "FERT")
+                shown.AddRange({f.txtFN.Visible, f.txtCOD.Visible})
                 f.cmdEditOp.PerformClick()
                 Enter(f.txtFN, "120", f.txtFP)
                 f.cmdOKOp.PerformClick()
                 f.cmdAddOp.PerformClick()
                 f.cmdCOD.PerformClick()
+                shown.AddRange({f.txtFN.Visible, f.txtCOD.Visible})
                 Enter(f.txtMON, "6", f.txtDAY)
                 f.cmdCRP.PerformClick()
                 f.cmdOKOp.PerformClick()
@@ -189,6 +192,8 @@ Public Class EditorTests
         Assert.StartsWith("Time for drainage to reduce plant stress: Min 0 Max 30", tip)
         Assert.StartsWith("DAY:DAY: Day of the month", detail)
         Assert.Equal("0", irr)
+        ' the fertilizer amounts for the FERT operation, the operation's code once a pesticide is picked
+        Assert.Equal({True, False, False, True}, shown)
         Assert.Equal("0", cancelled)
         Dim sch = Query("SELECT * FROM tblMGT_SCH WHERE NAME = 'Corn copy'")
         Assert.Equal(1, sch.Rows.Count)

@@ -67,7 +67,9 @@ Public Class RunTests
                 f.txtTITLE2.Text = "Edited"
                 f.cmdSave.PerformClick()
                 f.cmdEdit.PerformClick()
+                f.ActiveControl = f.txtTITLE2
                 f.txtTITLE2.Text = "Not kept"
+                f.ActiveControl = f.txtTITLE3
                 f.cmdCancelEdit.PerformClick()
                 title = f.txtTITLE2.Text
                 f.cmdAdd.PerformClick()

@@ -36,17 +36,29 @@ Public Class SoilTests
         Assert.True(main.DefineWeatherStationsToolStripMenuItem.Enabled)
     End Sub
 
+    ' The Lat/Lon dialog given these coordinates.
+    Private Shared Function LatLon(lat As String, lon As String) As Action(Of Form)
+        Return Answers.Form(Of frmLatLon)(
+            Sub(l)
+                l.txtLat.Text = lat
+                l.txtLon.Text = lon
+                l.cmdOK.PerformClick()
+            End Sub)
+    End Function
+
+    ' A second pick answered No to deleting the field keeps the first field and its soil.
     <Fact>
     Public Sub PickFieldFromLatLonSavesTheSoilThere()
         Dim main = Program.Start()
         Dim folder = Program.NewProject("FieldLatLon")
         Dim f = Program.LoadSsurgo(folder)
-        Using New Answers(Answers.Form(Of frmLatLon)(
-            Sub(l)
-                l.txtLat.Text = "39.3"
-                l.txtLon.Text = "-97.65"
-                l.cmdOK.PerformClick()
-            End Sub), Answers.Press("Yes"))
+        Using New Answers(LatLon("39.3", "-97.65"), Answers.Press("Yes"))
+            f.cmdLatLon.PerformClick()
+        End Using
+        main.DefineFieldSoilToolStripMenuItem.PerformClick()
+        f = mGlobals.frmSelSSURGOForm
+        f.tbSoils.SelectedTab = f.tpLocation
+        Using New Answers(LatLon("39.15", "-97.65"), Answers.Press("No"), Answers.Press("OK"))
             f.cmdLatLon.PerformClick()
         End Using
         Assert.True(File.Exists(Path.Combine(folder, "GIS", "field.shp")))
@@ -72,6 +84,10 @@ Public Class SoilTests
         main.DefineFieldSoilToolStripMenuItem.PerformClick()
         Dim f = mGlobals.frmSelSSURGOForm
         Assert.Equal("AbA", f.txtSelSym.Text)
+        Assert.Same(f, f.lstSoils.FindForm())
+        f.tbSoils.SelectedTab = f.lstSoils.Parent
+        Assert.True(f.lstSoils.Visible And f.cmdLoadSelSoil.Visible)
+        Assert.Equal(4, f.lstSoils.Items.Count)
         f.lstSoils.SelectedItem = "Cottonwood-Sandbar complex, 3 to 7 percent slopes"
         Assert.Equal("CfC", f.txtSelSym2.Text)
         Using New Answers(Answers.Press("Yes"))

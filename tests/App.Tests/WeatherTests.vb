@@ -92,6 +92,7 @@ Public Class WeatherTests
                 fromDefault = f.txtJan.Text
                 f.cmdCancelEdit.PerformClick()
                 f.cmdAdd.PerformClick()
+                f.cmdAdd.PerformClick()
                 added = Value(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Testville'")
                 f.lstStation.SelectedItem = "ZZ: Testville"
                 f.cmdEdit.PerformClick()
@@ -102,7 +103,7 @@ Public Class WeatherTests
                 saved = Value(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Testville'")
                 f.cmdDelete.PerformClick()
                 f.cmdCancel.PerformClick()
-            End Sub), Answers.Type("Testville"), Answers.Type("ZZ"), Answers.Press("Yes"))
+            End Sub), Answers.Press("Cancel"), Answers.Type("Testville"), Answers.Type("ZZ"), Answers.Press("Yes"))
             main.WeatherToolStripMenuItem.PerformClick()
         End Using
 
