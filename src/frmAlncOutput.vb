@@ -14,7 +14,8 @@ Public Class frmAlncOutput
         Dim tbRuns As New DataTable
         Dim i As Integer
 
-        cmdALNC = New OleDbCommand("SELECT RUN_NAME FROM tblALMANAC_RUN WHERE PROJ_ID = " & intProjID & " ORDER BY RUN_ID;", cnALNCDatabase)
+        cmdALNC = New OleDbCommand("SELECT RUN_NAME FROM tblALMANAC_RUN WHERE PROJ_ID = ? ORDER BY RUN_ID;", cnALNCDatabase)
+        cmdALNC.Parameters.AddWithValue("@PROJ_ID", intProjID)
         adpALNC = New OleDbDataAdapter(cmdALNC)
         adpALNC.Fill(tbRuns)
 

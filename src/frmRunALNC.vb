@@ -13,7 +13,8 @@ Public Class frmRunALNC
         Dim adpALNC As OleDbDataAdapter
         Dim i As Integer
 
-        cmdALNC = New OleDbCommand("SELECT RUN_ID, RUN_NAME, SOIL_ID FROM tblALMANAC_RUN WHERE PROJ_ID = " & intProjID & " ORDER BY RUN_ID;", cnALNCDatabase)
+        cmdALNC = New OleDbCommand("SELECT RUN_ID, RUN_NAME, SOIL_ID FROM tblALMANAC_RUN WHERE PROJ_ID = ? ORDER BY RUN_ID;", cnALNCDatabase)
+        cmdALNC.Parameters.AddWithValue("@PROJ_ID", intProjID)
         adpALNC = New OleDbDataAdapter(cmdALNC)
         tbRuns = New DataTable
         adpALNC.Fill(tbRuns)

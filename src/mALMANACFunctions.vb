@@ -128,7 +128,6 @@ L0:
 
         tbl = New ADOX.Table
         tbl.Name = strLinkName
-        tbl.ParentCatalog = cat
         tbl.Properties("Jet OLEDB:Link Datasource").Value = strSourceMdb
         tbl.Properties("Jet OLEDB:Remote Table Name").Value = strSourceTable
         tbl.Properties("Jet OLEDB:Create Link").Value = True
@@ -287,7 +286,8 @@ L0:
                 nLayerLast = nLayer
             Next i
 
-            cmdALNC = New OleDbCommand("UPDATE tblSOIL_COMP SET NLAYER = " & nLayerLast & " WHERE SOIL_ID = ?", cnALNCDatabase)
+            cmdALNC = New OleDbCommand("UPDATE tblSOIL_COMP SET NLAYER = ? WHERE SOIL_ID = ?", cnALNCDatabase)
+            cmdALNC.Parameters.AddWithValue("@NLAYER", nLayerLast)
             cmdALNC.Parameters.AddWithValue("@SOIL_ID", If(strMUKey, ""))
             cmdALNC.ExecuteNonQuery()
         Catch ex As Exception
@@ -305,13 +305,14 @@ L0:
             strField = drDef("Parameter")
             If drDef("DefaultSource") = 1 Then
                 strFields = strFields & ", " & strField
-                strValues = strValues & ", " & drDef("Default")
+                strValues = strValues & ", ?"
+                lstValues.Add(DefaultValue(drDef("Default")))
             ElseIf drDef("DefaultSource") = 2 Then
                 strFields = strFields & ", " & strField
+                strValues = strValues & ", ?"
                 If IsDBNull(drSoil(strField)) Then
-                    strValues = strValues & ", " & drDef("Default")
+                    lstValues.Add(DefaultValue(drDef("Default")))
                 Else
-                    strValues = strValues & ", ?"
                     If bTextAsString AndAlso Strings.Left(drDef("DataType"), 4) = "Text" Then
                         lstValues.Add(CStr(drSoil(strField)))
                     Else
@@ -321,6 +322,12 @@ L0:
             End If
         Next
     End Sub
+
+    'The value of a definition table's Default, written there as a SQL literal ('B', 0.13)
+    Private Function DefaultValue(ByVal strDefault As String) As Object
+        If strDefault.StartsWith("'") Then Return Mid(strDefault, 2, Len(strDefault) - 2).Replace("''", "'")
+        Return Val(strDefault)
+    End Function
 #End Region
 
 #Region "Weather station imports"
@@ -439,18 +446,18 @@ L0:
 
         My.Computer.FileSystem.CreateDirectory(strALNCRunPath)
 
-        dtRun = FillTable("SELECT * FROM " & strRunTable & " WHERE RUN_ID = " & intRunID & ";", cnALNCDatabase)
+        dtRun = FillTable("SELECT * FROM " & strRunTable & " WHERE RUN_ID = ?;", cnALNCDatabase, intRunID)
         drRun = dtRun.Rows(0)
         dtRunDef = FillDefTable("tblALMANAC_RUN_Def")
 
         If UCase(strRunTable).EndsWith("_BATCH") Then
             strOpsTable = "tblMGT_OPS_Batch"
-            dtOps = FillTable("SELECT * FROM tblMGT_OPS_Batch WHERE RUN_ID = " & intRunID & " ORDER BY [YEAR], MON, [DAY], MGTOP_ID;", cnALNCDatabase)
+            dtOps = FillTable("SELECT * FROM tblMGT_OPS_Batch WHERE RUN_ID = ? ORDER BY [YEAR], MON, [DAY], MGTOP_ID;", cnALNCDatabase, intRunID)
         Else
             strOpsTable = "tblMGT_OPS"
-            dtOps = FillTable("SELECT * FROM tblMGT_OPS WHERE MGT_ID = " & CInt(drRun("MGT_ID")) & " ORDER BY [YEAR], MON, [DAY], MGTOP_ID;", cnALNCDatabase)
+            dtOps = FillTable("SELECT * FROM tblMGT_OPS WHERE MGT_ID = ? ORDER BY [YEAR], MON, [DAY], MGTOP_ID;", cnALNCDatabase, CInt(drRun("MGT_ID")))
         End If
-        dtSch = FillTable("SELECT * FROM tblMGT_SCH WHERE MGT_ID = " & CInt(drRun("MGT_ID")) & ";", cnALNCDatabase)
+        dtSch = FillTable("SELECT * FROM tblMGT_SCH WHERE MGT_ID = ?;", cnALNCDatabase, CInt(drRun("MGT_ID")))
 
         'run parameters
         lstLines = New List(Of String)
@@ -458,12 +465,8 @@ L0:
         WriteLines(strALNCRunPath & "\" & strRunFile, lstLines)
 
         'soil: the component, then one record per layer
-        Dim cmd As New OleDbCommand("SELECT * FROM tblSOIL_COMP WHERE SOIL_ID = ?;", cnALNCDatabase)
-        cmd.Parameters.AddWithValue("@SOIL_ID", strSoilID)
-        Dim dtComp As DataTable = FillTable(cmd)
-        cmd = New OleDbCommand("SELECT * FROM tblSOIL_LAYER WHERE SOIL_ID = ? ORDER BY LAYER;", cnALNCDatabase)
-        cmd.Parameters.AddWithValue("@SOIL_ID", strSoilID)
-        Dim dtLayer As DataTable = FillTable(cmd)
+        Dim dtComp As DataTable = FillTable("SELECT * FROM tblSOIL_COMP WHERE SOIL_ID = ?;", cnALNCDatabase, strSoilID)
+        Dim dtLayer As DataTable = FillTable("SELECT * FROM tblSOIL_LAYER WHERE SOIL_ID = ? ORDER BY LAYER;", cnALNCDatabase, strSoilID)
         If dtComp.Rows.Count = 0 Then
             Throw New Exception("Soil " & strSoilID & " is not in tblSOIL_COMP.")
         End If
@@ -475,12 +478,12 @@ L0:
         'monthly weather and wind of the run's stations
         lstLines = New List(Of String)
         WriteDefRecords(lstLines, FillDefTable("tblWPM1MO_Def"), _
-            FillTable("SELECT * FROM [" & strWPMTable & "] WHERE WPM_ID = " & CInt(drRun("WPM_ID")) & ";", cnALNCDatabase).Select(), 0)
+            FillTable("SELECT * FROM [" & strWPMTable & "] WHERE WPM_ID = ?;", cnALNCDatabase, CInt(drRun("WPM_ID"))).Select(), 0)
         WriteLines(strALNCRunPath & "\" & strWpmFile, lstLines)
 
         lstLines = New List(Of String)
         WriteDefRecords(lstLines, FillDefTable("tblWINDMO_Def"), _
-            FillTable("SELECT * FROM [" & strWNDTable & "] WHERE WND_ID = " & CInt(drRun("WND_ID")) & ";", cnALNCDatabase).Select(), 0)
+            FillTable("SELECT * FROM [" & strWNDTable & "] WHERE WND_ID = ?;", cnALNCDatabase, CInt(drRun("WND_ID"))).Select(), 0)
         WriteLines(strALNCRunPath & "\" & strWndFile, lstLines)
 
         'management: the schedule, then one record per operation
@@ -614,12 +617,13 @@ L0:
         My.Computer.FileSystem.WriteAllText(strPath, sb.ToString(), False, System.Text.Encoding.ASCII)
     End Sub
 
-    Private Function FillTable(ByVal strSQL As String, ByVal cn As OleDbConnection) As DataTable
-        Return FillTable(New OleDbCommand(strSQL, cn))
-    End Function
-
-    Private Function FillTable(ByVal cmd As OleDbCommand) As DataTable
+    'The rows of strSQL, its ? taking objValues in order
+    Private Function FillTable(ByVal strSQL As String, ByVal cn As OleDbConnection, ByVal ParamArray objValues() As Object) As DataTable
         Dim dt As New DataTable
+        Dim cmd As New OleDbCommand(strSQL, cn)
+        For i As Integer = 0 To objValues.Length - 1
+            cmd.Parameters.AddWithValue("@P" & i, objValues(i))
+        Next
         Dim adp As New OleDbDataAdapter(cmd)
         adp.Fill(dt)
         Return dt

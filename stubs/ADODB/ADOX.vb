@@ -62,7 +62,6 @@ Namespace ADOX
                                      Dim tbl As New Table()
                                      tbl.Name = CStr(row("TABLE_NAME"))
                                      tbl.SetType(CStr(row("TABLE_TYPE")))
-                                     tbl.ParentCatalog = m_cat
                                      lst.Add(tbl)
                                  Next
                                  Return lst
@@ -109,7 +108,6 @@ Namespace ADOX
                           End Using
                           Return True
                       End Function)
-            tbl.ParentCatalog = m_cat
             tbl.SetType("LINK")
         End Sub
 
@@ -134,8 +132,6 @@ Namespace ADOX
         Private ReadOnly m_colProperties As New Properties()
 
         Public Property Name() As String = ""
-
-        Public Property ParentCatalog() As Catalog
 
         ''' <summary>"TABLE", "VIEW", "LINK" or "SYSTEM TABLE".</summary>
         Public ReadOnly Property Type() As String

@@ -10,14 +10,10 @@ Imports MapWinGIS
 Namespace AxMapWinGIS
 
     Public Class _DMapEvents_MouseDownEvent
-        Public button As Short
-        Public shift As Short
         Public x As Integer
         Public y As Integer
 
-        Public Sub New(ByVal button As Short, ByVal shift As Short, ByVal x As Integer, ByVal y As Integer)
-            Me.button = button
-            Me.shift = shift
+        Public Sub New(ByVal x As Integer, ByVal y As Integer)
             Me.x = x
             Me.y = y
         End Sub
@@ -230,10 +226,7 @@ Namespace AxMapWinGIS
             Dim projX, projY As Double
             PixelToProj(e.X, e.Y, projX, projY)
             If SendMouseDown Then
-                Dim button As Short = If(e.Button = MouseButtons.Left, 1S, If(e.Button = MouseButtons.Right, 2S, 4S))
-                Dim shift As Short = CShort(If((ModifierKeys And Keys.Shift) = Keys.Shift, 1, 0) _
-                    Or If((ModifierKeys And Keys.Control) = Keys.Control, 2, 0) Or If((ModifierKeys And Keys.Alt) = Keys.Alt, 4, 0))
-                RaiseEvent MouseDownEvent(Me, New _DMapEvents_MouseDownEvent(button, shift, e.X, e.Y))
+                RaiseEvent MouseDownEvent(Me, New _DMapEvents_MouseDownEvent(e.X, e.Y))
             End If
             If e.Button <> MouseButtons.Left Then Exit Sub
             Select Case mode

@@ -189,7 +189,7 @@ Namespace Global.System.Data.OleDb
         Inherits DbParameter
 
         Private m_strName As String = ""
-        Private m_enmType As OleDbType = OleDbType.VarWChar
+        Private m_enmDbType As DbType = DbType.String
         Private m_enmDirection As ParameterDirection = ParameterDirection.Input
         Private m_bNullable As Boolean
         Private m_intSize As Integer
@@ -212,7 +212,6 @@ Namespace Global.System.Data.OleDb
                        ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, _
                        ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
             m_strName = If(parameterName, "")
-            m_enmType = dbType
             m_intSize = size
             m_strSourceColumn = If(sourceColumn, "")
             m_enmDirection = direction
@@ -223,56 +222,17 @@ Namespace Global.System.Data.OleDb
             m_objValue = value
         End Sub
 
-        Public Property OleDbType() As OleDbType
-            Get
-                Return m_enmType
-            End Get
-            Set(ByVal value As OleDbType)
-                m_enmType = value
-            End Set
-        End Property
-
         Public Overrides Property DbType() As DbType
             Get
-                Select Case m_enmType
-                    Case OleDbType.SmallInt : Return DbType.Int16
-                    Case OleDbType.Integer : Return DbType.Int32
-                    Case OleDbType.BigInt : Return DbType.Int64
-                    Case OleDbType.UnsignedTinyInt : Return DbType.Byte
-                    Case OleDbType.Single : Return DbType.Single
-                    Case OleDbType.Double : Return DbType.Double
-                    Case OleDbType.Currency : Return DbType.Currency
-                    Case OleDbType.Decimal, OleDbType.Numeric : Return DbType.Decimal
-                    Case OleDbType.Boolean : Return DbType.Boolean
-                    Case OleDbType.Date, OleDbType.DBDate, OleDbType.DBTimeStamp : Return DbType.DateTime
-                    Case OleDbType.Char, OleDbType.VarChar, OleDbType.LongVarChar : Return DbType.AnsiString
-                    Case OleDbType.Binary, OleDbType.VarBinary, OleDbType.LongVarBinary : Return DbType.Binary
-                    Case OleDbType.Guid : Return DbType.Guid
-                End Select
-                Return DbType.String
+                Return m_enmDbType
             End Get
             Set(ByVal value As DbType)
-                Select Case value
-                    Case DbType.Int16 : m_enmType = OleDbType.SmallInt
-                    Case DbType.Int32 : m_enmType = OleDbType.Integer
-                    Case DbType.Int64 : m_enmType = OleDbType.BigInt
-                    Case DbType.Byte : m_enmType = OleDbType.UnsignedTinyInt
-                    Case DbType.Single : m_enmType = OleDbType.Single
-                    Case DbType.Double : m_enmType = OleDbType.Double
-                    Case DbType.Currency : m_enmType = OleDbType.Currency
-                    Case DbType.Decimal : m_enmType = OleDbType.Decimal
-                    Case DbType.Boolean : m_enmType = OleDbType.Boolean
-                    Case DbType.Date, DbType.DateTime : m_enmType = OleDbType.Date
-                    Case DbType.AnsiString : m_enmType = OleDbType.VarChar
-                    Case DbType.Binary : m_enmType = OleDbType.VarBinary
-                    Case DbType.Guid : m_enmType = OleDbType.Guid
-                    Case Else : m_enmType = OleDbType.VarWChar
-                End Select
+                m_enmDbType = value
             End Set
         End Property
 
         Public Overrides Sub ResetDbType()
-            m_enmType = OleDbType.VarWChar
+            m_enmDbType = DbType.String
         End Sub
 
         Public Overrides Property Direction() As ParameterDirection
@@ -502,37 +462,10 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Enum OleDbType
-        Empty = 0
-        SmallInt = 2
         [Integer] = 3
         [Single] = 4
         [Double] = 5
-        Currency = 6
-        [Date] = 7
-        BSTR = 8
-        [Boolean] = 11
-        [Variant] = 12
-        [Decimal] = 14
-        TinyInt = 16
-        UnsignedTinyInt = 17
-        UnsignedSmallInt = 18
-        UnsignedInt = 19
-        BigInt = 20
-        UnsignedBigInt = 21
-        Guid = 72
-        Binary = 128
-        [Char] = 129
         WChar = 130
-        Numeric = 131
-        DBDate = 133
-        DBTime = 134
-        DBTimeStamp = 135
-        VarChar = 200
-        LongVarChar = 201
-        VarWChar = 202
-        LongVarWChar = 203
-        VarBinary = 204
-        LongVarBinary = 205
     End Enum
 
 End Namespace

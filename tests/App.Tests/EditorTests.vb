@@ -1,8 +1,8 @@
 ' The editors of "Edit ALMANAC Databases" (crop, tillage) and "Edit ALMANAC Inputs" (management
 ' schedules), each on a project with its own copy of the reference database.
 Public Class EditorTests
-    Private Shared Function Query(sql As String) As DataTable
-        Return Program.Query(mGlobals.strALNC2011Path, sql)
+    Private Shared Function Query(sql As String, ParamArray values As Object()) As DataTable
+        Return Program.Query(mGlobals.strALNC2011Path, sql, values)
     End Function
 
     ' Types a value into a box and moves on to the next one, as a person tabbing through.
@@ -200,7 +200,7 @@ Public Class EditorTests
         Assert.Equal(5.0, CDbl(sch.Rows(0)("DRT")))
         Assert.Equal(0, CInt(sch.Rows(0)("IRR")))
         Assert.Equal(2, CInt(sch.Rows(0)("NRO")))
-        Dim ops = Query("SELECT * FROM tblMGT_OPS WHERE MGT_ID = " & sch.Rows(0)("MGT_ID") & " ORDER BY YEAR, MON, DAY")
+        Dim ops = Query("SELECT * FROM tblMGT_OPS WHERE MGT_ID = ? ORDER BY YEAR, MON, DAY", sch.Rows(0)("MGT_ID"))
         ' the year 2 operation starts as a copy of the one selected (the new pesticide application)
         Assert.Equal({"TILL", "TILL", "PLNT", "FERT", "PEST", "HARV", "PEST"}, ops.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("MGT_TYPE"))).ToArray())
         Assert.Equal(120.0, CDbl(ops.Rows(3)("FN")))

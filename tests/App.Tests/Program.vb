@@ -64,12 +64,16 @@ Public Module Program
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(map, {args})
     End Sub
 
-    ' The rows a query gives on a database the program made (a SQLite file), read beside the program's connection.
-    Public Function Query(db As String, sql As String) As DataTable
+    ' The rows a query gives on a database the program made (a SQLite file), read beside the program's
+    ' connection; its ? take the values in order.
+    Public Function Query(db As String, sql As String, ParamArray values As Object()) As DataTable
         Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & db)
             cn.Open()
             Dim dt As New DataTable
             Using adp As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
+                For Each v In values
+                    adp.SelectCommand.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
+                Next
                 adp.Fill(dt)
             End Using
             Return dt

@@ -42,6 +42,25 @@ Public Class ProjectTests
         Assert.False(main.DefineWeatherStationsToolStripMenuItem.Enabled)
     End Sub
 
+    ' New Project's state and county lists: the program's GROUP BY ... HAVING STATE = ? query on the
+    ' master database.
+    <Fact>
+    Public Sub NewProjectListsTheStatesAndTheCountiesOfTheChosenState()
+        Dim main = Program.Start()
+        Dim states As String() = Nothing, counties As String() = Nothing
+        Using New Answers(Answers.Form(Of frmNewProject)(
+            Sub(f)
+                states = f.cboState.Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray()
+                f.cboState.SelectedItem = "Red River"
+                counties = f.cboCounty.Items.Cast(Of Object)().Select(Function(o) CStr(o)).ToArray()
+                f.cmdCancel.PerformClick()
+            End Sub))
+            main.NewALMANACProjectToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal({"North Plains", "Red River"}, states)
+        Assert.Equal({"Elk Valley", "Fairview"}, counties)
+    End Sub
+
     <Fact>
     Public Sub NewProjectInAFolderHoldingAProjectKeepsItWhenToldNo()
         Dim main = Program.Start()

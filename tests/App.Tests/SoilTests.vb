@@ -1,16 +1,16 @@
 ' The jobs of field location and soil: Define Field Soil (the SSURGO survey, the field on the map or
 ' by latitude and longitude, a soil from the list) and Import Soils.
 Public Class SoilTests
-    Private Shared Function Query(sql As String) As DataTable
-        Return Program.Query(mGlobals.strALNCDbasePath, sql)
+    Private Shared Function Query(sql As String, ParamArray values As Object()) As DataTable
+        Return Program.Query(mGlobals.strALNCDbasePath, sql, values)
     End Function
 
     ' The soil map unit's rows: its tblSOIL_COMP row and the number of its tblSOIL_LAYER rows.
     Private Shared Sub AssertSoil(mukey As String, layers As Integer)
-        Dim comp = Query("SELECT * FROM tblSOIL_COMP WHERE SOIL_ID = '" & mukey & "'")
+        Dim comp = Query("SELECT * FROM tblSOIL_COMP WHERE SOIL_ID = ?", mukey)
         Assert.Equal(1, comp.Rows.Count)
         Assert.Equal(layers, CInt(comp.Rows(0)("NLAYER")))
-        Assert.Equal(layers, Query("SELECT * FROM tblSOIL_LAYER WHERE SOIL_ID = '" & mukey & "'").Rows.Count)
+        Assert.Equal(layers, Query("SELECT * FROM tblSOIL_LAYER WHERE SOIL_ID = ?", mukey).Rows.Count)
     End Sub
 
     <Fact>

@@ -2,17 +2,6 @@
 ' editors of Edit ALMANAC Databases, through the program's own forms.
 Public Class WeatherTests
 
-    ' One value of a database the program made (a SQLite file), read beside the program's connection.
-    Private Shared Function Value(strDb As String, strSql As String) As Object
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strDb)
-            cn.Open()
-            Using cmd = cn.CreateCommand()
-                cmd.CommandText = strSql
-                Return cmd.ExecuteScalar()
-            End Using
-        End Using
-    End Function
-
     <Fact>
     Public Sub DefineWeatherStationsSetsTheNearestStationsCustomTablesAndObservedData()
         Dim folder = Program.NewProject("weather")
@@ -59,19 +48,19 @@ Public Class WeatherTests
         End Using
 
         Dim db = mGlobals.strALNCDbasePath
-        Dim run = " FROM tblALMANAC_RUN WHERE PROJ_ID = " & mGlobals.intProjID
+        Dim run = Query(db, "SELECT * FROM tblALMANAC_RUN WHERE PROJ_ID = ?", mGlobals.intProjID).Rows(0)
         Assert.Equal("Alder Springs,NP", closest)
-        Assert.Equal(1L, Value(db, "SELECT WPM_ID" & run))
-        Assert.Equal(1L, Value(db, "SELECT WND_ID" & run))
-        Assert.Equal(421.0, Value(db, "SELECT ELEV" & run))
-        Assert.Equal(64.5, Value(db, "SELECT TP5" & run))
-        Assert.Equal(118.2, Value(db, "SELECT TP6" & run))
-        Assert.Equal(2L, Value(db, "SELECT NGN" & run))
-        Assert.Equal("obs.WTH", Value(db, "SELECT WTH" & run))
-        Assert.Equal(1L, Value(db, "SELECT DONEWEATHER FROM tblALMANAC_PROJ WHERE PROJ_ID = " & mGlobals.intProjID))
-        Assert.Equal("Lowland", Value(db, "SELECT STATION FROM tblUserWpm WHERE WPM_ID = 8"))
-        Assert.Equal(610.0, Value(db, "SELECT ELEV FROM tblUserWpm WHERE STATION = 'Hilltop'"))
-        Assert.Equal(-98.1, Value(db, "SELECT LON FROM tblUserWnd WHERE WND_ID = 4"))
+        Assert.Equal(1L, run("WPM_ID"))
+        Assert.Equal(1L, run("WND_ID"))
+        Assert.Equal(421.0, run("ELEV"))
+        Assert.Equal(64.5, run("TP5"))
+        Assert.Equal(118.2, run("TP6"))
+        Assert.Equal(2L, run("NGN"))
+        Assert.Equal("obs.WTH", run("WTH"))
+        Assert.Equal(1L, Query(db, "SELECT DONEWEATHER FROM tblALMANAC_PROJ WHERE PROJ_ID = ?", mGlobals.intProjID).Rows(0)(0))
+        Assert.Equal("Lowland", Query(db, "SELECT STATION FROM tblUserWpm WHERE WPM_ID = 8").Rows(0)(0))
+        Assert.Equal(610.0, Query(db, "SELECT ELEV FROM tblUserWpm WHERE STATION = 'Hilltop'").Rows(0)(0))
+        Assert.Equal(-98.1, Query(db, "SELECT LON FROM tblUserWnd WHERE WND_ID = 4").Rows(0)(0))
         Assert.True(main.EditALMANACInputsToolStripMenuItem.Enabled)
         Assert.True(main.BatchALMANACRunsToolStripMenuItem.Enabled)
     End Sub
@@ -93,14 +82,14 @@ Public Class WeatherTests
                 f.cmdCancelEdit.PerformClick()
                 f.cmdAdd.PerformClick()
                 f.cmdAdd.PerformClick()
-                added = Value(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Testville'")
+                added = Query(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Testville'").Rows(0)(0)
                 f.lstStation.SelectedItem = "ZZ: Testville"
                 f.cmdEdit.PerformClick()
                 f.cboParam.SelectedItem = "WI"
                 shown = f.txtFeb.Text
                 f.txtFeb.Text = "9.9"
                 f.cmdSave.PerformClick()
-                saved = Value(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Testville'")
+                saved = Query(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Testville'").Rows(0)(0)
                 f.cmdDelete.PerformClick()
                 f.cmdCancel.PerformClick()
             End Sub), Answers.Press("Cancel"), Answers.Type("Testville"), Answers.Type("ZZ"), Answers.Press("Yes"))
@@ -111,8 +100,8 @@ Public Class WeatherTests
         Assert.Equal("12.6", shown)
         Assert.Equal(12.6, added)
         Assert.Equal(9.9, saved)
-        Assert.Equal(12.6, Value(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Dunmore'"))
-        Assert.Equal(0L, Value(ref, "SELECT COUNT(*) FROM tblWPM1MO WHERE STATION = 'Testville'"))
+        Assert.Equal(12.6, Query(ref, "SELECT WI_02 FROM tblWPM1MO WHERE STATION = 'Dunmore'").Rows(0)(0))
+        Assert.Equal(0L, Query(ref, "SELECT COUNT(*) FROM tblWPM1MO WHERE STATION = 'Testville'").Rows(0)(0))
     End Sub
 
     <Fact>
@@ -165,7 +154,7 @@ Public Class WeatherTests
                 fromDefault = f.txtJan.Text
                 f.cmdSave.PerformClick()
                 f.cmdAdd.PerformClick()
-                addedDir16 = Value(ref, "SELECT DIR16_12 FROM tblWINDMO WHERE STATION = 'Saline Copy'")
+                addedDir16 = Query(ref, "SELECT DIR16_12 FROM tblWINDMO WHERE STATION = 'Saline Copy'").Rows(0)(0)
                 f.lstStation.SelectedItem = "ZZ: Saline Copy"
                 f.cmdDelete.PerformClick()
                 f.cmdCancel.PerformClick()
@@ -176,11 +165,11 @@ Public Class WeatherTests
         Assert.Equal("5.4", cancelled)
         Assert.Equal("7", fromDefault)
         Dim row = " FROM tblWINDMO WHERE WND_ID = 1"
-        Assert.Equal("Saline Flats", Value(ref, "SELECT STATION" & row))
-        Assert.Equal("NPSALINE.WND", Value(ref, "SELECT FNAME" & row))
-        Assert.Equal(7.0, Value(ref, "SELECT DIR2_01" & row))
-        Assert.Equal(Value(ref, "SELECT DIR16_12 FROM tblWINDMO_Default WHERE WND_ID = 1"), Value(ref, "SELECT DIR16_12" & row))
-        Assert.Equal(Value(ref, "SELECT DIR16_12" & row), addedDir16)
-        Assert.Equal(0L, Value(ref, "SELECT COUNT(*) FROM tblWINDMO WHERE STATION = 'Saline Copy'"))
+        Assert.Equal("Saline Flats", Query(ref, "SELECT STATION" & row).Rows(0)(0))
+        Assert.Equal("NPSALINE.WND", Query(ref, "SELECT FNAME" & row).Rows(0)(0))
+        Assert.Equal(7.0, Query(ref, "SELECT DIR2_01" & row).Rows(0)(0))
+        Assert.Equal(Query(ref, "SELECT DIR16_12 FROM tblWINDMO_Default WHERE WND_ID = 1").Rows(0)(0), Query(ref, "SELECT DIR16_12" & row).Rows(0)(0))
+        Assert.Equal(Query(ref, "SELECT DIR16_12" & row).Rows(0)(0), addedDir16)
+        Assert.Equal(0L, Query(ref, "SELECT COUNT(*) FROM tblWINDMO WHERE STATION = 'Saline Copy'").Rows(0)(0))
     End Sub
 End Class
