@@ -51,12 +51,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewltblTillTypeRow() As ltblTillTypeRow
-            Return CType(Me.NewRow,ltblTillTypeRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ltblTillTypeRow(builder)
         End Function
@@ -101,12 +95,6 @@ Partial Public Class dsAlmanacDb
             If (Not (Me.ltblTillTypeRowDeletingEvent) Is Nothing) Then
                 RaiseEvent ltblTillTypeRowDeleting(Me, New ltblTillTypeRowChangeEvent(CType(e.Row,ltblTillTypeRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveltblTillTypeRow(ByVal row As ltblTillTypeRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -220,41 +220,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddtblTILLRow(ByVal row As tblTILLRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddtblTILLRow( _
-                    ByVal TIL As String,  _
-                    ByVal COTL As Double,  _
-                    ByVal EMX As Double,  _
-                    ByVal RR As Double,  _
-                    ByVal TLD As Double,  _
-                    ByVal RHT As Double,  _
-                    ByVal RIN As Double,  _
-                    ByVal DKH As Double,  _
-                    ByVal DKI As Double,  _
-                    ByVal IHC As Double,  _
-                    ByVal HE As Double,  _
-                    ByVal ORHI As Double,  _
-                    ByVal SM14 As Double) As tblTILLRow
-            Dim rowtblTILLRow As tblTILLRow = CType(Me.NewRow,tblTILLRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, TIL, COTL, EMX, RR, TLD, RHT, RIN, DKH, DKI, IHC, HE, ORHI, SM14}
-            rowtblTILLRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtblTILLRow)
-            Return rowtblTILLRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByTNUM(ByVal TNUM As Integer) As tblTILLRow
-            Return CType(Me.Rows.Find(New Object() {TNUM}),tblTILLRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -333,12 +298,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewtblTILLRow() As tblTILLRow
-            Return CType(Me.NewRow,tblTILLRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New tblTILLRow(builder)
         End Function
@@ -383,12 +342,6 @@ Partial Public Class dsAlmanacDb
             If (Not (Me.tblTILLRowDeletingEvent) Is Nothing) Then
                 RaiseEvent tblTILLRowDeleting(Me, New tblTILLRowChangeEvent(CType(e.Row,tblTILLRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemovetblTILLRow(ByVal row As tblTILLRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

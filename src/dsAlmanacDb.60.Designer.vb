@@ -310,48 +310,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddtblSOIL_LAYERRow(ByVal row As tblSOIL_LAYERRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddtblSOIL_LAYERRow( _
-                    ByVal parenttblSOIL_COMPRowBytblSOIL_COMP_tblSOIL_LAYER As tblSOIL_COMPRow,  _
-                    ByVal LAYER As Integer,  _
-                    ByVal Z As Single,  _
-                    ByVal BD As Single,  _
-                    ByVal U As Single,  _
-                    ByVal FC As Single,  _
-                    ByVal SAN As Single,  _
-                    ByVal SIL As Single,  _
-                    ByVal WN As Single,  _
-                    ByVal PH As Single,  _
-                    ByVal SMB As Single,  _
-                    ByVal CBN As Single,  _
-                    ByVal CAC As Single,  _
-                    ByVal CEC As Single,  _
-                    ByVal ROK As Single,  _
-                    ByVal WNO3 As Single,  _
-                    ByVal AP As Single,  _
-                    ByVal RSD As Single,  _
-                    ByVal BDD As Single,  _
-                    ByVal PSP As Single,  _
-                    ByVal SC As Single,  _
-                    ByVal RT As Single,  _
-                    ByVal WP As Single) As tblSOIL_LAYERRow
-            Dim rowtblSOIL_LAYERRow As tblSOIL_LAYERRow = CType(Me.NewRow,tblSOIL_LAYERRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, LAYER, Z, BD, U, FC, SAN, SIL, WN, PH, SMB, CBN, CAC, CEC, ROK, WNO3, AP, RSD, BDD, PSP, SC, RT, WP}
-            If (Not (parenttblSOIL_COMPRowBytblSOIL_COMP_tblSOIL_LAYER) Is Nothing) Then
-                columnValuesArray(0) = parenttblSOIL_COMPRowBytblSOIL_COMP_tblSOIL_LAYER(0)
-            End If
-            rowtblSOIL_LAYERRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtblSOIL_LAYERRow)
-            Return rowtblSOIL_LAYERRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -452,12 +410,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewtblSOIL_LAYERRow() As tblSOIL_LAYERRow
-            Return CType(Me.NewRow,tblSOIL_LAYERRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New tblSOIL_LAYERRow(builder)
         End Function
@@ -502,12 +454,6 @@ Partial Public Class dsAlmanacDb
             If (Not (Me.tblSOIL_LAYERRowDeletingEvent) Is Nothing) Then
                 RaiseEvent tblSOIL_LAYERRowDeleting(Me, New tblSOIL_LAYERRowChangeEvent(CType(e.Row,tblSOIL_LAYERRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemovetblSOIL_LAYERRow(ByVal row As tblSOIL_LAYERRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -571,100 +517,6 @@ Partial Public Class dsAlmanacDb
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    Partial Public Class tblSOIL_LAYERRow
-        Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetWNO3Null()
-            Me(Me.tabletblSOIL_LAYER.WNO3Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsAPNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_LAYER.APColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetAPNull()
-            Me(Me.tabletblSOIL_LAYER.APColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRSDNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_LAYER.RSDColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRSDNull()
-            Me(Me.tabletblSOIL_LAYER.RSDColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsBDDNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_LAYER.BDDColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetBDDNull()
-            Me(Me.tabletblSOIL_LAYER.BDDColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPSPNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_LAYER.PSPColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPSPNull()
-            Me(Me.tabletblSOIL_LAYER.PSPColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSCNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_LAYER.SCColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSCNull()
-            Me(Me.tabletblSOIL_LAYER.SCColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRTNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_LAYER.RTColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRTNull()
-            Me(Me.tabletblSOIL_LAYER.RTColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsWPNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_LAYER.WPColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetWPNull()
-            Me(Me.tabletblSOIL_LAYER.WPColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
 End Class

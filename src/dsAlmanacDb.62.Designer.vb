@@ -210,35 +210,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddtblWPM1MO_DefRow(ByVal row As tblWPM1MO_DefRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddtblWPM1MO_DefRow( _
-                    ByVal Parameter As String,  _
-                    ByVal Description As String,  _
-                    ByVal Units As String,  _
-                    ByVal DataType As String,  _
-                    ByVal Min As Double,  _
-                    ByVal Max As Double,  _
-                    ByVal _Default As String,  _
-                    ByVal Required As String,  _
-                    ByVal Line As Double,  _
-                    ByVal ColMin As Double,  _
-                    ByVal ColMax As Double,  _
-                    ByVal DEC As String,  _
-                    ByVal Def As String) As tblWPM1MO_DefRow
-            Dim rowtblWPM1MO_DefRow As tblWPM1MO_DefRow = CType(Me.NewRow,tblWPM1MO_DefRow)
-            Dim columnValuesArray() As Object = New Object() {Parameter, Description, Units, DataType, Min, Max, _Default, Required, Line, ColMin, ColMax, DEC, Def}
-            rowtblWPM1MO_DefRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtblWPM1MO_DefRow)
-            Return rowtblWPM1MO_DefRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -319,12 +290,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewtblWPM1MO_DefRow() As tblWPM1MO_DefRow
-            Return CType(Me.NewRow,tblWPM1MO_DefRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New tblWPM1MO_DefRow(builder)
         End Function
@@ -369,12 +334,6 @@ Partial Public Class dsAlmanacDb
             If (Not (Me.tblWPM1MO_DefRowDeletingEvent) Is Nothing) Then
                 RaiseEvent tblWPM1MO_DefRowDeleting(Me, New tblWPM1MO_DefRowChangeEvent(CType(e.Row,tblWPM1MO_DefRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemovetblWPM1MO_DefRow(ByVal row As tblWPM1MO_DefRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -449,81 +408,6 @@ Partial Public Class dsAlmanacDb
             MyBase.New(rb)
             Me.tabletblWPM1MO_Def = CType(Me.Table,tblWPM1MO_DefDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Parameter() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tabletblWPM1MO_Def.ParameterColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Parameter' in table 'tblWPM1MO_Def' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblWPM1MO_Def.ParameterColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Description() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tabletblWPM1MO_Def.DescriptionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Description' in table 'tblWPM1MO_Def' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblWPM1MO_Def.DescriptionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Units() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tabletblWPM1MO_Def.UnitsColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Units' in table 'tblWPM1MO_Def' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblWPM1MO_Def.UnitsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DataType() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tabletblWPM1MO_Def.DataTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DataType' in table 'tblWPM1MO_Def' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblWPM1MO_Def.DataTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Min() As Double
-            Get
-                Try 
-                    Return CType(Me(Me.tabletblWPM1MO_Def.MinColumn),Double)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Min' in table 'tblWPM1MO_Def' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblWPM1MO_Def.MinColumn) = value
-            End Set
-        End Property
     End Class
     
 End Class

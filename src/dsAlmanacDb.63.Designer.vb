@@ -220,36 +220,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddtblSOIL_COMP_DefRow(ByVal row As tblSOIL_COMP_DefRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddtblSOIL_COMP_DefRow( _
-                    ByVal Parameter As String,  _
-                    ByVal Description As String,  _
-                    ByVal Units As String,  _
-                    ByVal DataType As String,  _
-                    ByVal Min As Double,  _
-                    ByVal Max As Double,  _
-                    ByVal _Default As String,  _
-                    ByVal DefaultSource As Integer,  _
-                    ByVal Required As String,  _
-                    ByVal Line As Double,  _
-                    ByVal ColMin As Double,  _
-                    ByVal ColMax As Double,  _
-                    ByVal Dec As String,  _
-                    ByVal Def As String) As tblSOIL_COMP_DefRow
-            Dim rowtblSOIL_COMP_DefRow As tblSOIL_COMP_DefRow = CType(Me.NewRow,tblSOIL_COMP_DefRow)
-            Dim columnValuesArray() As Object = New Object() {Parameter, Description, Units, DataType, Min, Max, _Default, DefaultSource, Required, Line, ColMin, ColMax, Dec, Def}
-            rowtblSOIL_COMP_DefRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowtblSOIL_COMP_DefRow)
-            Return rowtblSOIL_COMP_DefRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -333,12 +303,6 @@ Partial Public Class dsAlmanacDb
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewtblSOIL_COMP_DefRow() As tblSOIL_COMP_DefRow
-            Return CType(Me.NewRow,tblSOIL_COMP_DefRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New tblSOIL_COMP_DefRow(builder)
         End Function
@@ -383,12 +347,6 @@ Partial Public Class dsAlmanacDb
             If (Not (Me.tblSOIL_COMP_DefRowDeletingEvent) Is Nothing) Then
                 RaiseEvent tblSOIL_COMP_DefRowDeleting(Me, New tblSOIL_COMP_DefRowChangeEvent(CType(e.Row,tblSOIL_COMP_DefRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemovetblSOIL_COMP_DefRow(ByVal row As tblSOIL_COMP_DefRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -452,124 +410,6 @@ Partial Public Class dsAlmanacDb
             xs.Add(dsSchema)
             Return type
         End Function
-    End Class
-    
-    Partial Public Class tblSOIL_COMP_DefRow
-        Inherits Global.System.Data.DataRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetMinNull()
-            Me(Me.tabletblSOIL_COMP_Def.MinColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsMaxNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.MaxColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetMaxNull()
-            Me(Me.tabletblSOIL_COMP_Def.MaxColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function Is_DefaultNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DefaultColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub Set_DefaultNull()
-            Me(Me.tabletblSOIL_COMP_Def.DefaultColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultSourceNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DefaultSourceColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultSourceNull()
-            Me(Me.tabletblSOIL_COMP_Def.DefaultSourceColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRequiredNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.RequiredColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRequiredNull()
-            Me(Me.tabletblSOIL_COMP_Def.RequiredColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLineNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.LineColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLineNull()
-            Me(Me.tabletblSOIL_COMP_Def.LineColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsColMinNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.ColMinColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetColMinNull()
-            Me(Me.tabletblSOIL_COMP_Def.ColMinColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsColMaxNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.ColMaxColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetColMaxNull()
-            Me(Me.tabletblSOIL_COMP_Def.ColMaxColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDecNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DecColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDecNull()
-            Me(Me.tabletblSOIL_COMP_Def.DecColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefNull() As Boolean
-            Return Me.IsNull(Me.tabletblSOIL_COMP_Def.DefColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefNull()
-            Me(Me.tabletblSOIL_COMP_Def.DefColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
 End Class

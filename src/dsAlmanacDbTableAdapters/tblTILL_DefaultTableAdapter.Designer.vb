@@ -146,17 +146,6 @@ Namespace Almanac.dsAlmanacDbTableAdapters
             Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
             Return returnValue
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
-         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As dsAlmanacDb.tblTILL_DefaultDataTable
-            Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As dsAlmanacDb.tblTILL_DefaultDataTable = New dsAlmanacDb.tblTILL_DefaultDataTable()
-            Me.Adapter.Fill(dataTable)
-            Return dataTable
-        End Function
     End Class
     
 End Namespace
