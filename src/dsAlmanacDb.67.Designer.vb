@@ -81,32 +81,6 @@ Partial Public Class dsAlmanacDb
             MyBase.New(rb)
             Me.tabletblMGT_OPS = CType(Me.Table,tblMGT_OPSDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MGT_ID() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tabletblMGT_OPS.MGT_IDColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MGT_ID' in table 'tblMGT_OPS' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabletblMGT_OPS.MGT_IDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property tblMGT_SCHRow() As tblMGT_SCHRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("tblMGT_SCHtblMGT_OPS")),tblMGT_SCHRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("tblMGT_SCHtblMGT_OPS"))
-            End Set
-        End Property
     End Class
     
 End Class
