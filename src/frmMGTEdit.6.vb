@@ -362,6 +362,7 @@ Partial Public Class frmMGTEdit
         bsMGT_OPS.CancelEdit()
         If Not rowOpAdded Is Nothing Then bsMGT_OPS.RemoveCurrent()
         rowOpAdded = Nothing
+        bsMGT_OPS_CurrentChanged(bsMGT_OPS, EventArgs.Empty)
         SetOpEditMode(False)
     End Sub
 
