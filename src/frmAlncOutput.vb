@@ -59,10 +59,7 @@ Public Class frmAlncOutput
             drSD("STATISTIC") = "Std. Dev."
             For Each col As DataColumn In dtStats.Columns
                 If col.ColumnName = "STATISTIC" Then Continue For
-                Dim dblValues(dtYears.Rows.Count - 1) As Double
-                For i As Integer = 0 To dtYears.Rows.Count - 1
-                    dblValues(i) = dtYears.Rows(i)(col.ColumnName)
-                Next
+                Dim dblValues() As Double = ColumnValues(dtYears.Select(), col.ColumnName)
                 If dblValues.Length > 0 Then drMean(col) = Math.Round(dblValues.Average(), 3)
                 drSD(col) = Math.Round(sd.CalculateStandardDeviation(dblValues), 3)
             Next

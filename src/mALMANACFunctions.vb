@@ -325,7 +325,7 @@ L0:
 
     'The value of a definition table's Default, written there as a SQL literal ('B', 0.13)
     Private Function DefaultValue(ByVal strDefault As String) As Object
-        If strDefault.StartsWith("'") Then Return Mid(strDefault, 2, Len(strDefault) - 2).Replace("''", "'")
+        If strDefault.StartsWith("'") Then Return DefaultText(strDefault)
         Return Val(strDefault)
     End Function
 #End Region
@@ -574,9 +574,13 @@ L0:
     'The value, or the Default of its definition when it is empty
     Private Function DefValue(ByVal objValue As Object, ByVal drDef As DataRow) As Object
         If Not IsDBNull(objValue) Then Return objValue
-        Dim strDefault As String = Convert.ToString(drDef("Default"))
+        Return DefaultText(Convert.ToString(drDef("Default")))
+    End Function
+
+    'The text of a Default written as a SQL literal: 'O''Neil' gives O'Neil, an unquoted one stays as it is
+    Private Function DefaultText(ByVal strDefault As String) As String
         If strDefault.Length >= 2 AndAlso strDefault.StartsWith("'") AndAlso strDefault.EndsWith("'") Then
-            strDefault = strDefault.Substring(1, strDefault.Length - 2)
+            Return strDefault.Substring(1, strDefault.Length - 2).Replace("''", "'")
         End If
         Return strDefault
     End Function
@@ -711,6 +715,11 @@ L0:
         Return dt
     End Function
 
+    'The values of a number column over these rows
+    Public Function ColumnValues(ByVal drRows() As DataRow, ByVal strColumn As String) As Double()
+        Return drRows.Select(Function(dr) CDbl(dr(strColumn))).ToArray()
+    End Function
+
     'Rows of the years after the first intSkipYears years of the run
     Public Function KeptYears(ByVal dt As DataTable, ByVal intSkipYears As Integer) As DataRow()
         If dt.Rows.Count = 0 Then Return dt.Select()
@@ -764,10 +773,7 @@ L0:
                 sbSummary.Append(CsvText(If(dt.Columns.Contains("MUNAME"), Convert.ToString(drBatch("MUNAME")), ""))).Append(",").Append(drKept.Length)
                 For Each col As DataColumn In dtOut.Columns
                     If col.DataType Is GetType(Double) AndAlso col.ColumnName <> "YEAR" Then
-                        Dim dblValues(drKept.Length - 1) As Double
-                        For i As Integer = 0 To drKept.Length - 1
-                            dblValues(i) = drKept(i)(col)
-                        Next
+                        Dim dblValues() As Double = ColumnValues(drKept, col.ColumnName)
                         Dim dblMean As Double = 0
                         If dblValues.Length > 0 Then dblMean = dblValues.Average()
                         sbSummary.Append(",").Append(NumText(dblMean)).Append(",").Append(NumText(sd.CalculateStandardDeviation(dblValues)))
