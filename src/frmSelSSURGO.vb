@@ -82,7 +82,8 @@ Public Class frmSelSSURGO
     End Sub
 
     Private Sub cmdSketch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSketch.Click
-        MakeNewFieldShapefile()
+        ' Declining to delete the current field ends the pick with that field kept.
+        If Not MakeNewFieldShapefile() Then Exit Sub
         ' The dialog hides, and the field point is then placed by clicking the main map in
         ' selection mode; the click shows it again with the soil found there.
         frmMain.mapMain.SendMouseDown = True

@@ -34,6 +34,20 @@ Public Class SoilTests
         Assert.Equal("900101", run("SOIL_ID"))
         AssertSoil("900101", 3)
         Assert.True(main.DefineWeatherStationsToolStripMenuItem.Enabled)
+        ' A second map pick answered No to deleting the field ends there: a click on the map keeps it.
+        Dim names = {"field.shp", "field.shx", "field.dbf"}
+        Dim files = names.Select(Function(n) File.ReadAllBytes(Path.Combine(folder, "GIS", n))).ToList()
+        main.DefineFieldSoilToolStripMenuItem.PerformClick()
+        Dim f = mGlobals.frmSelSSURGOForm
+        f.tbSoils.SelectedTab = f.tpLocation
+        Using New Answers(Answers.Press("No"), Answers.Press("OK"), Answers.Press("No"), Answers.Press("OK"))
+            f.cmdSketch.PerformClick()
+            Program.ClickMap(-97.65, 39.15)
+        End Using
+        Assert.True(f.Visible)
+        Assert.Equal(files, names.Select(Function(n) File.ReadAllBytes(Path.Combine(folder, "GIS", n))))
+        Assert.Equal(proj.ItemArray, Query("SELECT * FROM tblALMANAC_PROJ").Rows(0).ItemArray)
+        f.cmdCancel.PerformClick()
     End Sub
 
     ' The Lat/Lon dialog given these coordinates.
