@@ -35,8 +35,8 @@ Public Class SoilTests
         AssertSoil("900101", 3)
         Assert.True(main.DefineWeatherStationsToolStripMenuItem.Enabled)
         ' A second map pick answered No to deleting the field ends there: a click on the map keeps it.
-        Dim names = {"field.shp", "field.shx", "field.dbf"}
-        Dim files = names.Select(Function(n) File.ReadAllBytes(Path.Combine(folder, "GIS", n))).ToList()
+        Dim fieldFiles = Function() {"field.shp", "field.shx", "field.dbf"}.Select(Function(n) File.ReadAllBytes(Path.Combine(folder, "GIS", n))).ToList()
+        Dim files = fieldFiles()
         main.DefineFieldSoilToolStripMenuItem.PerformClick()
         Dim f = mGlobals.frmSelSSURGOForm
         f.tbSoils.SelectedTab = f.tpLocation
@@ -45,7 +45,7 @@ Public Class SoilTests
             Program.ClickMap(-97.65, 39.15)
         End Using
         Assert.True(f.Visible)
-        Assert.Equal(files, names.Select(Function(n) File.ReadAllBytes(Path.Combine(folder, "GIS", n))))
+        Assert.Equal(files, fieldFiles())
         Assert.Equal(proj.ItemArray, Query("SELECT * FROM tblALMANAC_PROJ").Rows(0).ItemArray)
         f.cmdCancel.PerformClick()
     End Sub
