@@ -85,7 +85,7 @@ public static class DnsSnap
         if (await Exists("www." + domain, ct)) offers.Add(new() { Name = "www." + domain, Port = 443, Why = "www exists" });
         // Exchanges without a dot, such as the "." null MX that refuses mail, are dropped before
         // taking the four most preferred.
-        foreach (var mx in (await Ask(domain, QueryType.MX, r => r.Answers.MxRecords().OrderBy(m => m.Preference).Select(m => Host(m.Exchange)), ct) ?? []).Where(h => h.Contains('.')).Take(4))
+        foreach (var mx in (await Ask(domain, QueryType.MX, r => r.Answers.MxRecords().Select(m => $"{m.Preference:D5} {Host(m.Exchange)}"), ct) ?? []).Select(s => s[5..].TrimStart()).Distinct(StringComparer.Ordinal).Where(h => h.Contains('.')).Take(4))
             offers.Add(new() { Name = mx, Port = 25, Why = "receives this domain's mail (MX record); port 25 is often blocked on home connections" });
         if (await Exists("mail." + domain, ct))
         {

@@ -146,13 +146,14 @@ public class Jobs : Behind
     public async Task DiscoverOffersTheHostsANewDomainHas()
     {
         var dns = LocalDns.Start();
-        dns.Set("shop.test", ("A", "127.0.0.1"), ("MX", "20 mx2.mail.test"), ("MX", "10 mx1.mail.test"));
+        dns.Set("shop.test", ("A", "127.0.0.1"), ("MX", "20 mx2.mail.test"), ("MX", "10 mx1.mail.test"),
+            ("MX", "50 a.mail.test"), ("MX", "40 b.mail.test"), ("MX", "30 c.mail.test"));
         dns.Set("www.shop.test", ("AAAA", "::1"));
         dns.Set("mail.shop.test", ("A", "127.0.0.2"));
 
         var offers = await DnsSnap.Discover("shop.test", None);
         Assert.Equal([("shop.test", 443), ("www.shop.test", 443), ("mx1.mail.test", 25), ("mx2.mail.test", 25),
-            ("mail.shop.test", 993), ("mail.shop.test", 465)], offers.Select(o => (o.Name, o.Port)));
+            ("c.mail.test", 25), ("b.mail.test", 25), ("mail.shop.test", 993), ("mail.shop.test", 465)], offers.Select(o => (o.Name, o.Port)));
     }
 
     [Fact]
