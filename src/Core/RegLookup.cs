@@ -363,12 +363,14 @@ public static class RegLookup
                 return info;
             }
             ParseWhois (text, info);
-            // A reply counts as "not found" only when no field at all was read. Updated is not
-            // checked here.
-            if (info.Created == 0 && info.Expiry == 0 && info.Registrar == "" && info.Nameservers.Count == 0 && info.Statuses.Count == 0)
+            // A reply counts as "not found" only when no field other than a free or available
+            // status was read. Updated is not checked here.
+            if (info.Created == 0 && info.Expiry == 0 && info.Registrar == "" && info.Nameservers.Count == 0
+                && info.Statuses.All (s => s.Equals ("free", StringComparison.OrdinalIgnoreCase) || s.Equals ("available", StringComparison.OrdinalIgnoreCase)))
             {
-                if (MissingWords.Any (sample.Contains))
+                if (info.Statuses.Count > 0 || MissingWords.Any (sample.Contains))
                 {
+                    info.Statuses.Clear ();
                     info.Found = false;
                     return info;
                 }

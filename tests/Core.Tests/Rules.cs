@@ -162,6 +162,7 @@ public class Rules : Behind
 
     [Theory]
     [InlineData("No match for \"SHOP.EXAMPLE\".\n>>> Last update of whois database <<<", "")]
+    [InlineData("Domain: shop.example\nStatus:    free", "")]
     [InlineData("", "The registry's WHOIS service sent an empty answer.")]
     [InlineData("Welcome to the registry.\nTerms of use apply.", "The registry's WHOIS answer had no registration details Almanac could read.")]
     public async Task WhoisAnswersWithoutARecordSayNotFoundOrFail(string answer, string error)
