@@ -185,6 +185,11 @@ public sealed class AddDialog : Dialog
             }
             catch (Exception e) { Log.Write("DNS discovery: " + e.Message); }
             _busy = false;
+            if (!IsVisible)
+            {
+                App.Refresh();
+                return;
+            }
             // _busy is cleared before the offer dialog opens, and the offers are shown only when
             // something new was found.
             if (offers.Count > 0) new OfferDialog(this, offers).ShowDialog();
