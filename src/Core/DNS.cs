@@ -16,7 +16,7 @@ public static class DnsSnap
     static async Task<List<string>?> Ask(string name, QueryType type, Func<IDnsQueryResponse, IEnumerable<string>> read, CancellationToken ct)
     {
         // Keeps only the last server's failure; earlier failures are overwritten and never logged.
-        var seen = "";
+        var failure = "";
         foreach (var server in Client.Value.NameServers.Take(6))
         {
             try
@@ -28,13 +28,13 @@ public static class DnsSnap
                 // than null and is not retried elsewhere.
                 if (!reply.HasError || reply.Header.ResponseCode == DnsHeaderResponseCode.NotExistentDomain)
                     return read(reply).Select(s => s.Trim()).Where(s => s != "").Distinct(StringComparer.Ordinal).Order(StringComparer.Ordinal).ToList();
-                seen = $"{reply.ErrorMessage} (from {server})";
+                failure = $"{reply.ErrorMessage} (from {server})";
             }
-            catch (Exception ex) when (ex is not OperationCanceledException || !ct.IsCancellationRequested) { seen = $"{ex.Message} (from {server})"; }
+            catch (Exception ex) when (ex is not OperationCanceledException || !ct.IsCancellationRequested) { failure = $"{ex.Message} (from {server})"; }
         }
         // Reached only when every server tried failed or errored; cancellation requested by the
         // caller propagates instead.
-        Log.Write($"DNS {type} {name}: {seen}");
+        Log.Write($"DNS {type} {name}: {failure}");
         return null;
     }
 

@@ -282,7 +282,7 @@ public sealed class Engine
         }
         string server = await RegLookup.ServerFor(db, item.Name, stop);
         var backoff = db.GetState<Dictionary<string, Backoff>>("backoff") ?? new();
-        var held = backoff.TryGetValue(server, out var bo3) ? bo3 : null;
+        var held = backoff.TryGetValue(server, out var stored) ? stored : null;
         // While a backoff is in force the registry is not contacted at all, and RegTried stays
         // unchanged.
         if (held != null && held.Until > now)
@@ -316,13 +316,13 @@ public sealed class Engine
             // An explicit Retry-After is honoured but kept within 1 minute to 1 day. Without one,
             // the wait starts at 1 hour and doubles per step up to 32 hours, then the 1-day cap
             // applies: step 1 gives 3600 and step 3 gives 14400.
-            long wait2 = limited.RetryAfter > 0 ? Math.Clamp(limited.RetryAfter, 60, 86400)
+            long holdSeconds = limited.RetryAfter > 0 ? Math.Clamp(limited.RetryAfter, 60, 86400)
                 : Math.Min(86400, 3600L << Math.Min(5, held.Step - 1));
-            held.Until = Fmt.Now + wait2;
+            held.Until = Fmt.Now + holdSeconds;
             backoff[server] = held;
             db.SetState("backoff", backoff);
             st.RegError = $"The registry asked Almanac to slow down. It will be asked again after {Fmt.Local(held.Until):d MMM, HH:mm}.";
-            Log.Write($"Registration lookup, {item.Name}: {server} is limiting lookups; backing off for {wait2 / 60} minutes.");
+            Log.Write($"Registration lookup, {item.Name}: {server} is limiting lookups; backing off for {holdSeconds / 60} minutes.");
             return manual ? st.RegError : note;
         }
         finally { lastReg = Environment.TickCount64; lastAsked[server] = lastReg; }
@@ -334,38 +334,38 @@ public sealed class Engine
             return note;
         }
 
-        var was2 = st.Reg;
+        var prevReg = st.Reg;
         // The first check only stores the registry record. Change alerts start from the second
         // one.
-        if (was2 != null && !first)
+        if (prevReg != null && !first)
         {
-            if (!fresh.Found && was2.Found)
+            if (!fresh.Found && prevReg.Found)
             {
                 db.AddChange(item.Id, "status", "The registry no longer lists this domain", "", fresh.Ts);
                 alerts.Add(new Alert { Kind = "status", I = item, Bad = true,
                     Title = item.Label + ": no longer registered",
                     Text = $"The registry ({fresh.Server}) no longer has a record of {item.Label}. It may have been deleted." });
             }
-            if (fresh.Found && was2.Found)
+            if (fresh.Found && prevReg.Found)
             {
                 // A blank registrar on either side is treated as unknown, not as a change.
-                if (was2.Registrar != "" && fresh.Registrar != "" &&
-                    !string.Equals(was2.Registrar, fresh.Registrar, StringComparison.OrdinalIgnoreCase))
+                if (prevReg.Registrar != "" && fresh.Registrar != "" &&
+                    !string.Equals(prevReg.Registrar, fresh.Registrar, StringComparison.OrdinalIgnoreCase))
                 {
                     db.AddChange(item.Id, "registrar", "Registrar changed",
-                        $"From {was2.Registrar} to {fresh.Registrar}.", fresh.Ts);
+                        $"From {prevReg.Registrar} to {fresh.Registrar}.", fresh.Ts);
                     alerts.Add(new Alert { Kind = "registrar", I = item, Bad = true,
                         Title = item.Label + ": registrar changed",
-                        Text = $"The registrar changed from {was2.Registrar} to {fresh.Registrar}. If you did not move the domain yourself, look into it now." });
+                        Text = $"The registrar changed from {prevReg.Registrar} to {fresh.Registrar}. If you did not move the domain yourself, look into it now." });
                 }
                 // Statuses are compared in normalised form, so a difference only in spelling or
                 // casing does not count as a change.
-                var was = was2.Statuses.Select(StatusCodes.Normal).ToHashSet();
+                var was = prevReg.Statuses.Select(StatusCodes.Normal).ToHashSet();
                 var isNow = fresh.Statuses.Select(StatusCodes.Normal).ToHashSet();
                 if (!was.SetEquals(isNow))
                 {
                     var added = fresh.Statuses.Where(x => !was.Contains(StatusCodes.Normal(x))).ToList();
-                    var dropped = was2.Statuses.Where(x => !isNow.Contains(StatusCodes.Normal(x))).ToList();
+                    var dropped = prevReg.Statuses.Where(x => !isNow.Contains(StatusCodes.Normal(x))).ToList();
                     string d = string.Join("\n",
                         added.Select(x => $"Now set: {StatusCodes.Short(x)}. {StatusCodes.Explain(x)}.")
                         .Concat(dropped.Select(x => $"No longer set: {StatusCodes.Short(x)}. {StatusCodes.Explain(x)}.")));
@@ -373,15 +373,15 @@ public sealed class Engine
                     alerts.Add(new Alert { Kind = "status", I = item, Bad = true,
                         Title = item.Label + ": domain status changed", Text = d });
                 }
-                if (was2.Expiry > 0 && fresh.Expiry > 0 && was2.Expiry != fresh.Expiry)
+                if (prevReg.Expiry > 0 && fresh.Expiry > 0 && prevReg.Expiry != fresh.Expiry)
                 {
-                    db.AddChange(item.Id, "expiry", fresh.Expiry > was2.Expiry ? "Registration renewed" : "Registration expiry date moved earlier",
-                        $"The expiry date moved from {Fmt.Date(was2.Expiry)} to {Fmt.Date(fresh.Expiry)}.", fresh.Ts);
+                    db.AddChange(item.Id, "expiry", fresh.Expiry > prevReg.Expiry ? "Registration renewed" : "Registration expiry date moved earlier",
+                        $"The expiry date moved from {Fmt.Date(prevReg.Expiry)} to {Fmt.Date(fresh.Expiry)}.", fresh.Ts);
                 }
-                if (was2.Nameservers.Count > 0 && fresh.Nameservers.Count > 0 &&
-                    !was2.Nameservers.SequenceEqual(fresh.Nameservers))
+                if (prevReg.Nameservers.Count > 0 && fresh.Nameservers.Count > 0 &&
+                    !prevReg.Nameservers.SequenceEqual(fresh.Nameservers))
                 {
-                    string d = $"From {string.Join(", ", was2.Nameservers)} to {string.Join(", ", fresh.Nameservers)}.";
+                    string d = $"From {string.Join(", ", prevReg.Nameservers)} to {string.Join(", ", fresh.Nameservers)}.";
                     db.AddChange(item.Id, "nameservers", "Nameservers at the registry changed", d, fresh.Ts);
                     // When DNS already showed the nameserver change on this check, the registry
                     // change is logged but not alerted again.

@@ -351,9 +351,9 @@ public static class RegLookup
                 _ => domain,
             };
             var text = await WhoisQuery (host, query, ct);
-            var sample = text.ToLowerInvariant ();
+            var lower = text.ToLowerInvariant ();
             // Lowercased once and reused for both the rate-limit check and the not-found check.
-            if (RateWords.Any (sample.Contains) && text.Length < 1_200)
+            if (RateWords.Any (lower.Contains) && text.Length < 1_200)
             {
                 throw new RateLimitedException (host, 0);
             }
@@ -368,7 +368,7 @@ public static class RegLookup
             if (info.Created == 0 && info.Expiry == 0 && info.Registrar == "" && info.Nameservers.Count == 0
                 && info.Statuses.All (s => s.Equals ("free", StringComparison.OrdinalIgnoreCase) || s.Equals ("available", StringComparison.OrdinalIgnoreCase)))
             {
-                if (info.Statuses.Count > 0 || MissingWords.Any (sample.Contains))
+                if (info.Statuses.Count > 0 || MissingWords.Any (lower.Contains))
                 {
                     info.Statuses.Clear ();
                     info.Found = false;

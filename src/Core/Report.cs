@@ -59,7 +59,7 @@ public static class Report {
                 cert == null ? "" : cert.Auto ? "yes" : "no", cert?.Revocation ?? "",
                 r.St?.Cert == null ? "" : string.Join("; ", r.St.Cert.Problems.Select(p => p.Text)),
                 cert == null ? "" : string.Join(" > ", cert.Chain.Select(x => x.Subject)),
-                Jd(d?.Ns), Jd(d?.A), Jd(d?.Aaaa), Jd(d?.Mx), Jd(d?.Spf), Jd(d?.Dmarc),
+                Joined(d?.Ns), Joined(d?.A), Joined(d?.Aaaa), Joined(d?.Mx), Joined(d?.Spf), Joined(d?.Dmarc),
                 Fmt.Iso(r.St?.LastCheck),
             };
             sb.AppendLine(string.Join(",", cells.Select(Csv)));
@@ -312,5 +312,5 @@ public static class Report {
             Text = sb.ToString() };
     }
 
-    internal static string Jd(List<string>? l) => l == null ? "" : string.Join("; ", l);
+    internal static string Joined(List<string>? l) => l == null ? "" : string.Join("; ", l);
 }

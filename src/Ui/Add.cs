@@ -225,7 +225,7 @@ public sealed class ConfirmListDialog : Dialog
         {
             var combo = new Picker(110);
             combo.SetOptions([("Domain", 0L), ("Host", 1L)], item.IsHost ? 1L : 0L);
-            var kind = Kit.T(Names.Display(item.Label) + (item.Group != "" ? "   ·   " + item.Group : "") + (item.Owner != "" ? "   ·   " + item.Owner : ""), 13);
+            var label = Kit.T(Names.Display(item.Label) + (item.Group != "" ? "   ·   " + item.Group : "") + (item.Owner != "" ? "   ·   " + item.Owner : ""), 13);
             combo.Picked += v =>
             {
                 // Changing the picker edits the item in place, so the choice carries into
@@ -238,8 +238,8 @@ public sealed class ConfirmListDialog : Dialog
             var row = new DockPanel { Margin = new Thickness(0, 0, 0, 6) };
             DockPanel.SetDock(combo, Dock.Right);
             row.Children.Add(combo);
-            kind.VerticalAlignment = VerticalAlignment.Center;
-            row.Children.Add(kind);
+            label.VerticalAlignment = VerticalAlignment.Center;
+            row.Children.Add(label);
             list.Children.Add(row);
         }
         var ok = Kit.Btn($"Add these {items.Count}", () => DialogResult = true);

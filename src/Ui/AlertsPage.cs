@@ -380,7 +380,7 @@ public sealed class AlertsPage : PageBase
             // token is accepted as well as the full address. An empty address passes here only
             // when a saved one exists, since the check above already returned otherwise.
             if (address != "" && !(format == "telegram" && !address.Contains("://")) && !Uri.TryCreate(address, UriKind.Absolute, out var _)
-                || address != "" && !(format == "telegram" && !address.Contains("://")) && Uri.TryCreate(address, UriKind.Absolute, out var host) && host.Scheme is not ("http" or "https"))
+                || address != "" && !(format == "telegram" && !address.Contains("://")) && Uri.TryCreate(address, UriKind.Absolute, out var uri) && uri.Scheme is not ("http" or "https"))
             {
                 Kit.Say(_note, "That is not a web address. It should start with https://", true);
                 _url.Focus();

@@ -203,7 +203,7 @@ public sealed class Timeline : FrameworkElement
         // Positions are proportional to days, so longer months take more width; a dot is placed by
         // its day over the total span, about 365 days.
         double total = (end - _start).TotalDays;
-        double TotalWidth(DateTime day) => (day - _start).TotalDays / total * w;
+        double XOf(DateTime day) => (day - _start).TotalDays / total * w;
         double axis = h - 22;
 
         var pen = new System.Windows.Media.Pen(Kit.Line, 1);
@@ -213,7 +213,7 @@ public sealed class Timeline : FrameworkElement
         for (int i = 0; i < 12; i++)
         {
             var m = _start.AddMonths(i);
-            double x = TotalWidth(m);
+            double x = XOf(m);
             dc.DrawLine(pen, new Point(x, axis - 4), new Point(x, axis + 4));
             // The year is shown on the first tick and on every January so the reader can tell
             // where the year changes.
@@ -221,7 +221,7 @@ public sealed class Timeline : FrameworkElement
                 System.Globalization.CultureInfo.CurrentCulture, FlowDirection.LeftToRight, tf, 11, Kit.Dim, ppd);
             dc.DrawText(t, new Point(x + 4, axis + 5));
         }
-        double now = TotalWidth(_today);
+        double now = XOf(_today);
         dc.DrawLine(new System.Windows.Media.Pen(Kit.Accent, 1.5), new Point(now, 4), new Point(now, axis));
 
         var placed = new List<(double x, int level)>();
@@ -229,7 +229,7 @@ public sealed class Timeline : FrameworkElement
         // the rows.
         foreach (var (when, tone, isAuto) in _dots.Where(p => p.when >= _start && p.when < end).OrderBy(p => p.when))
         {
-            double x = TotalWidth(when);
+            double x = XOf(when);
             int level = 0;
             while (placed.Any(t => t.level == level && Math.Abs(t.x - x) < 11)) level++;
             placed.Add((x, level));

@@ -85,9 +85,9 @@ public sealed class DashboardPage : PageBase
         // Counts names with a known expiry from today up to the given number of days, inclusive.
         // Already-expired names (negative days) are left out. Certificates that renew themselves
         // count only once they are overdue.
-        int P(int days) => live.Count(r => r.Days(d.Today) is { } n && n >= 0 && n <= days && (!r.S.Auto || r.S.Overdue));
+        int Within(int days) => live.Count(r => r.Days(d.Today) is { } n && n >= 0 && n <= days && (!r.S.Auto || r.S.Overdue));
         // The windows nest, so a name due in 5 days counts in all three tiles.
-        int in7 = P(7), in30 = P(30), in60 = P(60);
+        int in7 = Within(7), in30 = Within(30), in60 = Within(60);
         int problems = live.Count(r => r.S.Level is Level.Problem or Level.Expired);
         _in7.Set($"{in7}", null, in7 > 0 ? Kit.Urgent : Kit.Fg);
         // The 30-day tile takes the watch colour only when it holds more than the 7-day tile.

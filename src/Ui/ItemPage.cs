@@ -105,8 +105,8 @@ public sealed class ItemPage : PageBase
 
         // For these levels the text is shown without a "Level: " prefix. Auto verdicts are shown
         // without one too.
-        var kind = v.Level is Level.Unknown or Level.Expired or Level.Problem or Level.Silent;
-        var head = Kit.T((kind || v.Auto ? "" : Standing.Name(v.Level) + ": ") + v.Text, 15, Kit.Tone(v.Level), true);
+        var noPrefix = v.Level is Level.Unknown or Level.Expired or Level.Problem or Level.Silent;
+        var head = Kit.T((noPrefix || v.Auto ? "" : Standing.Name(v.Level) + ": ") + v.Text, 15, Kit.Tone(v.Level), true);
         var who = Wrapped(
             it.TypeName
             + (it.IsHost ? $", port {it.Port} ({Almanac.Core.CertChecker.ProtoName(it.Proto is "" or "auto" ? Almanac.Core.CertChecker.ProtoFor(it.Port) : it.Proto)})" : "")
@@ -427,13 +427,13 @@ public sealed class ItemPage : PageBase
                 // The state is read again at click time instead of using the `st` captured when
                 // the page was drawn, because a check may have saved newer state since then. `st`
                 // is used only if nothing is stored.
-                var live2 = App.Data.State(_id) ?? st;
+                var current = App.Data.State(_id) ?? st;
                 // A mark made for a different expiry date is replaced with a fresh one for the
                 // current date, so a snooze or handled mark never carries over to a new expiry.
-                if (!live2.Rem.TryGetValue(what, out var r) || r.Expiry != expiry)
-                    live2.Rem[what] = r = new RemState { Expiry = expiry };
+                if (!current.Rem.TryGetValue(what, out var r) || r.Expiry != expiry)
+                    current.Rem[what] = r = new RemState { Expiry = expiry };
                 edit(r);
-                App.Data.SetState(live2);
+                App.Data.SetState(current);
                 Say(said);
             }
 
