@@ -79,7 +79,7 @@ public sealed class AddDialog : Dialog
             _error, Kit.Line2(ok, cancel)));
 
         // Focus goes to whichever input the starting mode shows.
-        Loaded += (_, _) => (_mode == 0 ? (Control)_one : _list).Focus();
+        Loaded += (_, _) => (_mode == 0 ? _one : _list).Focus();
     }
 
     void Mode(int mode)

@@ -108,13 +108,13 @@ public sealed class DashboardPage : PageBase
             // is gone, IndexOf gives -1 and the pick falls back to 0.
             var keep = _group.Value > 0 && _group.Value <= _groups.Count ? _groups[(int)_group.Value - 1] : "";
             _groups = groups;
-            _group.SetOptions([("All groups", 0L), .. groups.Select((g, i) => (g, i + 1L))], (long)Math.Max(0, groups.IndexOf(keep) + 1));
+            _group.SetOptions([("All groups", 0L), .. groups.Select((g, i) => (g, i + 1L))], Math.Max(0, groups.IndexOf(keep) + 1));
         }
         if (!owners.SequenceEqual(_owners) || (_owner.Value == 0 && _owners.Count == 0))
         {
             var keep = _owner.Value > 0 && _owner.Value <= _owners.Count ? _owners[(int)_owner.Value - 1] : "";
             _owners = owners;
-            _owner.SetOptions([("All owners", 0L), .. owners.Select((o, i) => (o, i + 1L))], (long)Math.Max(0, owners.IndexOf(keep) + 1));
+            _owner.SetOptions([("All owners", 0L), .. owners.Select((o, i) => (o, i + 1L))], Math.Max(0, owners.IndexOf(keep) + 1));
         }
         Fill();
     }
