@@ -174,7 +174,7 @@ public static class RegLookup
 
     static async Task<RegInfo> Rdap (string baseUrl, string domain, CancellationToken ct)
     {
-        var info = new RegInfo { Ts = Fmt.Now, Source = "RDAP", Server = (new Uri (baseUrl)).Host };
+        var info = new RegInfo { Ts = Fmt.Now, Source = "RDAP", Server = new Uri (baseUrl).Host };
         try
         {
             using var resp = await Http.GetAsync (baseUrl + "domain/" + domain, ct);
@@ -255,7 +255,7 @@ public static class RegLookup
         if (root.TryGetProperty ("nameservers", out var ns) && ns.ValueKind == JsonValueKind.Array)
         {
             info.Nameservers = ns.EnumerateArray ()
-                .Select (n => ((n.TryGetProperty ("ldhName", out var v) ? v.GetString () ?? "" : "").TrimEnd ('.')).ToLowerInvariant ())
+                .Select (n => (n.TryGetProperty ("ldhName", out var v) ? v.GetString () ?? "" : "").TrimEnd ('.').ToLowerInvariant ())
                 .Where (n => n != "").Distinct ().Order ().ToList ();
         }
         if (root.TryGetProperty ("entities", out var ents) && ents.ValueKind == JsonValueKind.Array)
