@@ -100,7 +100,7 @@ public sealed class Standing
             sd.Text = sd.Problems[0];
             return sd;
         }
-        if (left is not int left2)
+        if (left is null)
         {
             // Level stays Unknown here; only the wording tells "never checked" from "checked but
             // no date".
@@ -109,7 +109,6 @@ public sealed class Standing
                 : sd.DomainNotPublished ? "Expiry date not published by the registry" : "Not known yet";
             return sd;
         }
-        left = left2;
         if (sd.Auto)
         {
             // An automatic certificate never becomes Soon; it is Fine until it is overdue and then

@@ -58,7 +58,7 @@ public static class Reminders
             fresh.Add(new Due { What = what, Threshold = t, DaysLeft = days, Auto = auto, Expiry = expiry });
         // Every threshold already passed is marked, not just the one fired, so a later check never
         // goes back to a wider step.
-        if (step is { } tt)
+        if (step is { })
             foreach (var th in schedule.Where(th => days <= th && !stat.Fired.Contains(th)))
                 stat.Fired.Add(th);
         return fresh;
