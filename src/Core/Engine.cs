@@ -13,8 +13,8 @@ public sealed class Engine
     public ConcurrentDictionary<long, string> Notes { get; } = new();
 
     public static long AutoRegGap = 79200;                  // 22 hours: a little under a day
-    public static long ManualRegGap = 3600;                 // by hand, at most once an hour per domain
-    public static long ManualCertGap = 60;
+    public static long ManualRegGap = Fmt.Hour;             // by hand, at most once an hour per domain
+    public static long ManualCertGap = Fmt.Min;
 
     public static int RegSpacingMs = 3000;                  // pause between registry asks, across all domains
     public static int SameRegistrySpacingMs = 15000;        // pause before asking the same registry again
@@ -158,7 +158,7 @@ public sealed class Engine
         // each further failure and capped at 16 hours: Fails 1 gives 3600, 2 gives 7200, 5 or more
         // gives 57600. A failed domain lookup retries after 6 hours.
         st.NextCheck = now + (ok ? 82800
-            : item.IsHost ? Math.Min(82800, 3600L << Math.Min(4, Math.Max(0, st.Fails - 1)))
+            : item.IsHost ? Math.Min(82800, Fmt.Hour << Math.Min(4, Math.Max(0, st.Fails - 1)))
             : 21600);
 
         // Reminders that fall due during, or were left waiting by, this check.
@@ -277,7 +277,7 @@ public sealed class Engine
         if (st.RegTried > 0 && now - st.RegTried < gap)
         {
             if (manual)
-                note = $"The registry was asked about {item.Label} {(now - st.RegTried < 120 ? "a minute" : (now - st.RegTried) / 60 + " minutes")} ago. Registries are asked at most once an hour per domain by hand (once a day otherwise), so the saved answer is shown; DNS was checked again.";
+                note = $"The registry was asked about {item.Label} {(now - st.RegTried < 120 ? "a minute" : (now - st.RegTried) / Fmt.Min + " minutes")} ago. Registries are asked at most once an hour per domain by hand (once a day otherwise), so the saved answer is shown; DNS was checked again.";
             return note;
         }
         string server = await RegLookup.ServerFor(db, item.Name, stop);
@@ -316,13 +316,13 @@ public sealed class Engine
             // An explicit Retry-After is honoured but kept within 1 minute to 1 day. Without one,
             // the wait starts at 1 hour and doubles per step up to 32 hours, then the 1-day cap
             // applies: step 1 gives 3600 and step 3 gives 14400.
-            long holdSeconds = limited.RetryAfter > 0 ? Math.Clamp(limited.RetryAfter, 60, 86400)
-                : Math.Min(86400, 3600L << Math.Min(5, held.Step - 1));
+            long holdSeconds = limited.RetryAfter > 0 ? Math.Clamp(limited.RetryAfter, Fmt.Min, Fmt.Day)
+                : Math.Min(Fmt.Day, Fmt.Hour << Math.Min(5, held.Step - 1));
             held.Until = Fmt.Now + holdSeconds;
             backoff[server] = held;
             db.SetState("backoff", backoff);
             st.RegError = $"The registry asked Almanac to slow down. It will be asked again after {Fmt.Local(held.Until):d MMM, HH:mm}.";
-            Log.Write($"Registration lookup, {item.Name}: {server} is limiting lookups; backing off for {holdSeconds / 60} minutes.");
+            Log.Write($"Registration lookup, {item.Name}: {server} is limiting lookups; backing off for {holdSeconds / Fmt.Min} minutes.");
             return manual ? st.RegError : note;
         }
         finally { lastReg = Environment.TickCount64; lastAsked[server] = lastReg; }

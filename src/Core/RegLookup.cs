@@ -102,7 +102,7 @@ public static class RegLookup
         var bs = db.GetState<Bootstrap> ("bootstrap") ?? new ();
         // The cached list is reused for seven days (604800 seconds). An empty list always triggers
         // a refresh.
-        if (bs.Rdap.Count > 0 && Fmt.Now - bs.Ts < 7 * 86_400L)
+        if (bs.Rdap.Count > 0 && Fmt.Now - bs.Ts < 7 * Fmt.Day)
         {
             return bs;
         }

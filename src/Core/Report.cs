@@ -221,27 +221,27 @@ public static class Report {
 
         void Header() {
             page++;
-            pdf.Text(x[0], 52, 2, 18, "Expiry report", 0);
+            pdf.Text(x[0], 52, Pdf.Bold, 18, "Expiry report", 0);
             string scope = group != "" && owner != "" ? "Group: " + group + "  -  Owner: " + owner
                 : group != "" ? "Group: " + group : owner != "" ? "Owner: " + owner : "All domains and hosts";
-            pdf.Text(x[0], 72, 1, 11, scope, 0.25);
+            pdf.Text(x[0], 72, Pdf.Regular, 11, scope, 0.25);
             string when = $"Made by Almanac on {today:d MMM yyyy}";
-            pdf.Text(555 - Pdf.Width(when, 1, 9), 52, 1, 9, when, 0.45);
+            pdf.Text(555 - Pdf.Width(when, Pdf.Regular, 9), 52, Pdf.Regular, 9, when, 0.45);
             pdf.Line(40, 84, 555, 84, 0.6, 0.8);
             y = 104;
             var hd = new[] { "Name", "Type", "Domain expires", "Certificate expires", "Standing" };
-            for (int i = 0; i < hd.Length; i++) pdf.Text(x[i] + (i == 0 ? 10 : 0), y, 2, 8.5, hd[i], 0.35);
+            for (int i = 0; i < hd.Length; i++) pdf.Text(x[i] + (i == 0 ? 10 : 0), y, Pdf.Bold, 8.5, hd[i], 0.35);
             y += 6; pdf.Line(40, y, 555, y, 0.8, 0.5); y += 13;
         }
 
-        void Footer() => pdf.Text(40, 812, 1, 8,
+        void Footer() => pdf.Text(40, 812, Pdf.Regular, 8,
             $"Page {page}   Dates are as published by each registry and as read from each server's certificate. A date marked \"manual\" was typed in by hand.", 0.5);
 
         Header();
-        if (rows.Count == 0) pdf.Text(40, y, 1, 10, "Nothing is being watched in this selection.", 0.4);
+        if (rows.Count == 0) pdf.Text(40, y, Pdf.Regular, 10, "Nothing is being watched in this selection.", 0.4);
         foreach (var r in rows) {
             var extra = new List<string>();
-            foreach (var p in r.S.Problems) extra.AddRange(Pdf.Wrap(p, 1, 8, 495 - 0));
+            foreach (var p in r.S.Problems) extra.AddRange(Pdf.Wrap(p, Pdf.Regular, 8, 495 - 0));
             // Group and owner are shown under a row only when the report is not already limited to
             // them, since the header names that scope.
             if ((r.I.Owner != "" && owner == "") || (r.I.Group != "" && group == ""))
@@ -257,20 +257,20 @@ public static class Report {
             var (rr, rg, rb) = Rgb(r.S.Level);
             pdf.Box(x[0], y - 7.5, 5, 8.5, rr, rg, rb);
             var label = r.I.Label;
-            while (Pdf.Width(label, 2, 9.5) > x[1] - x[0] - 16 && label.Length > 4) label = label[..^2];
-            pdf.Text(x[0] + 10, y, 2, 9.5, label == r.I.Label ? label : label + "...", 0);
-            pdf.Text(x[1], y, 1, 9, r.I.TypeName, 0.3);
+            while (Pdf.Width(label, Pdf.Bold, 9.5) > x[1] - x[0] - 16 && label.Length > 4) label = label[..^2];
+            pdf.Text(x[0] + 10, y, Pdf.Bold, 9.5, label == r.I.Label ? label : label + "...", 0);
+            pdf.Text(x[1], y, Pdf.Regular, 9, r.I.TypeName, 0.3);
             string dom = r.I.IsHost ? "" : r.S.DomainExpiry > 0 ? Fmt.Date(r.S.DomainExpiry) + (r.S.DomainManual ? " (manual)" : "") : r.S.DomainNotPublished ? "not published" : "-";
-            pdf.Text(x[2], y, 1, 9, dom, 0);
-            pdf.Text(x[3], y, 1, 9, r.S.CertExpiry > 0 ? Fmt.Date(r.S.CertExpiry) + (r.S.Auto ? " (auto)" : "") : "", 0);
+            pdf.Text(x[2], y, Pdf.Regular, 9, dom, 0);
+            pdf.Text(x[3], y, Pdf.Regular, 9, r.S.CertExpiry > 0 ? Fmt.Date(r.S.CertExpiry) + (r.S.Auto ? " (auto)" : "") : "", 0);
             // A day count is shown only for rows with a real date. Problem and unknown rows show
             // only their standing.
             string when = r.Days(today) is int d && r.S.Level != Level.Problem && r.S.Level != Level.Unknown
                 ? Standing.Name(r.S.Level) + ", " + (d < 0 ? Fmt.Left(d) : Fmt.Days(d) + " left")
                 : (r.S.DomainNotPublished && r.S.Level == Level.Unknown ? "No date to go by" : Standing.Name(r.S.Level));
-            pdf.Text(x[4], y, 1, 9, when, 0);
+            pdf.Text(x[4], y, Pdf.Regular, 9, when, 0);
             y += 11.5;
-            foreach (var xtra in extra) { pdf.Text(x[0] + 10, y, 1, 8, xtra, 0.4); y += 10.5; }
+            foreach (var xtra in extra) { pdf.Text(x[0] + 10, y, Pdf.Regular, 8, xtra, 0.4); y += 10.5; }
             pdf.Line(40, y - 4, 555, y - 4, 0.9, 0.4);
             y += 6;
         }

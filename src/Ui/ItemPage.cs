@@ -439,8 +439,8 @@ public sealed class ItemPage : PageBase
 
             // SnoozeUntil is compared with d.Now in seconds. 7 days is 7 × 86400 = 604800 seconds
             // after now.
-            var snooze7 = Kit.Btn("Snooze 7 days", () => remState(r => r.SnoozeUntil = d.Now + 7 * 86400L, "Snoozed for 7 days."), primary: true);
-            var snooze30 = Kit.Btn("Snooze 30 days", () => remState(r => r.SnoozeUntil = d.Now + 30 * 86400L, "Snoozed for 30 days."), primary: true);
+            var snooze7 = Kit.Btn("Snooze 7 days", () => remState(r => r.SnoozeUntil = d.Now + 7 * Fmt.Day, "Snoozed for 7 days."), primary: true);
+            var snooze30 = Kit.Btn("Snooze 30 days", () => remState(r => r.SnoozeUntil = d.Now + 30 * Fmt.Day, "Snoozed for 30 days."), primary: true);
             var done = Kit.Btn("Mark as handled", () => remState(r => { r.Handled = true; }, "Marked as handled."), primary: true);
             var clear = Kit.Btn("Remind me again", () => remState(r => { r.Handled = false; r.SnoozeUntil = 0; }, "Reminders are on again."), primary: true);
             // While a reminder is snoozed or handled, only "Remind me again" is offered. That
