@@ -45,9 +45,11 @@ Public Class frmTillEdit
         Dim rowTIL As DataRow() = dsAlmanacDb.tblTILL.Select("TNUM >= 0", "TNUM ASC")
         ' Makes the highest existing TNUM the auto-increment seed. The rows are sorted by TNUM, so
         ' the last one is the largest; for example, with TNUMs 2, 5 and 9 the seed becomes 9.
-        ' Column 0 must be TNUM for this to hold. At least one row with TNUM >= 0 must exist,
-        ' otherwise indexing at -1 throws and the form fails to load.
-        dsAlmanacDb.tblTILL.TNUMColumn.AutoIncrementSeed = rowTIL(rowTIL.Length - 1)(0)
+        ' Column 0 must be TNUM for this to hold. With no row with TNUM >= 0 the seed is left as it
+        ' is.
+        If rowTIL.Length > 0 Then
+            dsAlmanacDb.tblTILL.TNUMColumn.AutoIncrementSeed = rowTIL(rowTIL.Length - 1)(0)
+        End If
 
         'Bind data controls
         lstTIL.DataSource = bsTill
@@ -145,8 +147,12 @@ Public Class frmTillEdit
         'Get the name of the till operation
         Dim NewTIL As String
         ' InputBox returns an empty string when the user cancels. The new row has already been
-        ' added at that point, so it is kept with an empty TIL.
+        ' added at that point, so it is cancelled and removed again.
         NewTIL = InputBox("Enter the new Tillage name:", "Tillage Name", "NewTill")
+        If NewTIL = "" Then
+            bsTill.CancelEdit()
+            Exit Sub
+        End If
         drvCurr.Item("TIL") = NewTIL
         bsTill.ResetCurrentItem()
         ' Commits the new row to tblTILL, so it is inserted into the database when the form
@@ -183,8 +189,10 @@ Public Class frmTillEdit
             Dim rowTIL As DataRow() = dsAlmanacDb.tblTILL.Select("TNUM >= 0", "TNUM ASC")
             ' Re-seeds after the delete. Select skips rows marked Deleted, so if TNUMs were 3, 7
             ' and 12 and row 12 was removed, the seed drops to 7. Deleting the last remaining row
-            ' leaves the array empty, and indexing at -1 then throws.
-            dsAlmanacDb.tblTILL.TNUMColumn.AutoIncrementSeed = rowTIL(rowTIL.Length - 1)(0)
+            ' leaves the array empty, and the seed is then left as it is.
+            If rowTIL.Length > 0 Then
+                dsAlmanacDb.tblTILL.TNUMColumn.AutoIncrementSeed = rowTIL(rowTIL.Length - 1)(0)
+            End If
             bsTill.EndEdit()
         End If
     End Sub

@@ -105,8 +105,9 @@ Public Class EditorTests
                 f.cmdSave.PerformClick()
                 f.lstTIL.SelectedIndex = f.lstTIL.FindStringExact("DRILL")
                 f.cmdDelete.PerformClick()
+                f.cmdAdd.PerformClick()
                 f.cmdCancel.PerformClick()
-            End Sub), Answers.Type("CHISEL"), Answers.Press("OK"), Answers.Press("Yes"))
+            End Sub), Answers.Type("CHISEL"), Answers.Press("OK"), Answers.Press("Yes"), Answers.Press("Cancel"))
             main.TillToolStripMenuItem.PerformClick()
             Assert.Equal(2, answers.Messages.Where(Function(m) m = "ALMANAC").Count())
         End Using
@@ -122,6 +123,7 @@ Public Class EditorTests
         Assert.Equal(0.6, CDbl(added.Rows(0)("EMX")))
         Assert.Equal(9.0, CDbl(Query("SELECT COTL FROM tblTILL WHERE TIL = 'FLDCULT'").Rows(0)(0)))
         Assert.Equal(0, Query("SELECT * FROM tblTILL WHERE TIL = 'DRILL'").Rows.Count)
+        Assert.Equal(0, Query("SELECT * FROM tblTILL WHERE TIL = ''").Rows.Count)
         Assert.Equal(1, Query("SELECT * FROM tblTILL WHERE TIL = 'DISK'").Rows.Count)
     End Sub
 
