@@ -42,6 +42,8 @@ Public Class RunTests
     Public Sub ScenarioDefinitionEditsAddsAndDeletesRuns()
         Dim main = Program.Start()
         Dim folder = ProjectWithSoil("Scenario")
+        ' A run with an empty column (no parent run) can still be deleted.
+        Query(Db(folder), "UPDATE tblALMANAC_RUN SET PRNT_ID = NULL")
         Dim tip = "", detail = "", nbyr = "", title = "", schedule = "", ops = 0, soilName = "", added = 0L, first = "", second = ""
         Using New Answers(Answers.Form(Of frmRunEdit)(
             Sub(f)
