@@ -1,4 +1,5 @@
 Imports System.Data.OleDb
+Imports System.Globalization
 Imports System.IO
 Imports System.Math
 
@@ -263,9 +264,9 @@ Public Class frmBatchFile
         cmdUpdate.CommandText = "UPDATE tblALMANAC_RUN_Batch" & _
                                 " SET WPM_ID = " & dtClosestWPM & _
                                 ", WND_ID = " & dtClosestWND & _
-                                ", ELEV = " & dElev & _
-                                ", TP5 = " & dTp5 & _
-                                ", TP6 = " & dTp6 & _
+                                ", ELEV = " & dElev.ToString(CultureInfo.InvariantCulture) & _
+                                ", TP5 = " & dTp5.ToString(CultureInfo.InvariantCulture) & _
+                                ", TP6 = " & dTp6.ToString(CultureInfo.InvariantCulture) & _
                                 " WHERE PROJ_ID = " & intProjID & _
                                 " AND RUN_ID = " & intRunID & ";"
         cmdUpdate.ExecuteNonQuery()
@@ -286,7 +287,7 @@ Public Class frmBatchFile
         extent = New MapWinGIS.Extents
         Dim pnt As MapWinGIS.Point
         pnt = New MapWinGIS.Point
-        Dim shp As MapWinGIS.Shapefile
+        Dim shp As MapWinGIS.Shapefile = Nothing
         Dim shpField As Object = Nothing
         Dim i As Integer
 
@@ -398,6 +399,8 @@ Public Class frmBatchFile
             Exit Sub
         Catch ex As Exception
             strErrorLine = strErrorLine & ": " & "Error on run " & cntLoadRecs & " of batch run file. Error thrown was: " & ex.Message
+        Finally
+            If shp IsNot Nothing Then shp.Close()
         End Try
 
 
@@ -409,7 +412,7 @@ Public Class frmBatchFile
     ''' </summary>
     Private Sub cmdLoadBatchRuns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLoadBatchRuns.Click
         'New variables
-        Dim fparser As FileIO.TextFieldParser
+        Dim fparser As FileIO.TextFieldParser = Nothing
         Dim fields() As String
         Dim field As String
         Dim isDone As Boolean
@@ -427,6 +430,7 @@ Public Class frmBatchFile
         ' which need not be the CSV chosen in txtBatchPath. File number 1 stays open until
         ' FileClose after the loop.
         FileOpen(1, logFile, OpenMode.Output)
+        Try
 
         'First delete everything from the batch run table
         cmdRUNPlaceHolder = New OleDbCommand("DELETE * FROM tblALMANAC_RUN_Batch;", cnALNCDatabase)
@@ -573,10 +577,10 @@ Public Class frmBatchFile
                                 ' The i = 0 test only drops the leading comma for the first value.
                                 If i = 0 Then
                                     'This is RUN_ID which is an auto num
-                                    strInsertRun2 = strInsertRun2 & dtemp
+                                    strInsertRun2 = strInsertRun2 & dtemp.ToString(CultureInfo.InvariantCulture)
                                 Else
 
-                                    strInsertRun2 = strInsertRun2 & ", " & dtemp
+                                    strInsertRun2 = strInsertRun2 & ", " & dtemp.ToString(CultureInfo.InvariantCulture)
                                 End If
                             End If
                         Else
@@ -604,10 +608,10 @@ Public Class frmBatchFile
 
                                 If i = 0 Then
                                     'This is RUN_ID which is an auto num
-                                    strInsertRun2 = strInsertRun2 & dtemp
+                                    strInsertRun2 = strInsertRun2 & dtemp.ToString(CultureInfo.InvariantCulture)
                                 Else
 
-                                    strInsertRun2 = strInsertRun2 & ", " & dtemp
+                                    strInsertRun2 = strInsertRun2 & ", " & dtemp.ToString(CultureInfo.InvariantCulture)
                                 End If
                             End If
 
@@ -662,7 +666,7 @@ Public Class frmBatchFile
                                     dtemp = dataRows(dtCrop.Columns(i).ColumnName)
                                 End If
 
-                                strInsertRun2 = strInsertRun2 & ", " & dtemp
+                                strInsertRun2 = strInsertRun2 & ", " & dtemp.ToString(CultureInfo.InvariantCulture)
                             End If
                         Else
                             'If its a string then use quotes
@@ -680,7 +684,7 @@ Public Class frmBatchFile
                                     dtemp = dtCrop.Rows(0).Item(i)
                                 End If
 
-                                strInsertRun2 = strInsertRun2 & ", " & dtemp
+                                strInsertRun2 = strInsertRun2 & ", " & dtemp.ToString(CultureInfo.InvariantCulture)
                             End If
                         End If
                     Next
@@ -786,6 +790,7 @@ Public Class frmBatchFile
                 ' Any text in strErrorLine removes this run from all three batch tables. That
                 ' includes messages LoadSSURGO appends without throwing, so a run is kept only
                 ' when every step left strErrorLine empty.
+                Try
                 tempRecord = "DELETE * FROM tblALMANAC_RUN_Batch WHERE RUN_ID = " & SqlNumber(dataRows("RUN_ID")) & ";"
                 cmdRUNPlaceHolder = New OleDbCommand(tempRecord, cnALNCDatabase)
                 cmdRUNPlaceHolder.ExecuteNonQuery()
@@ -797,6 +802,9 @@ Public Class frmBatchFile
                 tempRecord = "DELETE * FROM tblMGT_OPS_Batch WHERE RUN_ID = " & SqlNumber(dataRows("RUN_ID")) & ";"
                 cmdRUNPlaceHolder = New OleDbCommand(tempRecord, cnALNCDatabase)
                 cmdRUNPlaceHolder.ExecuteNonQuery()
+                Catch exRollback As Exception
+                    PrintLine(1, "Error on run " & cntLoadRecs & " of batch run file. Error thrown was: " & exRollback.Message)
+                End Try
             End If
 
             stripLabel1.Text = "Loading Batch Run ... " & cntLoadRecs
@@ -832,6 +840,10 @@ Public Class frmBatchFile
 
         ' Run Model becomes available only after a load finishes, even one with logged errors.
         cmdRun.Enabled = True
+        Finally
+            FileClose(1)
+            If fparser IsNot Nothing Then fparser.Close()
+        End Try
     End Sub
 
     'Quotes a text value for use inside a single-quoted SQL literal

@@ -48,6 +48,12 @@ Namespace MapWinGIS
             End Try
         End Function
 
+        ' Open read the whole file, so closing only lets go of what it read.
+        Public Function Close() As Boolean
+            mFields.Clear() : mShapes.Clear() : mRows.Clear()
+            Return True
+        End Function
+
         ' The new shapefile lives in memory until its edits are saved.
         Public Function CreateNew(ByVal ShapefileName As String, ByVal ShapefileType As ShpfileType) As Boolean
             mPath = ShapefileName
