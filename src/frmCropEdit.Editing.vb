@@ -92,12 +92,18 @@ Partial Public Class frmCropEdit
          drv2(i) = drv(i)
       Next
       sInputString = InputBox("Enter the new crop name:", "Crop Name", "New Crop")
-      ' Cancel also returns an empty string. Either empty answer leaves before EndEdit, so the
-      ' added row stays uncommitted with the copied values.
-      If sInputString = "" Then Exit Sub
+      ' Cancel also returns an empty string. Either empty answer cancels the added row and leaves
+      ' before EndEdit.
+      If sInputString = "" Then
+         bsCrop.CancelEdit()
+         Exit Sub
+      End If
       drv2("CROPNAME") = sInputString
       sInputString = InputBox("Enter the new 4-character crop code:", "Crop Code", "New Crop Code")
-      If sInputString = "" Then Exit Sub
+      If sInputString = "" Then
+         bsCrop.CancelEdit()
+         Exit Sub
+      End If
       drv2("CPNM") = sInputString
 
       ' The values were written to the row view directly, so the bound controls are told to reread
@@ -127,8 +133,10 @@ Partial Public Class frmCropEdit
          aryCurrentRows = dsAlmanacDb.tblCROP.Select("CNUM >= 0", "CNUM ASC")
          ' Sets the seed to the largest remaining CNUM, read from column 0 of the last row in
          ' ascending order. For example, with remaining CNUM values 1, 2 and 5 the seed becomes 5.
-         ' At least one row with CNUM >= 0 must remain, or the index is -1.
-         dsAlmanacDb.tblCROP.CNUMColumn.AutoIncrementSeed = aryCurrentRows(aryCurrentRows.Length - 1)(0)
+         ' When no row with CNUM >= 0 remains, the seed is left as it is.
+         If aryCurrentRows.Length > 0 Then
+            dsAlmanacDb.tblCROP.CNUMColumn.AutoIncrementSeed = aryCurrentRows(aryCurrentRows.Length - 1)(0)
+         End If
 
          bsCrop.EndEdit()
       End If
