@@ -32,7 +32,7 @@ Public Class frmDelProj
         'enable the OK button only if a project has been selected
         If lstProjects.SelectedItems.Count > 0 Then
             '返回被选择那行，代码等同下面的
-            Dim dr() As DataRow = tbALNCProj.Select("PROJ_NAME = '" & lstProjects.SelectedItem & "'")
+            Dim dr() As DataRow = tbALNCProj.Select("PROJ_NAME = '" & CStr(lstProjects.SelectedItem).Replace("'", "''") & "'")
             cmdOK.Enabled = True
         Else
             cmdOK.Enabled = False
@@ -52,7 +52,7 @@ Public Class frmDelProj
         'get the currently selected project
         strProjName = CStr(lstProjects.SelectedItem)
         'get the local project file path and ID
-        drc = tbALNCProj.Select("PROJ_NAME = '" & strProjName & "'")
+        drc = tbALNCProj.Select("PROJ_NAME = '" & strProjName.Replace("'", "''") & "'")
         ' Projects are found by name, so if names repeat, the first matching row's ID and path are
         ' used.
         intProjID = drc(0).Item("PROJ_ID")
@@ -67,7 +67,9 @@ Public Class frmDelProj
             End If
 
             'delete the entire project directory
-            My.Computer.FileSystem.DeleteDirectory(strProjPath, Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+            If My.Computer.FileSystem.DirectoryExists(strProjPath) Then
+                My.Computer.FileSystem.DeleteDirectory(strProjPath, Microsoft.VisualBasic.FileIO.DeleteDirectoryOption.DeleteAllContents)
+            End If
 
             'delete any records from the tblALMANAC_PROJ table that have the deleted ID
             Dim strSQL As String
