@@ -51,6 +51,7 @@ Public Class frmNewBatchProject
             txtBatchPath.Enabled = True
             cmdBatchPath.Enabled = True
             strALNC2011Path = txtProjDatabase.Text
+            If cnALNC2011 IsNot Nothing AndAlso cnALNC2011.State = ConnectionState.Open Then cnALNC2011.Close()
             cnALNC2011 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strALNC2011Path)
             cnALNC2011.Open()
         Else
@@ -86,7 +87,9 @@ Public Class frmNewBatchProject
                               ". Continuing will delete existing content ... continue?", MsgBoxStyle.YesNo, "ALMANAC")
             If iMsg = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\GIS", FileIO.DeleteDirectoryOption.DeleteAllContents)
-                My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\Scenarios", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                If My.Computer.FileSystem.DirectoryExists(strALNCProjPath & "\Scenarios") Then
+                    My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\Scenarios", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                End If
             Else
                 MsgBox("Please choose an empty project folder and try again.", MsgBoxStyle.Information, "ALMANAC")
                 ' Leaves the form open so another folder can be chosen.
@@ -219,6 +222,7 @@ EndSub:
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then txtBatchPath.Text = OpenFileDialog1.FileName
 
         strALNC2011Path = txtProjDatabase.Text
+        If cnALNC2011 IsNot Nothing AndAlso cnALNC2011.State = ConnectionState.Open Then cnALNC2011.Close()
         cnALNC2011 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strALNC2011Path)
         cnALNC2011.Open()
 
