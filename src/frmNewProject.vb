@@ -35,7 +35,7 @@ Public Class frmNewProject
         Else
             txtProjDatabase.Enabled = False
             cmdProjDatabase.Enabled = False
-            cboState.Enabled = True
+            cboState.Enabled = False
         End If
 
     End Sub
@@ -89,6 +89,7 @@ Public Class frmNewProject
         cboCounty.Text = ""
         lstCrops.Enabled = False
         lstCrops.Items.Clear()
+        cmdOK.Enabled = False
 
         cboCounty.Items.Clear()
         For i As Integer = 0 To tbCnty.Rows.Count - 1
@@ -114,6 +115,7 @@ Public Class frmNewProject
         Call adpALNC.Fill(tbCrop)
         lstCrops.Enabled = True
         lstCrops.Items.Clear()
+        cmdOK.Enabled = False
 
         For i As Integer = 0 To tbCrop.Rows.Count - 1
             lstCrops.Items.Add(tbCrop.Rows(i).Item(1)) '(0) - CPNM code, (1) - CROPNAME
@@ -143,6 +145,7 @@ Public Class frmNewProject
         Dim selectedRows As DataRow()
 
         strALNC2011Path = txtProjDatabase.Text
+        If cnALNC2011 IsNot Nothing Then cnALNC2011.Close()
         cnALNC2011 = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strALNC2011Path)
         cnALNC2011.Open()
 
@@ -153,7 +156,9 @@ Public Class frmNewProject
         If My.Computer.FileSystem.DirectoryExists(strALNCProjPath & "\GIS") Then
             If MsgBox("An ALMANAC directory structure already exists in: " & strALNCProjPath & ". Continuing will delete existing content ... continue?", MsgBoxStyle.YesNo, "ALMANAC") = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\GIS", FileIO.DeleteDirectoryOption.DeleteAllContents)
-                My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\Scenarios", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                If My.Computer.FileSystem.DirectoryExists(strALNCProjPath & "\Scenarios") Then
+                    My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\Scenarios", FileIO.DeleteDirectoryOption.DeleteAllContents)
+                End If
             Else
                 MsgBox("Please choose an empty project folder and try again.", MsgBoxStyle.Information, "ALMANAC")
                 Return
