@@ -33,6 +33,7 @@ Public Class frmOpenProject
         Dim lngShapeColor As UInteger
         Dim sngLineWidth As Single
 
+        strBatchPath = ""
         Try
             'If already open, close connection
             If Not cnALNCDatabase Is Nothing Then
@@ -102,9 +103,10 @@ Public Class frmOpenProject
 
             'Soil layer fid
             If Not IsDBNull(drProjRows(0).Item("SSURGO_FID")) Then
-                ' When the column is null, the value is not reset. It keeps whatever the
-                ' previously opened project set.
+                ' When the column is null, the value is reset so no field is drawn or zoomed.
                 intSoilFID = drProjRows(0).Item("SSURGO_FID")
+            Else
+                intSoilFID = -999999
             End If
 
             'Location
@@ -232,6 +234,7 @@ Public Class frmOpenProject
             ' The links are recreated on every open, so they always point at the reference path
             ' read from this project.
             acnEdtDB1.Open("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strALNCDbasePath, "admin")
+            Try
 
             'Add tables from ALMANAC 2011 database - they are linked mdb's so not adding them all
             'tblCROP
@@ -249,8 +252,10 @@ Public Class frmOpenProject
             'tblWPM1MO
             CreateLinkedAccessTable(acnEdtDB1, strALNC2011Path, "tblWPM1MO", "tblWPM1MO")
 
-            'Close the database
-            acnEdtDB1.Close()
+            Finally
+                'Close the database
+                acnEdtDB1.Close()
+            End Try
 
             'Test for project progress
             If drProjRows(0).Item("DONESOILS") = 1 Then
@@ -276,6 +281,7 @@ Public Class frmOpenProject
             ' Any failure in the steps above lands here. The form then stays open so another
             ' folder can be chosen.
             MsgBox(ex.Message, vbInformation, "ALMANAC")
+            strBatchPath = ""
         End Try
 
         ' This runs after the Try block, whether or not opening succeeded.
