@@ -26,6 +26,7 @@ Public Class frmPickList
         ' Items are read as "key: name". The key is the text before the first colon, and the name
         ' starts two characters after it, past the colon and one space. For "A1: Loam" that gives
         ' "A1" and "Loam".
+        If lstItems.SelectedItem Is Nothing Then Exit Sub
         Select Case strParam
             Case "SOIL" 'user has choosen soil
                 strMUKey = Microsoft.VisualBasic.Left(lstItems.SelectedItem, InStr(lstItems.SelectedItem, ":") - 1)
