@@ -39,6 +39,7 @@ Public Class frmPickMgtOp
         ' first so only that type's entries show.
         frmMgtEditForm.PopTillArray(lstItems.SelectedItem)
         lstOp.Items.Clear()
+        cmdOK.Enabled = False
         For i = 0 To frmMgtEditForm.strTillArray.Count - 1
             lstOp.Items.Add(frmMgtEditForm.strTillArray(i))
         Next
@@ -46,9 +47,7 @@ Public Class frmPickMgtOp
 
     Private Sub lstOp_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstOp.SelectedValueChanged
         ' OK starts disabled and is enabled once an operation is picked.
-        If lstOp.SelectedItems.Count >= 1 Then
-            cmdOK.Enabled = True
-        End If
+        cmdOK.Enabled = (lstOp.SelectedItems.Count >= 1)
     End Sub
 End Class
 End Namespace
