@@ -81,8 +81,9 @@ Partial Public Class frmRunEdit
         If frmLoaded = True And bAddRun = False Then
             Dim myRow() As System.Data.DataRow = Nothing
             ' Val turns non-numeric text into 0. If no run has that ID, myRow is empty and
-            ' myRow(0) throws.
+            ' nothing is reloaded.
             myRow = dsAlmanacDb.tblALMANAC_RUN.Select("RUN_ID = " & Val(txtRUN_ID.Text))
+            If myRow.Length = 0 Then Exit Sub
             strSOIL_ID = myRow(0)("SOIL_ID")
             daComp.FillBySOIL_ID(dsAlmanacDb.tblSOIL_COMP, txtSOIL_ID.Text)
             daLayer.Fill(dsAlmanacDb.tblSOIL_LAYER)
