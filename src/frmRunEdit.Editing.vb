@@ -19,7 +19,9 @@ Partial Public Class frmRunEdit
         drA = dsAlmanacDb.tblALMANAC_RUN.Select("RUN_ID >= 0", "RUN_ID ASC")
         ' Rows are sorted ascending, so the last one holds the highest RUN_ID (column 1). Only
         ' this project's runs are loaded, so the seed is the highest RUN_ID within this project.
-        dsAlmanacDb.tblALMANAC_RUN.RUN_IDColumn.AutoIncrementSeed = CLng(drA(drA.Length - 1).Item(1))
+        If drA.Length > 0 Then
+            dsAlmanacDb.tblALMANAC_RUN.RUN_IDColumn.AutoIncrementSeed = CLng(drA(drA.Length - 1).Item(1))
+        End If
 
         daComp = New dsAlmanacDbTableAdapters.tblSOIL_COMPTableAdapter
         daComp.Connection = cnALNCDatabase
@@ -474,12 +476,18 @@ Partial Public Class frmRunEdit
         RowView2.Item("TITLE3") = strNAME
 
         bsRun.ResetCurrentItem()
-        ' The row is written to the database before the folder is made. The run name is used as
+        ' The folder is made before the row is written to the database. The run name is used as
         ' the folder name, so it must be a valid folder name.
+        Try
+            My.Computer.FileSystem.CreateDirectory(strALNCProjPath & "\Scenarios\" & strNAME)
+        Catch ex As Exception
+            bsRun.CancelEdit()
+            MsgBox("The run name cannot be used as a folder name: " & ex.Message, MsgBoxStyle.OkOnly, "ALMANAC")
+            Exit Sub
+        End Try
         bsRun.EndEdit()
         daRun.Update(dsAlmanacDb.tblALMANAC_RUN)
         ' The run path is set to the new folder so later steps use this run.
-        My.Computer.FileSystem.CreateDirectory(strALNCProjPath & "\Scenarios\" & strNAME)
         strALNCRunPath = strALNCProjPath & "\Scenarios\" & strNAME
 
         'datGrid controls
@@ -546,7 +554,13 @@ Partial Public Class frmRunEdit
             daRun.Update(dsAlmanacDb.tblALMANAC_RUN)
 
             'remove folder
-            My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\Scenarios\" & strRunName, DeleteDirectoryOption.DeleteAllContents)
+            Dim bShared As Boolean = False
+            For Each drOther As DataRow In dsAlmanacDb.tblALMANAC_RUN.Rows
+                If drOther.RowState <> DataRowState.Deleted AndAlso String.Equals(Convert.ToString(drOther("RUN_NAME")), strRunName, StringComparison.OrdinalIgnoreCase) Then bShared = True
+            Next
+            If Not bShared AndAlso My.Computer.FileSystem.DirectoryExists(strALNCProjPath & "\Scenarios\" & strRunName) Then
+                My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\Scenarios\" & strRunName, DeleteDirectoryOption.DeleteAllContents)
+            End If
             strALNCRunPath = ""
         End If
     End Sub
