@@ -13,8 +13,9 @@ Partial Public Class frmRunEdit
         Dim drv As DataRowView = bsLayer.Current
         Dim strParam As String
         ' The value is read from the current record, and a column missing from that table throws
-        ' here. A DBNull cell cannot be converted to String and also throws.
-        strParam = drv.Item(sender.Name.Substring(3))
+        ' here. A DBNull cell is read as an empty string.
+        Dim objValue As Object = drv.Item(sender.Name.Substring(3))
+        If IsDBNull(objValue) Then strParam = "" Else strParam = objValue
 
         ' The control itself is passed along with the value from the record.
         InputValidation_Database(sender, htMax, htMin, strParam)
