@@ -199,6 +199,8 @@ Public Class frmMain
                     cmdALNC.Parameters.AddWithValue("@mukey", If(strMUKey, ""))
                     cmdALNC.Parameters.AddWithValue("@projname", If(strProjName, ""))
                     cmdALNC.ExecuteNonQuery()
+                    ' Load shows a soil picked here in the map boxes, not in the list.
+                    intSoilFID = iFid
 
                     ' YLT on every run of the project is set to the field latitude.
                     strRecs = "UPDATE tblALMANAC_RUN SET YLT = " & TL.y & " WHERE PROJ_ID = " & intProjID & ";"

@@ -31,6 +31,8 @@ Public Class frmSelSSURGO
         FolderBrowserDialog1.Description = "Select the SSURGO 'spatial' folder:"
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             txtShape.Text = FolderBrowserDialog1.SelectedPath
+        Else
+            Exit Sub
         End If
 
         ' The pattern also matches the .dbf, .shx and other files of the shapefile. The loop below
@@ -54,6 +56,9 @@ Public Class frmSelSSURGO
 
         If Not bFound Then
             MsgBox("A properly names SSURGO shapefile, beginning with 'soilmu_a' does not exist in the specified spatial folder. Please correct this by locating the correct spatial folder, or correcting the name of the SSURGO shapefile to begin with the characters 'soilmu_a'.")
+            txtShape.Text = ""
+            Me.cmdLoadSoil.Enabled = False
+            Exit Sub
         End If
 
         If (txtShape.Text <> "") And (txtTabular.Text <> "") Then
@@ -107,9 +112,10 @@ Public Class frmSelSSURGO
         End If
         System.IO.File.Copy(strALNCAppPath & "\Databases\schema.ini", strSsurgoTabularPath & "\schema.ini")
 
-        ' The connection and tbMapunit are built only when no connection exists yet. An open one
-        ' is reused as it is.
-        If cnSSURGO Is Nothing Then
+        ' The connection and tbMapunit are built when no connection exists yet or when it points
+        ' at another folder. One on the same folder is reused as it is.
+        If cnSSURGO Is Nothing OrElse cnSSURGO.DataSource <> strSsurgoTabularPath Then
+            If Not cnSSURGO Is Nothing Then cnSSURGO.Close()
             ' Data Source is the tabular folder. Each .txt file in it acts as a table, with
             ' pipe-delimited fields.
             cnSSURGO = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strSsurgoTabularPath & ";Extended Properties='text;HDR=No;FMT=Delimited(|)'")
@@ -174,6 +180,7 @@ Public Class frmSelSSURGO
     Private Sub frmSelSSURGO_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         If strSsurgoTabularPath <> "" Then
+            If Not cnSSURGO Is Nothing Then cnSSURGO.Close()
             cnSSURGO = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strSsurgoTabularPath & ";Extended Properties='text;HDR=No;FMT=Delimited(|)'")
             cnSSURGO.Open()
 
@@ -241,6 +248,10 @@ Public Class frmSelSSURGO
             For i = 0 To tbMuNames.Rows.Count - 1
                 lstSoils.Items.Add(tbMuNames.Rows(i).Item("muname"))
             Next i
+
+            If strMUKey <> "" And intSoilFID = -999999 And strSsurgoTabularPath <> "" Then
+                lstSoils.SelectedItem = dvMuCurr(0)("muname")
+            End If
         End If
 
         frmLoaded = True
@@ -460,6 +471,7 @@ Public Class frmSelSSURGO
 
     Private Sub lstSoils_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstSoils.SelectedValueChanged
 
+        If lstSoils.SelectedItem Is Nothing Then Exit Sub
         strMUNAME = lstSoils.SelectedItem
         dvMuCurr = New DataView(tbMapunit)
         ' Single quotes are doubled so a name such as O'Neil stays a valid RowFilter literal. Only
