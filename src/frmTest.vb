@@ -45,9 +45,8 @@ Public Class frmTest
         blnFound = False
 
         For Each ctl In ctrl.Controls
-            ' Controls with children are searched but never compared by name, so only childless
-            ' controls can match.
-            If ctl.Controls.Count > 0 Then
+            ' Controls with children are compared by name before their children are searched.
+            If ctl.Name <> strCtrlName AndAlso ctl.Controls.Count > 0 Then
                 childCtrl = findchildcontrol(ctl, strCtrlName)
                 If childCtrl Is Nothing Then
                     ' do nothing
