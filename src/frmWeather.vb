@@ -220,7 +220,7 @@ Public Class frmWeather
     End Sub
     Private Sub cmdWpmCust_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdWpmCust.Click
         OpenFileDialog1.InitialDirectory = strALNCDbasePath
-        OpenFileDialog1.Filter = "Text (*.txt)|*.txt|MS Access (*.mdb)|*.mdb"
+        OpenFileDialog1.Filter = "Text (*.txt)|*.txt|MS Access (*.mdb)|*.mdb|dBase (*.dbf)|*.dbf"
         OpenFileDialog1.RestoreDirectory = False
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             If LCase(Microsoft.VisualBasic.Right(OpenFileDialog1.FileName, 3)) = "mdb" Then
@@ -363,7 +363,7 @@ Public Class frmWeather
         cmdCommand.Connection = cnALNCDatabase
         ' Saves both nearest station IDs and the weather station's elevation and TP5/TP6 to this
         ' project's run row in one update.
-        cmdCommand.CommandText = "UPDATE tblALMANAC_RUN SET WPM_ID = " & intClosestWPMID & ", WND_ID = " & intClosestWNDID & ", ELEV = " & sngClosestElev & ", TP5 = " & sngClosestTP5 & ", TP6 = " & sngClosestTP6 & " WHERE PROJ_ID = " & intProjID & ";"
+        cmdCommand.CommandText = "UPDATE tblALMANAC_RUN SET WPM_ID = " & intClosestWPMID & ", WND_ID = " & intClosestWNDID & ", ELEV = " & sngClosestElev.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", TP5 = " & sngClosestTP5.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", TP6 = " & sngClosestTP6.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE PROJ_ID = " & intProjID & ";"
         cmdCommand.ExecuteNonQuery()
         txtClosest.Text = strClosest
     End Sub
