@@ -372,7 +372,9 @@ Public Class frmWindEdit
             foundRows = dsAlmanacDb.tblWINDMO.Select("STATE = '" & Replace(strState, "'", "''") & "' AND STATION = '" & Replace(strNewWeather, "'", "''") & "'")
 
             ' On a duplicate, the loop asks again for both the name and the state.
-            If foundRows.Length > 0 Then
+            If strState.Length <> 2 Then
+                MsgBox("The state ID must be exactly two characters.", MsgBoxStyle.Information, "ALMANAC")
+            ElseIf foundRows.Length > 0 Then
                 MsgBox("The station name '" & strNewWeather & "' already exists for the state '" & strState & "'", MsgBoxStyle.Information, "ALMANAC")
             Else
                 ' We should be good, as long as there are no nasty characters that we need to trap!
@@ -398,6 +400,7 @@ Public Class frmWindEdit
 
         ' Update dataset to refect changes in the actual list of stations
         RefreshStationList(strNewWeather)
+        lstStation.SelectedItem = strState & ": " & strNewWeather
 
         ' *** INSERT A NEW WEATHER STATION INTO THE APEX.mdb DATABASE ***
 

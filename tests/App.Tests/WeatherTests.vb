@@ -158,7 +158,7 @@ Public Class WeatherTests
                 f.lstStation.SelectedItem = "ZZ: Saline Copy"
                 f.cmdDelete.PerformClick()
                 f.cmdCancel.PerformClick()
-            End Sub), Answers.Type("Saline Copy"), Answers.Type("ZZ"), Answers.Press("Yes"))
+            End Sub), Answers.Type("Saline Copy"), Answers.Type("Z"), Answers.Press("OK"), Answers.Type("Saline Copy"), Answers.Type("ZZ"), Answers.Press("Yes"))
             main.WindToolStripMenuItem.PerformClick()
         End Using
 
