@@ -193,7 +193,7 @@ Public Class frmMain
                     ' as the map unit key. OleDb "?" placeholders are bound by position, so the
                     ' map unit key must be added before the project name. Null values are sent as
                     ' empty strings.
-                    strRecs = "UPDATE tblALMANAC_PROJ SET SSURGO_FID = " & iFid & ", SSURGO_MUKEY = ?, FIELD_LAT_DD = " & TL.y & ", FIELD_LON_DD = " & TL.x & " WHERE PROJ_NAME = ?;"
+                    strRecs = "UPDATE tblALMANAC_PROJ SET SSURGO_FID = " & iFid & ", SSURGO_MUKEY = ?, FIELD_LAT_DD = " & TL.y.ToString(System.Globalization.CultureInfo.InvariantCulture) & ", FIELD_LON_DD = " & TL.x.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE PROJ_NAME = ?;"
 
                     cmdALNC = New OleDbCommand(strRecs, cnALNCDatabase)
                     cmdALNC.Parameters.AddWithValue("@mukey", If(strMUKey, ""))
@@ -203,7 +203,7 @@ Public Class frmMain
                     intSoilFID = iFid
 
                     ' YLT on every run of the project is set to the field latitude.
-                    strRecs = "UPDATE tblALMANAC_RUN SET YLT = " & TL.y & " WHERE PROJ_ID = " & intProjID & ";"
+                    strRecs = "UPDATE tblALMANAC_RUN SET YLT = " & TL.y.ToString(System.Globalization.CultureInfo.InvariantCulture) & " WHERE PROJ_ID = " & intProjID & ";"
 
                     cmdALNC = New OleDbCommand(strRecs, cnALNCDatabase)
                     cmdALNC.ExecuteNonQuery()
