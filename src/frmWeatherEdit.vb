@@ -405,7 +405,8 @@ Public Class frmWeatherEdit
 
         Dim NewStationOK As Boolean = False
         Dim theNewState As String
-        ' Every pass either exits the sub or sets NewStationOK, so the body runs once.
+        ' A state ID that is not two characters asks again; every other pass either exits the sub or
+        ' sets NewStationOK.
         Do While Not NewStationOK 'DO NOT ADD IF THE STATION NAME AND STATE ALREADY EXIST
             theNewStatinoName = InputBox("Enter the new weather station name:", "Weather Station Name", "NewWeather")
             ' InputBox returns an empty string when the user cancels, so this also catches Cancel.
@@ -426,7 +427,9 @@ Public Class frmWeatherEdit
             ' The same state and station pair would make lstStation_SelectedValueChanged find two
             ' rows and use only the first.
             drMyRow = Me.dsAlmanacDb.tblWPM1MO.Select("STATE = '" & Replace(theNewState, "'", "''") & "' AND STATION = '" & Replace(theNewStatinoName, "'", "''") & "'")
-            If drMyRow.Length > 0 Then
+            If theNewState.Length <> 2 Then
+                MsgBox("The state ID must be exactly two characters.", MsgBoxStyle.Information, "ALMANAC")
+            ElseIf drMyRow.Length > 0 Then
                 MsgBox("The station name '" & theNewStatinoName & "' already exists for the state '" & theNewState & "'", MsgBoxStyle.Information, "ALMANAC")
                 drvNewRow.CancelEdit()
                 Exit Sub
