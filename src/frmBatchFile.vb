@@ -428,7 +428,7 @@ Public Class frmBatchFile
         Dim logFile As String = FileDir(strBatchPath) & "\BatchLoadLog.txt"
         ' Output mode truncates any log left by an earlier load. The log sits beside strBatchPath,
         ' which need not be the CSV chosen in txtBatchPath. File number 1 stays open until
-        ' FileClose after the loop.
+        ' FileClose after the loop, or until the Finally at the end when the load fails.
         FileOpen(1, logFile, OpenMode.Output)
         Try
 

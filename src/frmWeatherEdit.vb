@@ -157,7 +157,7 @@ Public Class frmWeatherEdit
         dvTableView.AllowNew = True
 
         ' Only the first matching row is used, and no match throws. cmdAdd_Click refuses a
-        ' repeated state and station pair.
+        ' repeated state and station pair, and a state ID that is not two characters.
         drvRowView = dvTableView(0)
 
         txtWID.Text = drvRowView("WPM_ID")

@@ -105,7 +105,7 @@ Public Class frmWindEdit
     Private Sub lstStation_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstStation.SelectedValueChanged
         ' Items have the form "ST: Station" from RefreshStationList. For "TX: Temple", Left(2)
         ' gives "TX" and dropping the first 4 characters gives "Temple". This split assumes a
-        ' state code of exactly two characters.
+        ' state code of exactly two characters, which cmdAdd_Click requires.
         Dim strState As String = Strings.Left(lstStation.SelectedItem, 2)
         Dim strStation As String = Strings.Right(lstStation.SelectedItem, Len(lstStation.SelectedItem) - 4)
 
