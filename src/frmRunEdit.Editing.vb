@@ -554,10 +554,8 @@ Partial Public Class frmRunEdit
             daRun.Update(dsAlmanacDb.tblALMANAC_RUN)
 
             'remove folder
-            Dim bShared As Boolean = False
-            For Each drOther As DataRow In dsAlmanacDb.tblALMANAC_RUN.Rows
-                If drOther.RowState <> DataRowState.Deleted AndAlso String.Equals(Convert.ToString(drOther("RUN_NAME")), strRunName, StringComparison.OrdinalIgnoreCase) Then bShared = True
-            Next
+            ' A run left with the same name (in any case) shares the folder, so it stays.
+            Dim bShared As Boolean = dsAlmanacDb.tblALMANAC_RUN.Select("RUN_NAME = '" & Replace(strRunName, "'", "''") & "'").Length > 0
             If Not bShared AndAlso My.Computer.FileSystem.DirectoryExists(strALNCProjPath & "\Scenarios\" & strRunName) Then
                 My.Computer.FileSystem.DeleteDirectory(strALNCProjPath & "\Scenarios\" & strRunName, DeleteDirectoryOption.DeleteAllContents)
             End If
