@@ -50,6 +50,7 @@ Partial Class frmBatchRuns
         Me.dgRuns.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgRuns.Location = New System.Drawing.Point(15, 25)
         Me.dgRuns.Name = "dgRuns"
+        Me.dgRuns.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.dgRuns.Size = New System.Drawing.Size(468, 157)
         Me.dgRuns.TabIndex = 4
         '

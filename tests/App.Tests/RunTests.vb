@@ -194,7 +194,8 @@ Public Class RunTests
         End Using
         Using New Answers(Answers.Form(Of frmBatchRuns)(
             Sub(f)
-                f.dgRuns.Rows(0).Selected = True
+                f.dgRuns.ClearSelection()
+                f.dgRuns.CurrentCell = f.dgRuns.Rows(0).Cells("RUN_NAME") 'a click on the scenario's cell, not its row header
                 f.chkAll.Checked = True
                 f.txtSkip.Text = "3"
                 f.cmdRun.PerformClick()
