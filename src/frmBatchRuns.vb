@@ -130,7 +130,7 @@ Public Class frmBatchRuns
         Dim dt As Date
         Try
             cmdBatch = New Data.OleDb.OleDbCommand("SELECT tblBatchRuns.*, tblSOIL_COMP.MUNAME, tblSoil_COMP.MUSYM, tblSOIL_COMP.COMPNAME " & _
-                                                   "FROM tblBatchRuns INNER JOIN tblSOIL_COMP on tblBatchRuns.Soil_ID = tblSOIL_COMP.SOIL_ID", cnALNCDatabase)
+                                                   "FROM tblBatchRuns INNER JOIN tblSOIL_COMP on tblBatchRuns.Soil_ID = tblSOIL_COMP.SOIL_ID ORDER BY tblBatchRuns.Run_ID", cnALNCDatabase)
             daBatch = New Data.OleDb.OleDbDataAdapter(cmdBatch)
             dtBatch = New Data.DataTable
             daBatch.Fill(dtBatch)
