@@ -38,7 +38,7 @@ Public Class frmBatchRuns
         bLoaded = True
     End Sub
 
-    Private Declare Function RefreshScreen Lib "user32" Alias "InvalidateRect" (ByVal hwnd As Long, ByVal lpRect As Long, ByVal bErase As Long) As Long
+    Private Declare Function RefreshScreen Lib "user32" Alias "InvalidateRect" (ByVal hwnd As IntPtr, ByVal lpRect As IntPtr, ByVal bErase As Integer) As Integer
 
     Private Sub chkAll_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkAll.CheckedChanged
         Try
